@@ -1,0 +1,634 @@
+Partial Public Class DataDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class OrderItemsRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableOrderItems As OrderItemsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableOrderItems.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableOrderItems.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OrderID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.OrderIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OrderID' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.OrderIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProductCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.ProductCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProductCode' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.ProductCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.DescriptionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.DescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property JobID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.JobIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'JobID' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.JobIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Quantity() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.QuantityColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantity' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.QuantityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TaxCode() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.TaxCodeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TaxCode' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.TaxCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Comment1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.Comment1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comment1' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.Comment1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Comment2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.Comment2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comment2' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.Comment2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ItemType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.ItemTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemType' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.ItemTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Location() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.LocationColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Location' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.LocationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.WeightColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.WeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Price() As String
+            Get
+                If Me.IsPriceNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.PriceColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AlwaysUseThisNominalCode() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.AlwaysUseThisNominalCodeColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlwaysUseThisNominalCode' in table 'OrderItems' is DBN" &
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.AlwaysUseThisNominalCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AlwaysUseThisTaxCode() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.AlwaysUseThisTaxCodeColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlwaysUseThisTaxCode' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.AlwaysUseThisTaxCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property NominalCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.NominalCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NominalCode' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.NominalCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Details() As String
+            Get
+                If Me.IsDetailsNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.DetailsColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.DetailsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DeptNumber() As String
+            Get
+                If Me.IsDeptNumberNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.DeptNumberColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.DeptNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Category() As String
+            Get
+                If Me.IsCategoryNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.CategoryColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.CategoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SageSupplierAcc() As String
+            Get
+                If Me.IsSageSupplierAccNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.SageSupplierAccColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.SageSupplierAccColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ItemDiscount() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.ItemDiscountColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemDiscount' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.ItemDiscountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ItemDiscountAmount() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.ItemDiscountAmountColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemDiscountAmount' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.ItemDiscountAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BarCode() As String
+            Get
+                If Me.IsBarCodeNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.BarCodeColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.BarCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExRef() As String
+            Get
+                If Me.IsExRefNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.ExRefColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.ExRefColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TaxAmount() As String
+            Get
+                If Me.IsTaxAmountNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.TaxAmountColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.TaxAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExternalOrderReference() As String
+            Get
+                If Me.IsExternalOrderReferenceNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.ExternalOrderReferenceColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.ExternalOrderReferenceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property JobReference() As String
+            Get
+                If Me.IsJobReferenceNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.JobReferenceColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.JobReferenceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ItemProjectRef() As String
+            Get
+                If Me.IsItemProjectRefNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.ItemProjectRefColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.ItemProjectRefColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OnlyUseSoiDiscounts() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.OnlyUseSoiDiscountsColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OnlyUseSoiDiscounts' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.OnlyUseSoiDiscountsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SortOrder() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.SortOrderColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortOrder' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.SortOrderColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostPrice() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.CostPriceColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CostPrice' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.CostPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OrdersRowParent() As OrdersRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Orders_OrderItems")),OrdersRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("Orders_OrderItems"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsOrderIDNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.OrderIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetOrderIDNull()
+            Me(Me.tableOrderItems.OrderIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsProductCodeNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.ProductCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetProductCodeNull()
+            Me(Me.tableOrderItems.ProductCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.DescriptionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDescriptionNull()
+            Me(Me.tableOrderItems.DescriptionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsJobIDNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.JobIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetJobIDNull()
+            Me(Me.tableOrderItems.JobIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsQuantityNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.QuantityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetQuantityNull()
+            Me(Me.tableOrderItems.QuantityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTaxCodeNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.TaxCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTaxCodeNull()
+            Me(Me.tableOrderItems.TaxCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsComment1Null() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.Comment1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetComment1Null()
+            Me(Me.tableOrderItems.Comment1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsComment2Null() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.Comment2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetComment2Null()
+            Me(Me.tableOrderItems.Comment2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsItemTypeNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.ItemTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetItemTypeNull()
+            Me(Me.tableOrderItems.ItemTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsLocationNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.LocationColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetLocationNull()
+            Me(Me.tableOrderItems.LocationColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsWeightNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.WeightColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetWeightNull()
+            Me(Me.tableOrderItems.WeightColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPriceNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.PriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPriceNull()
+            Me(Me.tableOrderItems.PriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAlwaysUseThisNominalCodeNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.AlwaysUseThisNominalCodeColumn)
+        End Function
+        
+    End Class
+    
+End Class

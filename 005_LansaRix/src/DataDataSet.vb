@@ -1,0 +1,2 @@
+Partial Class DataDataSet
+End Class

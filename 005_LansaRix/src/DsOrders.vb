@@ -1,0 +1,632 @@
+Partial Class DsOrders
+    Inherits DataSet
+
+    Partial Class OrdersDataTable
+        Inherits TypedTableBase(Of OrdersRow)
+
+        <DebuggerNonUserCodeAttribute(), _
+        CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Protected Overrides Sub OnRowChanging(ByVal e As System.Data.DataRowChangeEventArgs)
+            ' The base call raises the plain RowChanging event first, so untyped handlers run
+            ' before typed ones. An exception thrown by any of them cancels the change.
+            MyBase.OnRowChanging(e)
+            ' OrdersRowChangingEvent is the backing delegate that Visual Basic creates for the
+            ' OrdersRowChanging event. It is Nothing while no handler is attached.
+            If (Not (Me.OrdersRowChangingEvent) Is Nothing) Then
+                ' The cast assumes every row in this table is an OrdersRow. A row of another type
+                ' would throw InvalidCastException here.
+                RaiseEvent OrdersRowChanging(Me, New OrdersRowChangeEvent(CType(e.Row, OrdersRow), e.Action))
+            End If
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+        CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As System.Data.DataRowChangeEventArgs)
+            ' Runs after the row is already marked deleted. Handlers can still receive the row,
+            ' but reading its current values then throws DeletedRowInaccessibleException.
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.OrdersRowDeletedEvent) Is Nothing) Then
+                RaiseEvent OrdersRowDeleted(Me, New OrdersRowChangeEvent(CType(e.Row, OrdersRow), e.Action))
+            End If
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+        CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.OrdersRowDeletingEvent) Is Nothing) Then
+                RaiseEvent OrdersRowDeleting(Me, New OrdersRowChangeEvent(CType(e.Row, OrdersRow), e.Action))
+            End If
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+        CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Sub RemoveOrdersRow(ByVal row As OrdersRow)
+            ' Remove detaches the row outright instead of marking it Deleted. No delete is left
+            ' for a later update to send, and the row is no longer in Rows.
+            Me.Rows.Remove(row)
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+        CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Xml.Schema.XmlSchemaSet) As Xml.Schema.XmlSchemaComplexType
+            Dim type As Xml.Schema.XmlSchemaComplexType = New Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Xml.Schema.XmlSchemaSequence = New Xml.Schema.XmlSchemaSequence
+            ' A throwaway DsOrders is built only to read its Namespace and serialisable schema.
+            ' Nothing is added to it.
+            Dim ds As DsOrders = New DsOrders
+            Dim any1 As Xml.Schema.XmlSchemaAny = New Xml.Schema.XmlSchemaAny
+            ' Allows an inline XSD schema of any size, including none, ahead of the data. Lax
+            ' means it is validated only where a definition is known.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Xml.Schema.XmlSchemaAny = New Xml.Schema.XmlSchemaAny
+            ' The rows travel as a diffgram. MinOccurs 1 with the default MaxOccurs of 1 requires
+            ' exactly one diffgram element.
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Xml.Schema.XmlSchemaAttribute = New Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            ' Fixed attributes tell the reader which data set namespace and which typed table
+            ' class to rebuild. Renaming the class without changing this string would break that
+            ' match.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Xml.Schema.XmlSchemaAttribute = New Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "OrdersDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' Comparison is only needed when the target namespace is already registered. Otherwise
+            ' the schema is simply added below.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As IO.MemoryStream = New IO.MemoryStream
+                Dim s2 As IO.MemoryStream = New IO.MemoryStream
+                Try
+                    Dim schema As Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Xml.Schema.XmlSchema)
+                        ' s2 is reused for every schema already in the set. Truncating it stops
+                        ' bytes from a longer earlier schema from trailing into this comparison.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Comparing lengths first is cheap and skips byte comparison for schemas
+                        ' that cannot be identical.
+                        If (s1.Length = s2.Length) Then
+                            ' Both streams sit at their end after Write, so they must be rewound
+                            ' before the byte scan.
+                            s1.Position = 0
+                            s2.Position = 0
+
+                            ' Reads one byte from each stream per step and stops at the end of s1
+                            ' or at the first pair that differs. The lengths are already equal, so
+                            ' s2 never runs out first.
+                            Do While ((s1.Position <> s1.Length) _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                            Loop
+                            ' Reaching the end of s1 means the set already holds this schema. The
+                            ' type is returned without adding a second copy, which would otherwise
+                            ' clash on the same target namespace.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+
+                    Loop
+                Finally
+                    ' The Finally closes both streams on every exit, including the early Return
+                    ' from inside the loop.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close()
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close()
+                    End If
+                End Try
+            End If
+            ' Reached when the namespace is new, or when no schema under it serialises to the same
+            ' bytes.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Serializable(), _
+     Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
+    Partial Public Class OrderItemsDataTable
+        Inherits TypedTableBase(Of OrderItemsRow)
+
+        ''' <summary>
+        ''' These fields cache the column objects. They are valid only after InitClass or InitVars
+        ''' has run.
+        ''' </summary>
+        Private columnOrderID As DataColumn
+
+        Private columnProductCode As DataColumn
+
+        Private columnDescription As DataColumn
+
+        Private columnTaxCode As DataColumn
+
+        Private columnComment1 As DataColumn
+
+        Private columnComment2 As DataColumn
+
+        Private columnLocation As DataColumn
+
+        Private columnItemType As DataColumn
+
+        Private columnWeight As DataColumn
+
+        Private columnPrice As DataColumn
+
+        Private columnQuantity As DataColumn
+
+        Private columnNominalCode As DataColumn
+
+        Private columnAlwaysUseThisNominalCode As DataColumn
+
+        Private columnAlwaysUseThisTaxCode As DataColumn
+
+        Private columnDetails As DataColumn
+
+        Private columnDeptNumber As DataColumn
+
+        Private columnCategory As DataColumn
+
+        Private columnSageSupplierAcc As DataColumn
+
+        Private columnItemDiscount As DataColumn
+
+        Private columnItemDiscountAmount As DataColumn
+
+        Private columnBarCode As DataColumn
+
+        Private columnExRef As DataColumn
+
+        Private columnTaxAmount As DataColumn
+
+        Private columnExternalOrderReference As DataColumn
+
+        Private columnJobReference As DataColumn
+
+        Private columnItemProjectRef As DataColumn
+
+        Private columnOnlyUseSoiDiscounts As DataColumn
+
+        Private columnSortOrder As DataColumn
+
+        Private columnCostPrice As DataColumn
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "OrderItems"
+            ' BeginInit and EndInit bracket the column setup, so pending settings such as
+            ' expressions and constraints are applied once the set-up is complete.
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Friend Sub New(ByVal table As DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            ' Only settings that differ from the owning data set are copied, so settings equal to
+            ' the data set's are left at the table defaults. table.DataSet must not be Nothing or
+            ' these lines throw.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their culture names rather than as objects.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+            ' The base constructor restores columns and rows from the serialised data, and
+            ' InitVars then binds the column fields to them by name.
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property OrderIDColumn() As DataColumn
+            Get
+                Return Me.columnOrderID
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ProductCodeColumn() As DataColumn
+            Get
+                Return Me.columnProductCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property DescriptionColumn() As DataColumn
+            Get
+                Return Me.columnDescription
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property TaxCodeColumn() As DataColumn
+            Get
+                Return Me.columnTaxCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property Comment1Column() As DataColumn
+            Get
+                Return Me.columnComment1
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property Comment2Column() As DataColumn
+            Get
+                Return Me.columnComment2
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property LocationColumn() As DataColumn
+            Get
+                Return Me.columnLocation
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ItemTypeColumn() As DataColumn
+            Get
+                Return Me.columnItemType
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property WeightColumn() As DataColumn
+            Get
+                Return Me.columnWeight
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property PriceColumn() As DataColumn
+            Get
+                Return Me.columnPrice
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property QuantityColumn() As DataColumn
+            Get
+                Return Me.columnQuantity
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property NominalCodeColumn() As DataColumn
+            Get
+                Return Me.columnNominalCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property AlwaysUseThisNominalCodeColumn() As DataColumn
+            Get
+                Return Me.columnAlwaysUseThisNominalCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property AlwaysUseThisTaxCodeColumn() As DataColumn
+            Get
+                Return Me.columnAlwaysUseThisTaxCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property DetailsColumn() As DataColumn
+            Get
+                Return Me.columnDetails
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property DeptNumberColumn() As DataColumn
+            Get
+                Return Me.columnDeptNumber
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property CategoryColumn() As DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property SageSupplierAccColumn() As DataColumn
+            Get
+                Return Me.columnSageSupplierAcc
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ItemDiscountColumn() As DataColumn
+            Get
+                Return Me.columnItemDiscount
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ItemDiscountAmountColumn() As DataColumn
+            Get
+                Return Me.columnItemDiscountAmount
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property BarCodeColumn() As DataColumn
+            Get
+                Return Me.columnBarCode
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ExRefColumn() As DataColumn
+            Get
+                Return Me.columnExRef
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property TaxAmountColumn() As DataColumn
+            Get
+                Return Me.columnTaxAmount
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ExternalOrderReferenceColumn() As DataColumn
+            Get
+                Return Me.columnExternalOrderReference
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property JobReferenceColumn() As DataColumn
+            Get
+                Return Me.columnJobReference
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property ItemProjectRefColumn() As DataColumn
+            Get
+                Return Me.columnItemProjectRef
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property OnlyUseSoiDiscountsColumn() As DataColumn
+            Get
+                Return Me.columnOnlyUseSoiDiscounts
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property SortOrderColumn() As DataColumn
+            Get
+                Return Me.columnSortOrder
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public ReadOnly Property CostPriceColumn() As DataColumn
+            Get
+                Return Me.columnCostPrice
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"), _
+         ComponentModel.Browsable(False)> _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count includes rows marked Deleted until AcceptChanges is called, so this
+                ' is not a count of live lines.
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As OrderItemsRow
+            Get
+                ' An index outside 0 to Count - 1 throws IndexOutOfRangeException.
+                Return CType(Me.Rows(index), OrderItemsRow)
+            End Get
+        End Property
+
+        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Event OrderItemsRowChanging As OrderItemsRowChangeEventHandler
+
+        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Event OrderItemsRowChanged As OrderItemsRowChangeEventHandler
+
+        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Event OrderItemsRowDeleting As OrderItemsRowChangeEventHandler
+
+        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Event OrderItemsRowDeleted As OrderItemsRowChangeEventHandler
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Overloads Sub AddOrderItemsRow(ByVal row As OrderItemsRow)
+            ' The row should come from this table's NewRow. A row that already belongs to a table
+            ' makes Rows.Add throw ArgumentException.
+            Me.Rows.Add(row)
+        End Sub
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Overloads Function AddOrderItemsRow( _
+                    ByVal OrderID As String, _
+                    ByVal ProductCode As String, _
+                    ByVal Description As String, _
+                    ByVal TaxCode As String, _
+                    ByVal Comment1 As String, _
+                    ByVal Comment2 As String, _
+                    ByVal Location As String, _
+                    ByVal ItemType As Integer, _
+                    ByVal Weight As Double, _
+                    ByVal Price As String, _
+                    ByVal Quantity As Double, _
+                    ByVal NominalCode As String, _
+                    ByVal AlwaysUseThisNominalCode As Boolean, _
+                    ByVal AlwaysUseThisTaxCode As Boolean, _
+                    ByVal Details As String, _
+                    ByVal DeptNumber As String, _
+                    ByVal Category As String, _
+                    ByVal SageSupplierAcc As String, _
+                    ByVal ItemDiscount As Double, _
+                    ByVal ItemDiscountAmount As Double, _
+                    ByVal BarCode As String, _
+                    ByVal ExRef As String, _
+                    ByVal TaxAmount As String, _
+                    ByVal ExternalOrderReference As String, _
+                    ByVal JobReference As String, _
+                    ByVal ItemProjectRef As String, _
+                    ByVal OnlyUseSoiDiscounts As Boolean, _
+                    ByVal SortOrder As Integer, _
+                    ByVal CostPrice As String _
+                ) As OrderItemsRow
+            Dim rowOrderItemsRow As OrderItemsRow = CType(Me.NewRow, OrderItemsRow)
+            ' ItemArray assigns by position, so this order must match the column order of the
+            ' table exactly, all 29 values. Adding, removing or reordering a column means changing
+            ' this list.
+            Dim columnValuesArray() As Object = New Object() {OrderID, ProductCode, Description, TaxCode, Comment1, Comment2, Location, ItemType, Weight, Price, Quantity, NominalCode, AlwaysUseThisNominalCode, AlwaysUseThisTaxCode, Details, DeptNumber, Category, SageSupplierAcc, ItemDiscount, ItemDiscountAmount, BarCode, ExRef, TaxAmount, ExternalOrderReference, JobReference, ItemProjectRef, OnlyUseSoiDiscounts, SortOrder, CostPrice}
+            rowOrderItemsRow.ItemArray = columnValuesArray
+            ' Rows.Add can throw, for example on a constraint violation. In that case the row is
+            ' not added and nothing is returned.
+            Me.Rows.Add(rowOrderItemsRow)
+            Return rowOrderItemsRow
+        End Function
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Public Overrides Function Clone() As DataTable
+            ' The base Clone creates the copy through CreateInstance, which is why this cast to
+            ' the typed table succeeds.
+            Dim cln As OrderItemsDataTable = CType(MyBase.Clone, OrderItemsDataTable)
+            ' The cloned columns are new objects. Without rebinding, the column fields would still
+            ' point at the source table's columns.
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Protected Overrides Function CreateInstance() As DataTable
+            ' Used by the base Clone and Copy so that copies stay typed as OrderItemsDataTable.
+            Return New OrderItemsDataTable
+        End Function
+
+        <DebuggerNonUserCodeAttribute(), _
+         CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
+        Friend Sub InitVars()
+            ' Columns are looked up by name. A name missing from the table leaves the field
+            ' Nothing instead of raising an error, so the matching Column property then returns
+            ' Nothing.
+            Me.columnOrderID = Me.Columns("OrderID")
+            Me.columnProductCode = Me.Columns("ProductCode")
+            Me.columnDescription = Me.Columns("Description")
+            Me.columnTaxCode = Me.Columns("TaxCode")
+            Me.columnComment1 = Me.Columns("Comment1")
+            Me.columnComment2 = Me.Columns("Comment2")
+            Me.columnLocation = Me.Columns("Location")
+            Me.columnItemType = Me.Columns("ItemType")
+            Me.columnWeight = Me.Columns("Weight")
+            Me.columnPrice = Me.Columns("Price")
+            Me.columnQuantity = Me.Columns("Quantity")
+            Me.columnNominalCode = Me.Columns("NominalCode")
+            Me.columnAlwaysUseThisNominalCode = Me.Columns("AlwaysUseThisNominalCode")
+            Me.columnAlwaysUseThisTaxCode = Me.Columns("AlwaysUseThisTaxCode")
+            Me.columnDetails = Me.Columns("Details")
+            Me.columnDeptNumber = Me.Columns("DeptNumber")
+            Me.columnCategory = Me.Columns("Category")
+            Me.columnSageSupplierAcc = Me.Columns("SageSupplierAcc")
+            Me.columnItemDiscount = Me.Columns("ItemDiscount")
+            Me.columnItemDiscountAmount = Me.Columns("ItemDiscountAmount")
+            Me.columnBarCode = Me.Columns("BarCode")
+            Me.columnExRef = Me.Columns("ExRef")
+            Me.columnTaxAmount = Me.Columns("TaxAmount")
+            Me.columnExternalOrderReference = Me.Columns("ExternalOrderReference")
+            Me.columnJobReference = Me.Columns("JobReference")
+            Me.columnItemProjectRef = Me.Columns("ItemProjectRef")
+            Me.columnOnlyUseSoiDiscounts = Me.Columns("OnlyUseSoiDiscounts")
+            Me.columnSortOrder = Me.Columns("SortOrder")
+            Me.columnCostPrice = Me.Columns("CostPrice")
+        End Sub
+
+    End Class
+
+End Class

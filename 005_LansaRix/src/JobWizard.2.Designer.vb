@@ -1,0 +1,57 @@
+Partial Class JobWizard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SQLHost As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents SQLDatabaseName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents OpenFieldMapDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label19 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents TxtTakenBy As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents GroupBox16 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents SagePath As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents Button5 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Button4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Button6 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Access As BrabeVia.Wizard.WizardPage
+    Friend WithEvents OpenMDBDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TxtAccessMdbPath As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox15 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents GroupBox18 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtAccessPassword As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents DataDataSet As LansaRix.DataDataSet
+    Friend WithEvents JobsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Label12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents LstCustomerAssociationType As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents ComboBox2 As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents FieldMappingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GroupBox19 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Button8 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents GroupBox12 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UltraGrid2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents Button1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Button9 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Button10 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Header7 As BrabeVia.Wizard.Header
+    Friend WithEvents Button11 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Button12 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents SaveFileDialogExportFieldMap As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents GroupBox20 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Label14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents GroupBox17 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtImportSource As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents LblAddress1Sample As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblCompanyNameSample As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents FlatFiles As BrabeVia.Wizard.WizardPage
+    Friend WithEvents Header8 As BrabeVia.Wizard.Header
+    Friend WithEvents GroupBox3 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtExcelDir As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox21 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents CheckBox1 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+End Class

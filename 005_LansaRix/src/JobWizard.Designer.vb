@@ -1,0 +1,56 @@
+Partial Class JobWizard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox6 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtCallBackURL As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox7 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents ChkUseHTTPAuthentication As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents Label4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents TxtHTTPPassword As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents TxtHTTPUserName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox5 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtImportURL As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox11 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Label9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents TxtDefaultAccount As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents LstSageCompanys As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents GroupBox2 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents TxtUserName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents TxtPassword As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents GroupBox13 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents GroupBox14 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Label22 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents LstCompanyNameFormat As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ChkForceUpperPostCode As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents Label11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents LstAddressFormat As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Wizard1 As BrabeVia.Wizard.Wizard
+    Friend WithEvents General As BrabeVia.Wizard.WizardPage
+    Friend WithEvents HTTP As BrabeVia.Wizard.WizardPage
+    Friend WithEvents Header4 As BrabeVia.Wizard.Header
+    Friend WithEvents Sage1 As BrabeVia.Wizard.WizardPage
+    Friend WithEvents Header6 As BrabeVia.Wizard.Header
+    Friend WithEvents GroupBox4 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents JobName As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents ChkSaveToSageOnDownload As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents WizardPage2 As BrabeVia.Wizard.WizardPage
+    Friend WithEvents GroupBox10 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Header2 As BrabeVia.Wizard.Header
+    Friend WithEvents TxtSagePath As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents GroupBox9 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents ImportSource As BrabeVia.Wizard.WizardPage
+    Friend WithEvents SQLServer As BrabeVia.Wizard.WizardPage
+    Friend WithEvents Header3 As BrabeVia.Wizard.Header
+    Friend WithEvents Header5 As BrabeVia.Wizard.Header
+    Friend WithEvents GroupBox8 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents Label8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents SQLUsername As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents SQLPassword As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Label10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label6 As Infragistics.Win.Misc.UltraLabel
+End Class
