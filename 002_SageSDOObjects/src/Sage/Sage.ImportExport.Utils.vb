@@ -9,6 +9,19 @@ Namespace Sage
         AccountsProfessional = 1
         AccountsPlus = 2
         Accounts = 3
+        InstantAccounts = 4
+        InstantSIM = 5
+    End Enum
+
+    ''' <summary>
+    ''' The program's own table numbers, as its custom fields and field lists store them in
+    ''' AppTable.
+    ''' </summary>
+    Public Enum AppTableNumber
+        Customer = 1
+        Order = 2
+        OrderItem = 3
+        Product = 5
     End Enum
 
     Public Enum PaymentType

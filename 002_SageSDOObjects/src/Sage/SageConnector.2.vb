@@ -97,6 +97,13 @@ Partial Public Class SageConnector
         End Set
     End Property
 
+    ''' <summary>
+    ''' The company name held in the given setup.dta, as [Shared].GetCompanyName reads it.
+    ''' </summary>
+    Public Function GetCompanyNameFromSetupFile(SetupFile As String) As String
+        Return [Shared].GetCompanyName(IO.Path.GetDirectoryName(SetupFile))
+    End Function
+
     Public Property UserName As String
         Get
             Return i_UserName
@@ -481,6 +488,28 @@ Partial Public Class SageConnector
 
         Next
 
+
+    End Function
+
+    ''' <summary>
+    ''' Posts one stock adjustment in (or goods returned) for StockCode as a stock transaction under
+    ''' ReferenceNumber. False when the code is not found in StockRecord; otherwise the result of
+    ''' the transaction's Update.
+    ''' </summary>
+    Public Function PostStockAjustmentIn(ByVal ReferenceNumber As String, ByVal StockRecord As Object, ByVal StockCode As String, ByVal Quantity As Double, Optional ByVal IsReturnedGoods As Boolean = False) As Boolean
+
+        If StockRecord Is Nothing Then StockRecord = CreateObject("StockRecord")
+        StockRecord.Fields.Item("STOCK_CODE").Value = StockCode
+        If Not StockRecord.Find(False) Then Return False
+
+        Dim StockTran = CreateObject("StockTran")
+        StockTran.AddNew()
+        StockTran.Fields.Item("STOCK_CODE").Value = StockCode
+        StockTran.Fields.Item("TYPE").Value = CInt(If(IsReturnedGoods, StockTransactionType.GoodsReturned, StockTransactionType.AdjustmentIn))
+        StockTran.Fields.Item("QUANTITY").Value = Quantity
+        StockTran.Fields.Item("REFERENCE").Value = ReferenceNumber
+        StockTran.Fields.Item("DATE").Value = Date.Today
+        Return StockTran.Update()
 
     End Function
 

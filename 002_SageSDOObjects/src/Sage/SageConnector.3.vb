@@ -37,7 +37,7 @@ Partial Public Class SageConnector
             Case 23
                 Return SageDataObject230.LedgerType.sdoLedgerInvoice
             Case 24
-                Return SageDataObject230.LedgerType.sdoLedgerInvoice
+                Return SageDataObject240.LedgerType.sdoLedgerInvoice
             Case 25
                 Return SageDataObject250.LedgerType.sdoLedgerInvoice
             Case 26

@@ -14,7 +14,7 @@ Partial Public Class SageConnector
     ''' The result is typed Object and holds a member of a different enum type for each version, so
     ''' pass it only to objects from that same library.
     ''' </summary>
-    Public Function GetInvoiceType(ByVal TypeValue As Integer)
+    Public Overloads Function GetInvoiceType(ByVal TypeValue As Integer)
         ' Only versions 10 to 30 have a branch. Any other Version, including 0, falls through to
         ' Nothing at the end.
         Select Case Version

@@ -160,6 +160,37 @@ Namespace Sage
             Return RetTable
         End Function
 
+        ''' <summary>
+        ''' One row per country record: COUNTRY_CODE from its CODE field and COUNTRY_NAME from NAME
+        ''' (with the code in front when DisplayCombined).
+        ''' </summary>
+        Public Function GetCountryList(Optional ByVal DisplayCombined As Boolean = False) As DataTable
+            Dim RetTable As New DataTable("CountryCodes")
+            RetTable.Columns.Add("COUNTRY_CODE")
+            RetTable.Columns.Add("COUNTRY_NAME")
+
+            Dim rec = CreateObject("CountryCodeRecord")
+            Dim RecCount As Integer = rec.Count
+            [Shared].OnBeginToTable(RecCount)
+
+            For cnt As Integer = 1 To RecCount
+                rec.read(cnt)
+                Dim NewRow = RetTable.NewRow
+                NewRow.Item("COUNTRY_CODE") = rec.Fields.Item("CODE").Value
+                If DisplayCombined = True Then
+                    NewRow.Item("COUNTRY_NAME") = NewRow.Item("COUNTRY_CODE") & " " & rec.Fields.Item("NAME").Value
+                Else
+                    NewRow.Item("COUNTRY_NAME") = rec.Fields.Item("NAME").Value
+                End If
+                RetTable.Rows.Add(NewRow)
+                [Shared].OnRowAdded(RecCount, RetTable.Rows.Count)
+            Next
+            RetTable.AcceptChanges()
+            [Shared].OnEndToTable(RecCount)
+
+            Return RetTable
+        End Function
+
         Public Function GetDepartments(Optional ByVal DisplayCombined As Boolean = False) As DataTable
             Dim RetTable As New DataTable("DepartmentData")
             RetTable.Columns.Add("DEPT_REF")
