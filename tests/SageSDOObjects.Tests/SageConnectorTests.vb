@@ -128,4 +128,32 @@ Public Class SageConnectorTests
         Assert.ThrowsAny(Of Exception)(Function() Empty.Connect(True))
     End Sub
 
+    <Fact>
+    Public Sub StockChecksAndAdjustmentsFollowTheStockRecords()
+        Dim Conn = Connected(MakeDemoCompany(NewFolder()))
+        ' WIDGET-02 has 10 in stock with 4 allocated; FITTING is a service item.
+        Assert.True(Conn.HasSufficientStock(Nothing, "WIDGET-02", 6))
+        Assert.False(Conn.HasSufficientStock(Nothing, "WIDGET-02", 7))
+        Assert.True(Conn.HasSufficientStock(Nothing, "FITTING", 50))
+        Assert.False(Conn.HasSufficientStock(Nothing, New Dictionary(Of String, Double) From {{"WIDGET-01", 5}, {"WIDGET-02", 7}}))
+
+        Assert.True(Conn.PostStockAjustmentIn("RET-1", Nothing, "WIDGET-01", 2, True))
+        Assert.False(Conn.PostStockAjustmentIn("RET-1", Nothing, "NO-SUCH-CODE", 2))
+        Dim StockTran = Conn.CreateObject("StockTran")
+        Assert.Equal(1, CInt(StockTran.Count))
+        Assert.Equal("RET-1", StockTran.Fields.Item("REFERENCE").Value)
+        Assert.Equal(CInt(StockTransactionType.GoodsReturned), CInt(StockTran.Fields.Item("TYPE").Value))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceAndLedgerTypesComeFromTheLibraryOfTheVersion()
+        Dim Conn As New SageConnector With {.Version = 24}
+        Assert.IsType(Of SageDataObject240.LedgerType)(Conn.GetLedgerType())
+        Assert.Equal(SageDataObject240.InvoiceType.sdoSopQuote, Conn.GetInvoiceType("sdoSopQuote"))
+        Assert.Equal(SageDataObject240.InvoiceType.sdoSopProforma, Conn.GetInvoiceType(11))
+        Assert.Null(Conn.GetInvoiceType(10))
+        Conn.Version = 7
+        Assert.Null(Conn.GetLedgerType())
+    End Sub
+
 End Class
