@@ -364,6 +364,504 @@ Partial Public Class DataDataSet
                 Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Jobs_Customers")),CustomersRow())
             End If
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableJobs = CType(Me.Table,JobsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property JobID() As Integer
+            Get
+                Return CType(Me(Me.tableJobs.JobIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableJobs.JobIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property JobName() As String
+            Get
+                If Me.IsJobNameNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.JobNameColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.JobNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Enabled() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableJobs.EnabledColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Enabled' in table 'Jobs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJobs.EnabledColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CompanyNameFormat() As String
+            Get
+                If Me.IsCompanyNameFormatNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.CompanyNameFormatColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.CompanyNameFormatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AddressFormat() As String
+            Get
+                If Me.IsAddressFormatNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.AddressFormatColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.AddressFormatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UpperCasePostCodes() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableJobs.UpperCasePostCodesColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UpperCasePostCodes' in table 'Jobs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJobs.UpperCasePostCodesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SageAccDataPath() As String
+            Get
+                If Me.IsSageAccDataPathNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.SageAccDataPathColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.SageAccDataPathColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SageUserName() As String
+            Get
+                If Me.IsSageUserNameNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.SageUserNameColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.SageUserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SagePassword() As String
+            Get
+                If Me.IsSagePasswordNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.SagePasswordColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.SagePasswordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustomerAssociationType() As String
+            Get
+                If Me.IsCustomerAssociationTypeNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.CustomerAssociationTypeColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.CustomerAssociationTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustomerAssociationAccNo() As String
+            Get
+                If Me.IsCustomerAssociationAccNoNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.CustomerAssociationAccNoColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.CustomerAssociationAccNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property InsertAs() As String
+            Get
+                If Me.IsInsertAsNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.InsertAsColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.InsertAsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OrderTakenBy() As String
+            Get
+                If Me.IsOrderTakenByNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.OrderTakenByColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.OrderTakenByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HTTPImportURL() As String
+            Get
+                If Me.IsHTTPImportURLNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.HTTPImportURLColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.HTTPImportURLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HTTPCallBackURL() As String
+            Get
+                If Me.IsHTTPCallBackURLNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.HTTPCallBackURLColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.HTTPCallBackURLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HTTPUseAuthentication() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableJobs.HTTPUseAuthenticationColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HTTPUseAuthentication' in table 'Jobs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJobs.HTTPUseAuthenticationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HTTPUserName() As String
+            Get
+                If Me.IsHTTPUserNameNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.HTTPUserNameColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.HTTPUserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HTTPPassword() As String
+            Get
+                If Me.IsHTTPPasswordNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.HTTPPasswordColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.HTTPPasswordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SaveToSageOnDownload() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableJobs.SaveToSageOnDownloadColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SaveToSageOnDownload' in table 'Jobs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJobs.SaveToSageOnDownloadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SageCompany() As String
+            Get
+                If Me.IsSageCompanyNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.SageCompanyColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.SageCompanyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DatabasePassword() As String
+            Get
+                If Me.IsDatabasePasswordNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DatabasePasswordColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DatabasePasswordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DatabaseUserName() As String
+            Get
+                If Me.IsDatabaseUserNameNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DatabaseUserNameColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DatabaseUserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DatabaseName() As String
+            Get
+                If Me.IsDatabaseNameNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DatabaseNameColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DatabaseNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DatabaseHost() As String
+            Get
+                If Me.IsDatabaseHostNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DatabaseHostColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DatabaseHostColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DataBasePort() As String
+            Get
+                If Me.IsDataBasePortNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DataBasePortColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DataBasePortColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ImportSource() As String
+            Get
+                If Me.IsImportSourceNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.ImportSourceColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.ImportSourceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SagePath() As String
+            Get
+                If Me.IsSagePathNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.SagePathColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.SagePathColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbCustTbl() As String
+            Get
+                If Me.IsDbCustTblNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbCustTblColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbCustTblColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbCustTblCustID() As String
+            Get
+                If Me.IsDbCustTblCustIDNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbCustTblCustIDColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbCustTblCustIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbOrdTbl() As String
+            Get
+                If Me.IsDbOrdTblNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbOrdTblColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbOrdTblColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbOrdTblCustID() As String
+            Get
+                If Me.IsDbOrdTblCustIDNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbOrdTblCustIDColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbOrdTblCustIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbOrdTblOrderID() As String
+            Get
+                If Me.IsDbOrdTblOrderIDNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbOrdTblOrderIDColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbOrdTblOrderIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DbOrdTblFlagField() As String
+            Get
+                If Me.IsDbOrdTblFlagFieldNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableJobs.DbOrdTblFlagFieldColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableJobs.DbOrdTblFlagFieldColumn) = value
+            End Set
+        End Property
     End Class
     
     '''<summary>

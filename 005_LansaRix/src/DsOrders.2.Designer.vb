@@ -607,6 +607,199 @@ Partial Public Class DsOrders
             Me(Me.tableOrderItems.ItemProjectRefColumn) = Global.System.Convert.DBNull
         End Sub
         
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableOrderItems = CType(Me.Table,OrderItemsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OrderID() As String
+            Get
+                If Me.IsOrderIDNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.OrderIDColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.OrderIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProductCode() As String
+            Get
+                If Me.IsProductCodeNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.ProductCodeColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.ProductCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                If Me.IsDescriptionNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.DescriptionColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.DescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TaxCode() As String
+            Get
+                If Me.IsTaxCodeNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.TaxCodeColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.TaxCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Comment1() As String
+            Get
+                If Me.IsComment1Null Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.Comment1Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.Comment1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Comment2() As String
+            Get
+                If Me.IsComment2Null Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.Comment2Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.Comment2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Location() As String
+            Get
+                If Me.IsLocationNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.LocationColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.LocationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ItemType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.ItemTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemType' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.ItemTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableOrderItems.WeightColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Weight' in table 'OrderItems' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableOrderItems.WeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Price() As String
+            Get
+                If Me.IsPriceNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableOrderItems.PriceColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableOrderItems.PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsOnlyUseSoiDiscountsNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.OnlyUseSoiDiscountsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetOnlyUseSoiDiscountsNull()
+            Me(Me.tableOrderItems.OnlyUseSoiDiscountsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSortOrderNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.SortOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSortOrderNull()
+            Me(Me.tableOrderItems.SortOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCostPriceNull() As Boolean
+            Return Me.IsNull(Me.tableOrderItems.CostPriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCostPriceNull()
+            Me(Me.tableOrderItems.CostPriceColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
 End Class
