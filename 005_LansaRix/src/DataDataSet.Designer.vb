@@ -1122,25 +1122,8 @@ Partial Public Class DataDataSet
             MyBase.Columns.Add(Me.columnJobID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
-            Me.columnID.AutoIncrementSeed = -1
-            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
-            Me.columnID.ReadOnly = true
             Me.columnID.Unique = true
-            Me.columnCustomerID.MaxLength = 255
-            Me.columnContactName.MaxLength = 255
-            Me.columnCompanyName.MaxLength = 255
-            Me.columnAddress1.MaxLength = 255
-            Me.columnAddress2.MaxLength = 255
-            Me.columnTown.MaxLength = 255
-            Me.columnCounty.MaxLength = 255
-            Me.columnPostCode.MaxLength = 255
-            Me.columnCountryCode.MaxLength = 255
-            Me.columnTelephone.MaxLength = 255
-            Me.columnFax.MaxLength = 255
-            Me.columnEmailAddress.MaxLength = 255
-            Me.columnVatNumber.MaxLength = 255
-            Me.columnSageAccount.MaxLength = 255
             Me.columnTermsAgreed.DefaultValue = CType(false,Boolean)
         End Sub
         
@@ -1721,33 +1704,11 @@ Partial Public Class DataDataSet
             MyBase.Columns.Add(Me.columnCostPrice)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
-            Me.columnID.AutoIncrementSeed = -1
-            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
-            Me.columnID.ReadOnly = true
             Me.columnID.Unique = true
-            Me.columnOrderID.MaxLength = 255
-            Me.columnProductCode.MaxLength = 255
-            Me.columnDescription.MaxLength = 255
-            Me.columnComment1.MaxLength = 255
-            Me.columnComment2.MaxLength = 255
-            Me.columnLocation.MaxLength = 255
-            Me.columnPrice.MaxLength = 255
             Me.columnAlwaysUseThisNominalCode.DefaultValue = CType(false,Boolean)
             Me.columnAlwaysUseThisTaxCode.DefaultValue = CType(false,Boolean)
-            Me.columnNominalCode.MaxLength = 255
-            Me.columnDetails.MaxLength = 255
-            Me.columnDeptNumber.MaxLength = 255
-            Me.columnCategory.MaxLength = 255
-            Me.columnSageSupplierAcc.MaxLength = 255
-            Me.columnBarCode.MaxLength = 255
-            Me.columnExRef.MaxLength = 255
-            Me.columnTaxAmount.MaxLength = 255
-            Me.columnExternalOrderReference.MaxLength = 255
-            Me.columnJobReference.MaxLength = 255
-            Me.columnItemProjectRef.MaxLength = 255
             Me.columnOnlyUseSoiDiscounts.DefaultValue = CType(false,Boolean)
-            Me.columnCostPrice.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1875,6 +1836,12 @@ Partial Public Class DataDataSet
             xs.Add(dsSchema)
             Return type
         End Function
+        
+        Private Sub OrderItemsDataTable_ColumnChanging(sender As Object, e As System.Data.DataColumnChangeEventArgs) Handles Me.ColumnChanging
+            Select Case e.Column.ColumnName
+                Case Me.OrderIDColumn.ColumnName
+            End Select
+        End Sub
     End Class
     
     

@@ -1214,29 +1214,9 @@ Partial Class DsOrders
             MyBase.Columns.Add(Me.columnSortOrder)
             Me.columnCostPrice = New Global.System.Data.DataColumn("CostPrice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCostPrice)
-            Me.columnOrderID.MaxLength = 255
-            Me.columnProductCode.MaxLength = 255
-            Me.columnDescription.MaxLength = 255
-            Me.columnTaxCode.MaxLength = 255
-            Me.columnComment1.MaxLength = 255
-            Me.columnComment2.MaxLength = 255
-            Me.columnLocation.MaxLength = 255
-            Me.columnPrice.MaxLength = 255
-            Me.columnNominalCode.MaxLength = 255
             Me.columnAlwaysUseThisNominalCode.DefaultValue = CType(false,Boolean)
             Me.columnAlwaysUseThisTaxCode.DefaultValue = CType(false,Boolean)
-            Me.columnDetails.MaxLength = 255
-            Me.columnDeptNumber.MaxLength = 255
-            Me.columnCategory.MaxLength = 255
-            Me.columnSageSupplierAcc.MaxLength = 255
-            Me.columnBarCode.MaxLength = 255
-            Me.columnExRef.MaxLength = 255
-            Me.columnTaxAmount.MaxLength = 255
-            Me.columnExternalOrderReference.MaxLength = 255
-            Me.columnJobReference.MaxLength = 255
-            Me.columnItemProjectRef.MaxLength = 255
             Me.columnOnlyUseSoiDiscounts.DefaultValue = CType(false,Boolean)
-            Me.columnCostPrice.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
