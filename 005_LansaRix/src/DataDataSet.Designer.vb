@@ -1709,6 +1709,8 @@ Partial Public Class DataDataSet
             Me.columnAlwaysUseThisNominalCode.DefaultValue = CType(false,Boolean)
             Me.columnAlwaysUseThisTaxCode.DefaultValue = CType(false,Boolean)
             Me.columnOnlyUseSoiDiscounts.DefaultValue = CType(false,Boolean)
+            Me.columnItemDiscount.DefaultValue = CType(0.0,Double)
+            Me.columnItemDiscountAmount.DefaultValue = CType(0.0,Double)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
