@@ -33,7 +33,7 @@ namespace Infragistics.Win.UltraWinEditors
         protected override void InsertItem(int index, EditorButton item)
         {
             base.InsertItem(index, item);
-            var button = new Button { Text = item.Text, Dock = DockStyle.Right, Width = 22, Cursor = Cursors.Default, TabStop = false };
+            var button = new Label { Text = item.Text, Dock = DockStyle.Right, Width = 22, Cursor = Cursors.Default, BackColor = SystemColors.Control, BorderStyle = BorderStyle.FixedSingle, TextAlign = ContentAlignment.MiddleCenter };
             button.Click += (s, e) => owner.OnEditorButtonClick(new EditorButtonEventArgs(item));
             owner.Controls.Add(button);
         }

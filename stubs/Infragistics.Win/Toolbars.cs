@@ -171,7 +171,7 @@ namespace Infragistics.Win.UltraWinToolbars
         /// <summary>Sizes the area to the strips it holds.</summary>
         internal void FitToStrips()
         {
-            var strips = Controls.Cast<Control>().Where(c => c.Visible).ToList();
+            var strips = Controls.Cast<Control>().ToList();
             if (Dock == DockStyle.Top || Dock == DockStyle.Bottom) Height = strips.Sum(c => c.Height);
             else Width = strips.Sum(c => c.Width);
         }
@@ -226,6 +226,7 @@ namespace Infragistics.Win.UltraWinToolbars
                 Control parent = (Control)area ?? DockWithinContainer;
                 parent.Controls.Add(strip);
                 parent.Controls.SetChildIndex(strip, 0);
+                if (area != null) strip.SizeChanged += (s, e) => area.FitToStrips();
                 if (toolbar.IsMainMenuBar && DockWithinContainer is Form form) form.MainMenuStrip = (MenuStrip)strip;
             }
             foreach (var area in DockAreas) area.FitToStrips();
