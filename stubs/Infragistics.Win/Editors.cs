@@ -106,7 +106,7 @@ namespace Infragistics.Win.UltraWinEditors
         {
             get
             {
-                if (DataSource != null && SelectedIndex >= 0) return SelectedValue;
+                if (DataSource != null && SelectedIndex >= 0) return string.IsNullOrEmpty(ValueMember) ? Text : SelectedValue;
                 var item = SelectedItem as ValueListItem;
                 if (item != null) return item.DataValue;
                 return base.DropDownStyle == ComboBoxStyle.DropDownList || Text.Length == 0 ? null : Text;
@@ -116,7 +116,10 @@ namespace Infragistics.Win.UltraWinEditors
                 if (value == DBNull.Value) value = null;
                 if (DataSource != null)
                 {
-                    if (value == null) SelectedIndex = -1; else SelectedValue = value;
+                    if (value == null) SelectedIndex = -1;
+                    else if (!string.IsNullOrEmpty(ValueMember)) SelectedValue = value;
+                    else SelectedIndex = FindStringExact(Convert.ToString(value));
+                    if (SelectedIndex < 0 && value != null && base.DropDownStyle != ComboBoxStyle.DropDownList) Text = Convert.ToString(value);
                     return;
                 }
                 var item = base.Items.Cast<ValueListItem>().FirstOrDefault(i => Equals(i.DataValue, value) || (value != null && Convert.ToString(i.DataValue) == Convert.ToString(value)));

@@ -80,7 +80,8 @@ namespace Infragistics.Win
         {
             int col = textHAlign == HAlign.Left ? 0 : textHAlign == HAlign.Center ? 1 : textHAlign == HAlign.Right ? 2 : -1;
             int row = textVAlign == VAlign.Top ? 0 : textVAlign == VAlign.Middle ? 1 : textVAlign == VAlign.Bottom ? 2 : -1;
-            int f = (int)Math.Log((int)fallback, 2);   // ContentAlignment is 1 << (4 * row + col)
+            int f = 0;                                   // ContentAlignment is 1 << (4 * row + col)
+            while ((1 << f) < (int)fallback) f++;
             if (col < 0) col = f % 4;
             if (row < 0) row = f / 4;
             return (ContentAlignment)(1 << (4 * row + col));
