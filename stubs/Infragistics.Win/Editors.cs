@@ -76,6 +76,7 @@ namespace Infragistics.Win.UltraWinEditors
     public class UltraComboEditor : ComboBox, ISupportInitialize
     {
         ValueListSortStyle sortStyle;
+        object wanted;
         public UltraComboEditor()
         {
             Items = new ValueListItemsCollection();
@@ -114,6 +115,7 @@ namespace Infragistics.Win.UltraWinEditors
             set
             {
                 if (value == DBNull.Value) value = null;
+                wanted = value;
                 if (DataSource != null)
                 {
                     if (value == null) SelectedIndex = -1;
@@ -128,6 +130,9 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
+        /// <summary>A value set before the list (or its value member) arrives is chosen once it does.</summary>
+        protected override void OnDataSourceChanged(EventArgs e) { base.OnDataSourceChanged(e); if (wanted != null) Value = wanted; }
+        protected override void OnValueMemberChanged(EventArgs e) { base.OnValueMemberChanged(e); if (wanted != null && DataSource != null) Value = wanted; }
         protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); ValueChanged?.Invoke(this, e); }
         protected override void OnTextChanged(EventArgs e)
         {

@@ -115,7 +115,6 @@ namespace Infragistics.Win.Misc
             }
             if (showMessageBox && errors.Count > 0)
                 MessageBox.Show("A value is required.", "Validation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
-            if (errors.Count > 0) errors[0].Focus();
             return new Validation(errors);
         }
 

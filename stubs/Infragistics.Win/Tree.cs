@@ -54,6 +54,8 @@ namespace Infragistics.Win.UltraWinTree
         public new TreeNodesCollection Nodes { get; }
         public new UltraTreeNode Parent { get { return (UltraTreeNode)base.Parent; } }
         public Override Override { get; } = new Override();
+        /// <summary>The key of the data row the node stands for, as whoever fills the tree sets it.</summary>
+        public object DataKey { get; set; }
         internal bool HasCheckBox
         {
             get
