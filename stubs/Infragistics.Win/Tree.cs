@@ -1,7 +1,6 @@
 // Stand-in for the Infragistics WinForms tree (namespace Infragistics.Win.UltraWinTree) over the plain
-// TreeView: nodes by key, single selection, and check boxes for nodes styled NodeStyle.CheckBox (a
-// plain TreeView shows boxes on all its nodes or none, so once a node has the style every node shows
-// one and only the styled nodes can be ticked). Written from the program's callers.
+// TreeView: nodes by key, single selection, and a check box, drawn as the node's state image, on each
+// node styled NodeStyle.CheckBox (only those can be ticked). Written from the program's callers.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -74,7 +73,14 @@ namespace Infragistics.Win.UltraWinTree
         public CheckState CheckedState { get { return Checked ? CheckState.Checked : CheckState.Unchecked; } set { Checked = value != CheckState.Unchecked; } }
         public void BringIntoView() { EnsureVisible(); }
 
-        internal void ShowNodeStyle() { if (HasCheckBox && TreeView != null) TreeView.CheckBoxes = true; }
+        /// <summary>Shows the check box (state image 0 unticked, 1 ticked) on a styled node, none on others.</summary>
+        internal void ShowNodeStyle()
+        {
+            var tree = TreeView as UltraTree;
+            if (tree == null) return;
+            if (HasCheckBox && tree.StateImageList == null) tree.StateImageList = UltraTree.CheckImages();
+            StateImageIndex = HasCheckBox ? (Checked ? 1 : 0) : -1;
+        }
     }
 
     public class SelectedNodesCollection : IEnumerable<UltraTreeNode>
@@ -120,7 +126,7 @@ namespace Infragistics.Win.UltraWinTree
             {
                 treeOverride = value;
                 LabelEdit = value.LabelEdit == DefaultableBoolean.True;
-                if (value.NodeStyle == NodeStyle.CheckBox || value.NodeStyle == NodeStyle.CheckBoxTriState) CheckBoxes = true;
+                value.Changed += (s, e) => ShowNodeStyles(base.Nodes);
             }
         }
         public new event EventHandler<SelectEventArgs> AfterSelect;
@@ -154,7 +160,40 @@ namespace Infragistics.Win.UltraWinTree
         protected override void OnAfterCheck(TreeViewEventArgs e)
         {
             base.OnAfterCheck(e);
+            ((UltraTreeNode)e.Node).ShowNodeStyle();
             AfterCheck?.Invoke(this, new NodeEventArgs((UltraTreeNode)e.Node));
+        }
+        /// <summary>A click on a node's check box, or Space on the selected node, ticks or clears it.</summary>
+        protected override void OnNodeMouseClick(TreeNodeMouseClickEventArgs e)
+        {
+            base.OnNodeMouseClick(e);
+            var node = (UltraTreeNode)e.Node;
+            if (e.Button == MouseButtons.Left && node.HasCheckBox && e.X < node.Bounds.Left && e.X >= node.Bounds.Left - StateImageList.ImageSize.Width - 3)
+                node.Checked = !node.Checked;
+        }
+
+        protected override void OnKeyDown(KeyEventArgs e)
+        {
+            base.OnKeyDown(e);
+            var node = SelectedNode as UltraTreeNode;
+            if (e.KeyCode == Keys.Space && node != null && node.HasCheckBox) { node.Checked = !node.Checked; e.Handled = true; }
+        }
+
+        void ShowNodeStyles(TreeNodeCollection nodes)
+        {
+            foreach (UltraTreeNode node in nodes) { node.ShowNodeStyle(); ShowNodeStyles(((TreeNode)node).Nodes); }
+        }
+
+        internal static ImageList CheckImages()
+        {
+            var images = new ImageList { ImageSize = new Size(16, 16) };
+            foreach (var state in new[] { ButtonState.Normal, ButtonState.Checked })
+            {
+                var box = new Bitmap(16, 16);
+                using (var g = Graphics.FromImage(box)) { g.Clear(Color.Transparent); ControlPaint.DrawCheckBox(g, 1, 1, 13, 13, state | ButtonState.Flat); }
+                images.Images.Add(box);
+            }
+            return images;
         }
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
