@@ -237,6 +237,7 @@ namespace Infragistics.Win.UltraWinToolbars
         {
             foreach (var instance in tools)
             {
+                instance.Manager = this;
                 var root = Tools.Find(instance.Key) ?? instance;
                 if (instance.InstanceProps.IsFirstInGroup && items.Count > 0) items.Add(new ToolStripSeparator());
                 ToolStripItem item;
