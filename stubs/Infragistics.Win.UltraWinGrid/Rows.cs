@@ -20,7 +20,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal IList List;
         List<UltraGridRow> rows = new List<UltraGridRow>();
         Dictionary<object, UltraGridRow> byKey = new Dictionary<object, UltraGridRow>();
-        bool dirty = true;
+        bool dirty = true, all = true;
 
         internal RowsCollection(UltraGridBase grid, UltraGridBand band, UltraGridRow parent, IList list)
         {
@@ -33,7 +33,7 @@ namespace Infragistics.Win.UltraWinGrid
             if (List is IBindingList old) old.ListChanged -= ListChanged;
             List = list;
             if (list is IBindingList bindingList) bindingList.ListChanged += ListChanged;
-            dirty = true;
+            dirty = all = true;
         }
 
         void ListChanged(object sender, ListChangedEventArgs e)
@@ -47,32 +47,37 @@ namespace Infragistics.Win.UltraWinGrid
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted
                 || e.ListChangedType == ListChangedType.PropertyDescriptorChanged || (e.ListChangedType == ListChangedType.Reset && parent == null))
                 grid.SchemaChanged();
+            all |= e.ListChangedType == ListChangedType.Reset;
             dirty = true;
             grid.ViewChanged();
         }
 
         static object KeyOf(object item) => item is DataRowView view ? view.Row : item;
 
-        /// <summary>Brings the rows in step with the list, keeping the row of each item it had, and raises InitializeRow for each.</summary>
+        /// <summary>Brings the rows in step with the list, keeping the row of each item it had. InitializeRow is raised
+        /// for each row after a bind or reset, else for the new rows.</summary>
         internal List<UltraGridRow> Ensure()
         {
             if (!dirty) return rows;
             dirty = false;
             var keys = new Dictionary<object, UltraGridRow>();
             var fresh = new List<UltraGridRow>();
+            var created = new HashSet<UltraGridRow>();
             if (List != null)
                 foreach (var item in List)
                 {
                     var key = KeyOf(item);
                     if (keys.ContainsKey(key)) continue;
-                    if (!byKey.TryGetValue(key, out var row)) row = new UltraGridRow(grid, Band, parent);
+                    if (!byKey.TryGetValue(key, out var row)) created.Add(row = new UltraGridRow(grid, Band, parent));
                     row.ListObject = item;
                     keys[key] = row;
                     fresh.Add(row);
                 }
             byKey = keys;
             rows = Band.Order(fresh).OrderBy(r => !r.Fixed).ToList();
-            foreach (var row in rows) grid.Initialize(row, false);
+            var initialize = all ? rows : rows.Where(created.Contains).ToList();
+            all = false;
+            foreach (var row in initialize) grid.Initialize(row, false);
             return rows;
         }
 
