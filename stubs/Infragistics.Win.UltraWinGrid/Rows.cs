@@ -38,6 +38,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         void ListChanged(object sender, ListChangedEventArgs e)
         {
+            if (grid.IsDisposed) { SetList(null); return; }
             if (e.ListChangedType == ListChangedType.ItemChanged && !dirty && e.NewIndex >= 0 && e.NewIndex < List.Count)
             {
                 if (byKey.TryGetValue(KeyOf(List[e.NewIndex]), out var row)) grid.Initialize(row, true);
