@@ -86,7 +86,6 @@ namespace Infragistics.Win.UltraWinGrid
         public void Add(UltraGridBand band) { band.Index = bands.Count; band.Layout = layout; bands.Add(band); }
         public int Count => bands.Count;
         public UltraGridBand this[int index] => bands[index];
-        public UltraGridBand this[string key] => bands.First(b => b.Key == key);
         public IEnumerator<UltraGridBand> GetEnumerator() => bands.GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
@@ -180,7 +179,6 @@ namespace Infragistics.Win.UltraWinGrid
         public void AddRange(object[] columns) { foreach (UltraGridColumn column in columns) Add(column); }
         public new void Add(UltraGridColumn column) { column.Band = band; base.Add(column); }
         public UltraGridColumn this[string key] => Find(key) ?? throw new ArgumentException("No column " + key);
-        public bool Exists(string key) => Find(key) != null;
         internal UltraGridColumn Find(string key) => Find(c => c.Key == key);
     }
 

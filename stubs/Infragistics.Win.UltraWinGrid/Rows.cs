@@ -75,7 +75,8 @@ namespace Infragistics.Win.UltraWinGrid
                     fresh.Add(row);
                 }
             byKey = keys;
-            rows = Band.Order(fresh).OrderBy(r => !r.Fixed).ToList();
+            rows = fresh;
+            Reorder();
             var initialize = all ? rows : rows.Where(created.Contains).ToList();
             all = false;
             foreach (var row in initialize) grid.Initialize(row, false);
@@ -154,7 +155,6 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal UltraGridChildBand(RowsCollection rows) { Rows = rows; }
         public RowsCollection Rows { get; }
-        public UltraGridBand Band => Rows.Band;
     }
 
     public class CellsCollection : IEnumerable<UltraGridCell>
@@ -162,7 +162,6 @@ namespace Infragistics.Win.UltraWinGrid
         readonly UltraGridRow row;
         internal CellsCollection(UltraGridRow row) { this.row = row; }
         public UltraGridCell this[string key] => this[row.Band.Columns[key]];
-        public UltraGridCell this[int index] => this[row.Band.Columns[index]];
         public UltraGridCell this[UltraGridColumn column]
         {
             get
@@ -171,7 +170,6 @@ namespace Infragistics.Win.UltraWinGrid
                 return cell;
             }
         }
-        public int Count => row.Band.Columns.Count(c => !c.IsChapter);
         public IEnumerator<UltraGridCell> GetEnumerator() => row.Band.Columns.Where(c => !c.IsChapter).Select(c => this[c]).ToList().GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
@@ -226,9 +224,8 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class InitializeRowEventArgs : EventArgs
     {
-        internal InitializeRowEventArgs(UltraGridRow row, bool reinitialize) { Row = row; ReInitialize = reinitialize; }
+        internal InitializeRowEventArgs(UltraGridRow row) { Row = row; }
         public UltraGridRow Row { get; }
-        public bool ReInitialize { get; }
     }
 
     public class CellEventArgs : EventArgs
