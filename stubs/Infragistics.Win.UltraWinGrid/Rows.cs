@@ -186,9 +186,8 @@ namespace Infragistics.Win.UltraWinGrid
         public object Value { get => Row[Column]; set => Row[Column] = value; }
         public Appearance Appearance => appearance ??= new Appearance();
         internal Appearance AppearanceIfSet => appearance;
-        public ColumnStyle Style { get => style != ColumnStyle.Default ? style : Column.Style; set { style = value; Column.Band.Layout?.Grid.ColumnsChanged(); } }
-        public IValueList ValueList { get => valueList ?? Column.ValueList; set { valueList = value; Column.Band.Layout?.Grid.ColumnsChanged(); } }
-        internal bool OwnValueList => valueList != null;
+        public ColumnStyle Style { get => style != ColumnStyle.Default ? style : Column.Style; set { style = value; Column.Band.Layout?.Grid.ViewChanged(); } }
+        public IValueList ValueList { get => valueList ?? Column.ValueList; set { valueList = value; Column.Band.Layout?.Grid.ViewChanged(); } }
         public Activation Activation { get => activation ?? Column.CellActivation; set => activation = value; }
 
         /// <summary>The cell's value as shown: a value list's display text, or the value in the column's format.</summary>
