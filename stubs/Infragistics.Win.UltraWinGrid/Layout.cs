@@ -130,12 +130,6 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        internal DefaultableBoolean Setting(Func<UltraGridOverride, DefaultableBoolean> get)
-        {
-            var own = get(Override);
-            return own != DefaultableBoolean.Default || Layout == null ? own : get(Layout.Override);
-        }
-
         internal T Setting<T>(Func<UltraGridOverride, T> get) where T : struct
         {
             var own = get(Override);
