@@ -103,7 +103,7 @@ namespace Infragistics.Win.Misc
             return s;
         }
 
-        public Validation Validate(ValidationGroup group, bool showMessageBox, bool showErrorImage)
+        public Validation Validate(ValidationGroup group, bool showErrorImage, bool showMessageBox)
         {
             var errors = new List<Control>();
             foreach (var pair in settings.Where(p => group == null || p.Value.ValidationGroup == group))
