@@ -110,7 +110,7 @@ namespace Infragistics.Win.UltraWinEditors
                 if (DataSource != null && SelectedIndex >= 0) return string.IsNullOrEmpty(ValueMember) ? Text : SelectedValue;
                 var item = SelectedItem as ValueListItem;
                 if (item != null) return item.DataValue;
-                return base.DropDownStyle == ComboBoxStyle.DropDownList || Text.Length == 0 ? null : Text;
+                return base.DropDownStyle == ComboBoxStyle.DropDownList || Text.Length == 0 ? (object)DBNull.Value : Text;
             }
             set
             {
