@@ -142,7 +142,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TreeView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TreeView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TreeView1.KeyUp
         ' Shift+D disables and Shift+E enables the active job, and the change is saved at once.
         If ActiveJob Is Nothing OrElse Not e.Shift Then Exit Sub
         Select Case e.KeyCode
@@ -157,7 +157,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub TreeView1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TreeView1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' Right-clicking selects the node under the pointer so that later commands act on it.
             Dim selNode As Infragistics.Win.UltraWinTree.UltraTreeNode = TreeView1.GetNodeFromPoint(e.X, e.Y)
@@ -365,7 +365,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyUp
         Select Case e.KeyCode
             Case Keys.Delete
                 DeleteOrders(UltraGrid1)
@@ -434,7 +434,7 @@ Partial Public Class Form1
         If Not JobRow Is Nothing Then SaveToSage(JobRow)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The flag is set only for the duration of the RetrieveOrders call.
         IsRunningTask = True
         RetrieveOrders()

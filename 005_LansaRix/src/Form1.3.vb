@@ -156,7 +156,7 @@ Partial Public Class Form1
         System.Windows.Forms.Help.ShowHelp(Me, System.Windows.Forms.Application.StartupPath & "\help.chm")
     End Sub
 
-    Private Sub UltraToolbarsManager1_BeforeToolDropdown(sender As Object, e As BeforeToolDropdownEventArgs)
+    Private Sub UltraToolbarsManager1_BeforeToolDropdown(sender As Object, e As BeforeToolDropdownEventArgs) Handles UltraToolbarsManager1.BeforeToolDropdown
         Select Case e.Tool.Key
             ' These three menus share the same enabling rules.
             Case "PopupMenuOrders", "Orders", "PopupMenuGrids"

@@ -10,7 +10,7 @@ Imports BrabeVia.MiviRio
 Partial Public Class Form1
   Inherits System.Windows.Forms.Form
 
-  Private Sub UltraToolbarsManager1_ToolClick(sender As Object, e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+  Private Sub UltraToolbarsManager1_ToolClick(sender As Object, e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
     Select Case e.Tool.Key
       Case "CheckForUpdates" : CheckForUpdates()
       Case "NewJob" : NewJob()

@@ -160,6 +160,13 @@ Partial Public Class Form1
         ' This call sets the starting state: progress panel hidden and toolbar and tree enabled.
         ProgressClosed()
 
+        If IsRunningTask Then
+            ' A scheduled run retrieves the orders of the jobs named on its command line, as
+            ' Timer1_Tick does, then quits.
+            RetrieveOrders()
+            Application.Exit()
+        End If
+
 
     End Sub
 
@@ -180,11 +187,15 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ProgressUpdated(ByVal Value As Integer, ByVal Maximum As Integer)
+        ProgressGroupBox.Text = Progress.Text
+        ProgressBar1.Maximum = Math.Max(Maximum, Value)
+        ProgressBar1.Value = Value
+        BtnCancel.Enabled = Progress.CanCancel
         UpdateCounts()
         Application.DoEvents()
     End Sub
 
-    Private Sub TimerUpdateCheck_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerUpdateCheck_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUpdateCheck.Tick
         ' The timer disables itself first, so the check runs once per start.
         TimerUpdateCheck.Enabled = False
 
@@ -381,7 +392,39 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.SelectEventArgs)
+    ''' <summary>
+    ''' Refreshes every job node: its name, whether it is disabled, and its order counts.
+    ''' </summary>
+    Public Sub UpdateCounts()
+        For Each JobNode As Infragistics.Win.UltraWinTree.UltraTreeNode In TreeView1.Nodes
+            UpdateCounts(JobNode)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The child nodes count the orders of the three filters that TreeSelectionsChanged shows.
+    ''' </summary>
+    Public Sub UpdateCounts(ByVal JobNode As Infragistics.Win.UltraWinTree.UltraTreeNode)
+        Dim Job As DataDataSet.JobsRow = AppDataSet.Jobs.Where(Function(rows) rows.RowState <> DataRowState.Deleted AndAlso rows.JobID = CInt(JobNode.Tag)).FirstOrDefault
+        If Job Is Nothing Then Exit Sub
+        JobNode.Text = Job.JobName & IIf(Job.Enabled, "", " (Disabled)")
+        For Each Count As String() In {New String() {"Unsaved", "SavedToSage=0 AND SaveToSageInvalid=0"}, New String() {"Failed", "SavedToSage=0 AND SaveToSageInvalid=1"}, New String() {"Saved", "SavedToSage=1 AND SaveToSageInvalid=0"}}
+            Dim Orders As New DataView(AppDataSet.Orders, "JobID=" & Job.JobID & " AND " & Count(1), "", DataViewRowState.CurrentRows)
+            JobNode.Nodes(Count(0) & Job.JobID).Text = Count(0) & " (" & Orders.Count & ")"
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The job commands need a selected job.
+    ''' </summary>
+    Public Sub RefreshFormState()
+        Dim HasJob As Boolean = TreeView1.SelectedNodes.Count > 0
+        For Each Key As String In {"EditJob", "DeleteJob", "Export", "JobRetrieveOrders", "JobSaveToSage", "JobEraseHistory", "XmlOrderFiles", "CsvFile", "ExcelSpreadsheet"}
+            UltraToolbarsManager1.Tools(Key).SharedProps.Enabled = HasJob
+        Next
+    End Sub
+
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.SelectEventArgs) Handles TreeView1.AfterSelect
         TreeSelectionsChanged()
     End Sub
 
