@@ -308,7 +308,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/help/")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18080/help/")>  _
         Public ReadOnly Property HelpWebSiteURL() As String
             Get
                 Return CType(Me("HelpWebSiteURL"), String)
@@ -318,7 +318,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/SubscriptionService.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18080/SubscriptionService.asmx")>  _
         Public ReadOnly Property OrderImporter_SubscriptionService_WebService() As String
             Get
                 Return CType(Me("OrderImporter_SubscriptionService_WebService"), String)
