@@ -1,6 +1,6 @@
 // Stands in for the maker's licence / subscription / update server, which can't be had.
 // A tiny HTTP server on 127.0.0.1 that always refuses: POST .../deactivate answers
-// {"Success":false,"ResultText":<reason>}. Start: mono VendorServer.exe [port] (default 18080);
+// {"Success":false,"ResultText":<reason>}; POST .../SubscriptionService.asmx answers a SOAP fault. Start: mono VendorServer.exe [port] (default 18080);
 // tests start it in-process with new Server(port).Start(). Further endpoints go into Routes,
 // keyed by HTTP method and the last segment of the path.
 using System;
@@ -29,6 +29,7 @@ namespace VendorServer
             new Dictionary<string, Func<HttpListenerRequest, Reply>>(StringComparer.OrdinalIgnoreCase)
             {
                 { "POST deactivate", Deactivate },
+                { "POST SubscriptionService.asmx", GetExpiryDate },
             };
 
         private readonly HttpListener listener = new HttpListener();
@@ -112,6 +113,20 @@ namespace VendorServer
                     ResultText = "Deactivation refused: this licence server deactivates no licence, serial number '"
                         + serial + "' stays on this machine."
                 })
+            };
+        }
+
+        // The subscription service's GetExpiryDate (SOAP 1.1): always a SOAP fault, so no
+        // subscription date is ever given.
+        private static Reply GetExpiryDate(HttpListenerRequest request)
+        {
+            return new Reply
+            {
+                Status = 500,
+                ContentType = "text/xml",
+                Body = "<?xml version=\"1.0\" encoding=\"utf-8\"?><soap:Envelope xmlns:soap=\"http://schemas.xmlsoap.org/soap/envelope/\">"
+                    + "<soap:Body><soap:Fault><faultcode>soap:Server</faultcode><faultstring>Subscription refused: this server confirms no subscription."
+                    + "</faultstring></soap:Fault></soap:Body></soap:Envelope>"
             };
         }
 
