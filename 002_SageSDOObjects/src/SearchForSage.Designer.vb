@@ -77,7 +77,7 @@ Partial Class SearchForSage
         Me.ResumeLayout(False)
     End Sub
 
-    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Public WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents ColumnPath As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnCompany As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnVersion As System.Windows.Forms.ColumnHeader

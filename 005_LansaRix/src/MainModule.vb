@@ -9,7 +9,7 @@ Module MainModule
     Public MyMainForm As Form1
     Public SageFieldInfoDataSet As DsSageFieldInfo
     Public IsRunningTask As Boolean = False
-    Public Applicense As AppLicense
+    Public Applicense As ProgramLicense
     Public CancelCurrentTask As Boolean = False
     Public Progress As New ProgressInfo
 
@@ -43,13 +43,13 @@ End Module
 ''' which reads its ApplicationName.
 ''' </summary>
 <System.ComponentModel.LicenseProvider(GetType(QuameVo.NorvatorLicenseProvider))>
-Public Class AppLicense
+Public Class ProgramLicense
 
     Public ReadOnly Property ApplicationName As String = "OrderImporter"
     Public ReadOnly License As QuameVo.NorvatorLicense
 
     Public Sub New()
-        License = CType(System.ComponentModel.LicenseManager.Validate(GetType(AppLicense), Me), QuameVo.NorvatorLicense)
+        License = CType(System.ComponentModel.LicenseManager.Validate(GetType(ProgramLicense), Me), QuameVo.NorvatorLicense)
     End Sub
 
 End Class
@@ -192,11 +192,11 @@ End Class
 Public Class RenvozaCrypto
 
     Private Function Transform(ByVal Data() As Byte, ByVal Key As String, ByVal Encrypt As Boolean) As Byte()
-        Using Md5 As New Security.Cryptography.MD5CryptoServiceProvider, Des As New Security.Cryptography.TripleDESCryptoServiceProvider
+        Using Md5 As New Global.System.Security.Cryptography.MD5CryptoServiceProvider, Des As New Global.System.Security.Cryptography.TripleDESCryptoServiceProvider
             Des.Key = Md5.ComputeHash(Text.Encoding.UTF8.GetBytes(Key))
-            Des.Mode = Security.Cryptography.CipherMode.ECB
+            Des.Mode = Global.System.Security.Cryptography.CipherMode.ECB
             Dim Transformer = IIf(Encrypt, Des.CreateEncryptor(), Des.CreateDecryptor())
-            Return CType(Transformer, Security.Cryptography.ICryptoTransform).TransformFinalBlock(Data, 0, Data.Length)
+            Return CType(Transformer, Global.System.Security.Cryptography.ICryptoTransform).TransformFinalBlock(Data, 0, Data.Length)
         End Using
     End Function
 

@@ -20,7 +20,7 @@ Public Class Scheduler
             ' Only tasks that run this executable are listed; the path compare ignores case.
             If Task.ApplicationName.StartsWith(Application.ExecutablePath, StringComparison.OrdinalIgnoreCase) = True Then
                 Dim Node As UltraTreeNode = UltraTree1.Nodes.Add(key, key)
-                For Each dr As DataDataSet.JobsRow In SharedCode.AppDataSet.Jobs.Rows
+                For Each dr As DataDataSet.JobsRow In MainModule.AppDataSet.Jobs.Rows
                     ' Child keys join the task name and the job name, so they stay unique across
                     ' tasks that share job names.
                     Dim aNode As UltraTreeNode = Node.Nodes.Add(key & dr.JobName, dr.JobName)
@@ -89,7 +89,7 @@ Public Class Scheduler
                 End With
                 ' New tasks start with an empty command line, so every job node is left unchecked.
                 Dim Node As UltraTreeNode = UltraTree1.Nodes.Add(strName, strName)
-                For Each dr As DataDataSet.JobsRow In SharedCode.AppDataSet.Jobs.Rows
+                For Each dr As DataDataSet.JobsRow In MainModule.AppDataSet.Jobs.Rows
                     Dim aNode As UltraTreeNode = Node.Nodes.Add(strName & dr.JobName, dr.JobName)
                     aNode.Tag = dr.JobID
                     aNode.Override.NodeStyle = Infragistics.Win.UltraWinTree.NodeStyle.CheckBox

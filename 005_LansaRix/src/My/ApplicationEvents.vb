@@ -19,7 +19,7 @@ Namespace My
             LoadData()
             CheckData()
 
-            Applicense = New AppLicense
+            Applicense = New ProgramLicense
 
             If Not Applicense.License.IsTrial Then
                 ' The subscription service's answer is kept for TimerUpdateCheck_Tick; when the
