@@ -424,6 +424,15 @@ Partial Public Class Form1
         Next
     End Sub
 
+    ''' <summary>
+    ''' Shows the job's orders that the filter picks. Mono's BindingSource drops the RowFilter of a
+    ''' DataView it is given, so the filter is set on the BindingSource as well.
+    ''' </summary>
+    Private Sub ShowOrders(ByVal Filter As String)
+        BsOrders.DataSource = New DataView(AppDataSet.Orders, Filter, "", DataViewRowState.CurrentRows)
+        BsOrders.Filter = Filter
+    End Sub
+
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTree.SelectEventArgs) Handles TreeView1.AfterSelect
         TreeSelectionsChanged()
     End Sub
@@ -454,7 +463,7 @@ Partial Public Class Form1
 
                         ' The three filters are mutually exclusive on SavedToSage and
                         ' SaveToSageInvalid. A row with both flags set to 1 appears in no view.
-                        BsOrders.DataSource = New DataView(AppDataSet.Orders, "JobID=" & ActiveJob.JobID & " AND SavedToSage=0 AND SaveToSageInvalid=0", "", DataViewRowState.CurrentRows)
+                        ShowOrders("JobID=" & ActiveJob.JobID & " AND SavedToSage=0 AND SaveToSageInvalid=0")
 
                         ' Edit is shown only for orders not yet saved. Error Details is shown only
                         ' for failed orders, and SaveToSageDate only for saved ones.
@@ -469,7 +478,7 @@ Partial Public Class Form1
                         GridLabel.Text = " Failed Orders (Could not save to Sage)"
                         PanelOrders.BringToFront()
 
-                        BsOrders.DataSource = New DataView(AppDataSet.Orders, "JobID=" & ActiveJob.JobID & " AND SavedToSage=0 AND SaveToSageInvalid=1", "", DataViewRowState.CurrentRows)
+                        ShowOrders("JobID=" & ActiveJob.JobID & " AND SavedToSage=0 AND SaveToSageInvalid=1")
 
                         UltraGrid1.DisplayLayout.Bands(0).Columns("Edit").Hidden = False
                         UltraGrid1.DisplayLayout.Bands(0).Columns("Error Details").Hidden = False
@@ -483,7 +492,7 @@ Partial Public Class Form1
                         GridLabel.Text = " Saved Orders"
                         PanelOrders.BringToFront()
 
-                        BsOrders.DataSource = New DataView(AppDataSet.Orders, "JobID=" & ActiveJob.JobID & " AND SavedToSage=1 AND SaveToSageInvalid=0", "", DataViewRowState.CurrentRows)
+                        ShowOrders("JobID=" & ActiveJob.JobID & " AND SavedToSage=1 AND SaveToSageInvalid=0")
 
                         UltraGrid1.DisplayLayout.Bands(0).Columns("Edit").Hidden = True
                         UltraGrid1.DisplayLayout.Bands(0).Columns("Error Details").Hidden = True
