@@ -7,7 +7,7 @@ Module MainModule
     Public AppDataSet As New DataDataSet
     Public ActiveJob As DataDataSet.JobsRow
     Public MyMainForm As Form1
-    Public SageFieldInfoDataSet As DsSageFieldInfo
+    Public SageFieldInfoDataSet As New DsSageFieldInfo
     Public IsRunningTask As Boolean = False
     Public Applicense As ProgramLicense
     Public CancelCurrentTask As Boolean = False
