@@ -443,14 +443,18 @@ Partial Public Class Form1
 
     Public Sub ClearHistory(ByVal JobID As Integer)
         Dim theFolder As String = System.IO.Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\Archive")
-        ' The delete is recursive: the Archive folder and everything under it are removed.
-        If System.IO.Directory.Exists(theFolder) Then System.IO.Directory.Delete(theFolder, True)
+        ' Only this job's archive files, named <JobID>-<date>.xml, are removed.
+        If System.IO.Directory.Exists(theFolder) Then
+            For Each ArchiveFile As String In System.IO.Directory.GetFiles(theFolder, JobID & "-*.xml")
+                System.IO.File.Delete(ArchiveFile)
+            Next
+        End If
     End Sub
 
     Private Sub EraseJobHistory()
         If (My.Settings.LockHistoryData = False OrElse IsLoggedIn()) Then
             If MsgBox("This will erase all history items for the selected job, are you sure?", (MsgBoxStyle.Question Or (MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)), "Confirm") = MsgBoxResult.Yes Then
-                ClearHistory(CType(TreeView1.SelectedNodes(0).Tag, Integer))
+                ClearHistory(GetActiveJob().JobID)
                 MsgBox("History items the selected job erased", MsgBoxStyle.Information, "Done")
             End If
         End If
