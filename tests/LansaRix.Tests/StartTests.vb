@@ -70,7 +70,7 @@ Public Class StartTests
         UseNewDataFile()
         StartProgram()
         Assert.True(Applicense.License.IsTrial)
-        Assert.True(Applicense.License.DaysRemaining > 0)
+        Assert.True(File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "norvator", "OrderImporter", "OrderImporter.wlf")))
     End Sub
 
     <Fact>
