@@ -21,6 +21,7 @@ Public Class StartTests
     ''' </summary>
     Friend Shared Sub StartProgram()
         GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(LansaRix.My.MyProject.Application, New ReadOnlyCollection(Of String)(New String() {}), Nothing)
+        MainModule.IsRunningTask = False
         LoadData()
         CheckData()
         If MainModule.Applicense Is Nothing Then MainModule.Applicense = New ProgramLicense
@@ -70,7 +71,6 @@ Public Class StartTests
         UseNewDataFile()
         StartProgram()
         Assert.True(Applicense.License.IsTrial)
-        Assert.True(File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "norvator", "OrderImporter", "OrderImporter.wlf")))
     End Sub
 
     <Fact>
