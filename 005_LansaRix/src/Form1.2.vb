@@ -142,7 +142,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TreeView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TreeView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TreeView1.KeyUp
         ' Shift+D disables and Shift+E enables the active job, and the change is saved at once.
         If ActiveJob Is Nothing OrElse Not e.Shift Then Exit Sub
         Select Case e.KeyCode
@@ -157,7 +157,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub TreeView1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TreeView1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' Right-clicking selects the node under the pointer so that later commands act on it.
             Dim selNode As Infragistics.Win.UltraWinTree.UltraTreeNode = TreeView1.GetNodeFromPoint(e.X, e.Y)
@@ -365,7 +365,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyUp
         Select Case e.KeyCode
             Case Keys.Delete
                 DeleteOrders(UltraGrid1)
@@ -434,7 +434,7 @@ Partial Public Class Form1
         If Not JobRow Is Nothing Then SaveToSage(JobRow)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The flag is set only for the duration of the RetrieveOrders call.
         IsRunningTask = True
         RetrieveOrders()
@@ -443,14 +443,18 @@ Partial Public Class Form1
 
     Public Sub ClearHistory(ByVal JobID As Integer)
         Dim theFolder As String = System.IO.Path.Combine(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\Archive")
-        ' The delete is recursive: the Archive folder and everything under it are removed.
-        If System.IO.Directory.Exists(theFolder) Then System.IO.Directory.Delete(theFolder, True)
+        ' Only this job's archive files, named <JobID>-<date>.xml, are removed.
+        If System.IO.Directory.Exists(theFolder) Then
+            For Each ArchiveFile As String In System.IO.Directory.GetFiles(theFolder, JobID & "-*.xml")
+                System.IO.File.Delete(ArchiveFile)
+            Next
+        End If
     End Sub
 
     Private Sub EraseJobHistory()
         If (My.Settings.LockHistoryData = False OrElse IsLoggedIn()) Then
             If MsgBox("This will erase all history items for the selected job, are you sure?", (MsgBoxStyle.Question Or (MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)), "Confirm") = MsgBoxResult.Yes Then
-                ClearHistory(CType(TreeView1.SelectedNodes(0).Tag, Integer))
+                ClearHistory(GetActiveJob().JobID)
                 MsgBox("History items the selected job erased", MsgBoxStyle.Information, "Done")
             End If
         End If
