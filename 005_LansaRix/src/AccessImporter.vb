@@ -21,10 +21,9 @@ Public Class AccessImporter
 	Public Sub ImportOrders()
 		Call DebugLogEvent("AccessImporter.ImportOrders Start, Job=" & Job.JobName, Job, False)
 
-		Dim sb As New OleDbConnectionStringBuilder
-		Dim DbConn As OleDbConnection
-		Dim DbCmd As OleDbCommand
-		Dim DbAdapter As OleDbDataAdapter
+		Dim DbConn As Common.DbConnection
+		Dim DbCmd As Common.DbCommand
+		Dim DbAdapter As Common.DbDataAdapter
 
 		Dim Row As DataRow
 		Dim OrdRows, ItemsRows As DataRow()
@@ -33,25 +32,9 @@ Public Class AccessImporter
 		Dim CustomerTbl, OrdersTbl, ItemsTbl As DataTable
 		Dim JobDefs, CustomerDefs, OrdersDefs, ItemsDefs As EnumerableRowCollection(Of DataDataSet.DefaultValuesRow)
 
-		' Any extension other than .mdb or .accdb leaves Provider unset.
-		Select Case IO.Path.GetExtension(Job.DatabaseName).ToLower()
-			Case ".mdb"
-				sb.Provider = "Microsoft.Jet.OLEDB.4.0"
+		DbConn = NewConnection()
 
-			Case ".accdb"
-				sb.Provider = "Microsoft.ACE.OLEDB.12.0"
-		End Select
-
-
-		sb.DataSource = Job.DatabaseName
-		sb.PersistSecurityInfo = False
-		If Job.DatabasePassword <> "" Then
-			sb("Database Password") = Job.DatabasePassword
-		End If
-
-		DbConn = New OleDbConnection(sb.ConnectionString)
-
-		DbCmd = New OleDbCommand()
+		DbCmd = DbConn.CreateCommand()
 
 		' A timeout of zero or less keeps the command's default.
 		If Job.DbCommandTimeOut > 0 Then
@@ -60,7 +43,7 @@ Public Class AccessImporter
 
 		DbCmd.Connection = DbConn
 
-		DbAdapter = New OleDbDataAdapter()
+		DbAdapter = Common.DbProviderFactories.GetFactory(DbConn).CreateDataAdapter()
 		DbAdapter.SelectCommand = DbCmd
 
 		If Progress.Cancel Then GoTo ExitImport
@@ -247,6 +230,31 @@ ExitImport:
 		End Try
 	End Sub
 
+
+	''' <summary>
+	''' The connection to the job's database file; SqlServerImporter connects to a server instead.
+	''' </summary>
+	Protected Overridable Function NewConnection() As Common.DbConnection
+		Dim sb As New OleDbConnectionStringBuilder
+
+		' Any extension other than .mdb or .accdb leaves Provider unset.
+		Select Case IO.Path.GetExtension(Job.DatabaseName).ToLower()
+			Case ".mdb"
+				sb.Provider = "Microsoft.Jet.OLEDB.4.0"
+
+			Case ".accdb"
+				sb.Provider = "Microsoft.ACE.OLEDB.12.0"
+		End Select
+
+
+		sb.DataSource = Job.DatabaseName
+		sb.PersistSecurityInfo = False
+		If Job.DatabasePassword <> "" Then
+			sb("Database Password") = Job.DatabasePassword
+		End If
+
+		Return New OleDbConnection(sb.ConnectionString)
+	End Function
 
 	Private Function GetSelectOrdersSQL() As String
 		GetSelectOrdersSQL = "SELECT "

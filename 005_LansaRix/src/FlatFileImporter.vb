@@ -26,7 +26,7 @@ Public Class FlatFileImporter
         DebugLogEvent("FlatFileImporter.ImportOrders Start, Job=" & Job.JobName, Job, False)
 
         If Directory.Exists(Job.FilesDirectory) = False Then
-            RaiseError("Cannot import", "The directory: " & Job.FilesDirectory & ControlChars.CrLf & " does not exist")
+            RaiseError("The directory: " & Job.FilesDirectory & ControlChars.CrLf & " does not exist", "Cannot import")
             Exit Sub
         End If
 
