@@ -86,11 +86,6 @@ Public Class HttpImporter
         Dim OrdersDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis
         Dim ItemsDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.Stock
 
-        Progress.Value = 0
-        Progress.Maximum = Data.Orders.Rows.Count
-        Progress.Text = Job.JobName & " : Merging New Orders"
-        Application.DoEvents()
-
         For Each ImportedOrder As DataRow In Data.Orders.Rows
             Dim OrderID As String = ImportedOrder("OrderID").ToString
             Dim CustomerID As String = ImportedOrder("CustomerID").ToString
@@ -146,7 +141,6 @@ Public Class HttpImporter
 
                 NotifyOrderList &= "," & OrderID
             End If
-            Progress.PerformStep(False)
         Next
 
         If Job.ConsolidateOrders Then

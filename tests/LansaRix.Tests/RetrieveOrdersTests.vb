@@ -63,7 +63,7 @@ Public Class RetrieveOrdersTests
     End Function
 
     <Fact>
-    Public Sub FlatFileJobImportsCsvXlsxAndXmlFilesOnceAndStopsAtAMissingColumn()
+    Public Sub FlatFileJobImportsCsvXlsxAndXmlFilesOnceUnlessDisabledAndReportsBadInput()
         Dim Job As DataDataSet.JobsRow = NewJob("FLATFILE")
         Job.FilesDirectory = Path.Combine(Path.GetDirectoryName(DataFile), "in")
         Directory.CreateDirectory(Job.FilesDirectory)
@@ -71,6 +71,10 @@ Public Class RetrieveOrdersTests
             File.Copy(FileName, Path.Combine(Job.FilesDirectory, Path.GetFileName(FileName)))
         Next
 
+        Job.Enabled = False
+        Main.DownloadOrders(Job)
+        Assert.Empty(Data.Orders)
+        Job.Enabled = True
         For Run As Integer = 1 To 2
             Main.DownloadOrders(Job)
             AssertOrders(Job, {"1001", "1002", "2001", "2002", "3001", "3002"}, 9, {"C001", "C002", "C003", "C004", "C005"})
@@ -84,6 +88,10 @@ Public Class RetrieveOrdersTests
         Main.DownloadOrders(Job)
         Assert.False(Data.Orders.Any(Function(Row) Row.OrderID = "9001"))
         Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Required Fields Missing") AndAlso Text.Contains("Price"))
+
+        Job.FilesDirectory = Path.Combine(Path.GetDirectoryName(DataFile), "missing")
+        Main.DownloadOrders(Job)
+        Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Cannot import: The directory: " & Job.FilesDirectory))
     End Sub
 
     <Fact>
@@ -227,6 +235,18 @@ Public Class RetrieveOrdersTests
         Job.DatabasePassword = "wrong-password"
         Main.DownloadOrders(Job)
         Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Error Connecting To Database"))
+    End Sub
+
+    <Fact>
+    Public Sub SqlServerJobWithNoServerEndsInTheConnectError()
+        ' No SQL Server runs here: the job gets as far as connecting, and the failure is logged.
+        Dim Job As DataDataSet.JobsRow = NewJob("SQL SERVER DATABASE")
+        Job.DatabaseHost = Host
+        Job.DataBasePort = "1"
+        Job.DatabaseName = "soitest"
+        Main.DownloadOrders(Job)
+        Assert.Empty(Data.Orders)
+        Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Error In:ImportOrders"))
     End Sub
 
     <Fact>
