@@ -1,11 +1,11 @@
 Partial Public Class Form1
 
     ''' <summary>
-    ''' Retrieves the orders of every enabled job. A scheduled run has the jobs to run on its
-    ''' command line as "/JobID " entries, and only those run.
+    ''' Retrieves the orders of every job; DownloadOrders skips the disabled ones. A scheduled run
+    ''' has the jobs to run on its command line as "/JobID " entries, and only those run.
     ''' </summary>
     Public Sub RetrieveOrders()
-        Dim Jobs = (From Rows In AppDataSet.Jobs Where Rows.RowState <> DataRowState.Deleted AndAlso Rows.Enabled).ToList
+        Dim Jobs = (From Rows In AppDataSet.Jobs Where Rows.RowState <> DataRowState.Deleted).ToList
         For Each Job As DataDataSet.JobsRow In Jobs
             If My.Application.CommandLineArgs.Count = 0 OrElse My.Application.CommandLineArgs.Contains("/" & Job.JobID) Then
                 DownloadOrders(Job)
