@@ -771,9 +771,7 @@ Module SharedCode
                 ' Description is not checked when the job uses Sage product text and does not add
                 ' products to Sage.
                 If Not ((FullOrder.ActiveJob.UseSageProductText = True) And (FullOrder.ActiveJob.AddProductsToSage = False)) OrElse (DataColumn.ColumnName.ToLower <> "description") Then
-                    ' Item columns are checked against the Order module's field rules, not a
-                    ' module of their own.
-                    Dim FieldRowList() As SOIFieldList.FieldsRow = FieldList.Fields.Select("SoiModule=" & CInt(AppTableType.Order) & " AND Name='" & DataColumn.ColumnName & "'")
+                    Dim FieldRowList() As SOIFieldList.FieldsRow = FieldList.Fields.Select("SoiModule=" & CInt(AppTableType.OrderItems) & " AND Name='" & DataColumn.ColumnName & "'")
 
                     If FieldRowList.Length > 0 Then
 
