@@ -17,6 +17,15 @@ Partial Public Class Form1
     Private Shared ReadOnly AccountFields As String(,) = {{"NAME", "CompanyName", "NAME"}, {"CONTACT_NAME", "ContactName", "CONTACT_NAME"}, {"ADDRESS_1", "Address1", "ADDRESS_1"}, {"ADDRESS_2", "Address2", "ADDRESS_2"}, {"ADDRESS_3", "Town", "ADDRESS_3"}, {"ADDRESS_4", "County", "ADDRESS_4"}, {"ADDRESS_5", "PostCode", "ADDRESS_5"}, {"CUST_TEL_NUMBER", "Telephone", "TELEPHONE"}}
 
     ''' <summary>
+    ''' The Sage field that a custom field's SageField, an ID of SageFieldInfo.xml, stands for.
+    ''' </summary>
+    Private Shared ReadOnly SageFieldNames As New Dictionary(Of Integer, String) From {
+        {1, "ANALYSIS_1"}, {2, "ANALYSIS_2"}, {3, "ANALYSIS_3"}, {4, "CREDIT_LIMIT"}, {5, "WWW"}, {6, "TRADE_CONTACT"}, {7, "TERMS"}, {8, "PAYMENT_DUE_DAYS"}, {9, "DEPT_NUMBER"}, {10, "DEF_NOM_CODE"}, {11, "TELEPHONE_2"}, {12, "DEL_NAME"},
+        {101, "CUST_ORDER_NUMBER"}, {102, "NOTES_1"}, {103, "NOTES_2"}, {104, "NOTES_3"}, {105, "ANALYSIS_1"}, {106, "ANALYSIS_2"}, {107, "ANALYSIS_3"}, {108, "DELIVERY_NAME"}, {109, "TAKEN_BY"}, {110, "DUE_DATE"},
+        {201, "UNIT_OF_SALE"}, {202, "TEXT"}, {203, "DELIVERY_DATE"}, {204, "COMMENT_1"},
+        {401, "ANALYSIS_1"}, {402, "ANALYSIS_2"}, {403, "ANALYSIS_3"}, {404, "LOCATION"}, {405, "SUPPLIER_PART_NUMBER"}, {406, "BARCODE"}, {407, "UNIT_OF_SALE"}, {408, "UNIT_WEIGHT"}, {409, "WEB_DESCRIPTION"}, {410, "WEB_CATEGORY"}}
+
+    ''' <summary>
     ''' One order item as it goes into Sage.
     ''' </summary>
     Private Class SageLine
@@ -212,6 +221,8 @@ Partial Public Class Form1
             SetField(Post, "PAYMENT_TYPE", Pick(Order.PaymentType, Job.PaymentType), True)
         End If
 
+        SetCustomFields(Job, AppTableNumber.Order, "OrderID='" & Order.OrderID.Replace("'", "''") & "'", Sub(FieldName, Value) Post(FieldName) = Value)
+
         For Each ItemRow As DataRowView In FullOrder.OrderItems
             Dim Line As SageLine = MakeLine(Job, ItemRow.Row, Post.Type <> ObjectType.POP)
             Dim Item As InvoiceSopItem = Post.AddItem()
@@ -230,6 +241,7 @@ Partial Public Class Form1
             If "" & ItemRow("Comment1") <> "" Then Item.COMMENT_1 = ItemRow("Comment1")
             If "" & ItemRow("Comment2") <> "" Then Item.COMMENT_2 = ItemRow("Comment2")
             If IsNumeric(ItemRow("DeptNumber")) Then Item.DEPT_NUMBER = CSng(ItemRow("DeptNumber"))
+            SetCustomFields(Job, AppTableNumber.OrderItem, ItemFilter(ItemRow.Row), Sub(FieldName, Value) Item(FieldName) = Value)
         Next
 
         If Not Post.Update() Then Throw New Exception("Sage did not save the order: " & SageConnetion.LastError)
@@ -324,6 +336,7 @@ Partial Public Class Form1
             Account.VatRegNumber = Customer.VatNumber
             If Customer.CountryCode <> "" Then Account.CountryCode = Customer.CountryCode
             Account.TermsAgreed = Job.TermsAgreed OrElse (Not Customer.IsTermsAgreedNull AndAlso Customer.TermsAgreed)
+            SetCustomFields(Job, AppTableNumber.Customer, "CustomerID='" & Customer.CustomerID.Replace("'", "''") & "'", Sub(FieldName, Value) Account(FieldName) = Value)
             If Not Account.Update() Then Throw New Exception("Sage did not create account """ & AccountRef & """: " & SageConnetion.LastError)
         End If
 
@@ -359,6 +372,7 @@ Partial Public Class Form1
                 Product("SALES_PRICE") = Line.Price
                 Product("TAX_CODE") = Line.TaxCode
                 If Pick(Line.Nominal, Job.ProductNominalCode) <> "" Then Product("NOMINAL_CODE") = Pick(Line.Nominal, Job.ProductNominalCode)
+                SetCustomFields(Job, AppTableNumber.Product, ItemFilter(Item), Sub(FieldName, Value) Product(FieldName) = Value)
                 If Not Product.SageObject.Update() Then Throw New Exception("Sage did not create product """ & Line.Code & """: " & SageConnetion.LastError)
             ElseIf Job.ProductMustExistInSage Then
                 Throw New Exception("Product """ & Line.Code & """ does not exist in Sage")
@@ -376,6 +390,25 @@ Partial Public Class Form1
         Line.Net = Math.Round(Line.Quantity * Line.Price, 2) - Line.Discount
         Line.Tax = If(IsNumeric(Item("TaxAmount")), Amount(Item("TaxAmount")), TaxOn(Line.Net, Line.TaxCode))
         Return Line
+    End Function
+
+    ''' <summary>
+    ''' Writes the imported values of the job's custom fields of one table that Filter picks out,
+    ''' by the Sage field that each custom field names.
+    ''' </summary>
+    Private Shared Sub SetCustomFields(ByVal Job As DataDataSet.JobsRow, ByVal AppTable As AppTableNumber, ByVal Filter As String, ByVal Write As Action(Of String, Object))
+        For Each Field As DataDataSet.CustomFieldsRow In AppDataSet.CustomFields.Select("JobID=" & Job.JobID & " AND AppTable=" & CInt(AppTable))
+            For Each Data As DataRow In AppDataSet.CustomFieldData.Select("JobID=" & Job.JobID & " AND CustomFieldID=" & Field.CustomFieldID & " AND " & Filter)
+                If SageFieldNames.ContainsKey(Field.SageField) AndAlso "" & Data("ImportValue") <> "" Then Write(SageFieldNames(Field.SageField), Data("ImportValue"))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Item and product custom field values are kept by order and product code.
+    ''' </summary>
+    Private Shared Function ItemFilter(ByVal Item As DataRow) As String
+        Return "OrderID='" & ("" & Item("OrderID")).Replace("'", "''") & "' AND ProductCode='" & ("" & Item("ProductCode")).Replace("'", "''") & "'"
     End Function
 
     Private Function TaxRate(ByVal TaxCode As Integer) As Double

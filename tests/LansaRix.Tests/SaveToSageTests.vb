@@ -68,6 +68,9 @@ Public Class SaveToSageTests
         AddOrder(Job, Run & "-1", {"WIDGET-01", "3", "4.99"}, {"GADGET-01", "1", "19.99"})
         AddOrder(Job, Run & "-2", {"WIDGET-01", "1", "4.99"})
         AddOrder(Job, Run & "-3", {"WIDGET-01", "1", ""})
+        ' A custom field of the orders, imported as "Note", goes into the notes of the order.
+        Dim Note As DataDataSet.CustomFieldsRow = AppDataSet.CustomFields.AddCustomFieldsRow(102, "Note", AppTableNumber.Order, Job.JobID, False)
+        AppDataSet.CustomFieldData.AddCustomFieldDataRow(Job.JobID, AppTableNumber.Order, "", Run & "-1", Note.CustomFieldID, "Leave at the door", "")
 
         Using Main As New Form1
             Main.SaveToSage(Job)
@@ -90,6 +93,7 @@ Public Class SaveToSageTests
             Assert.True(SopRecord.Find(False))
             Assert.Equal("WEB001", SopRecord.Fields.Item("ACCOUNT_REF").Value)
             Assert.Equal(4.5, CDbl(SopRecord.Fields.Item("CARR_NET").Value))
+            Assert.Equal(If(OrderID = Run & "-1", "Leave at the door", Nothing), SopRecord.Fields.Item("NOTES_1").Value)
             Dim Items As Object = SopRecord.Link
             Items.MoveFirst()
             For f As Integer = 1 To CInt(Items.Count)
