@@ -304,8 +304,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The account the order goes to, left current in Ledger. With "Use Existing" it is the job's
-    ''' default account, or else the customer's ID, and must exist; otherwise the customer's ID is
-    ''' found in the ledger or a new account is made from the customer's details.
+    ''' default account, or else the customer's ID, and must exist; otherwise it is the account that
+    ''' the job's match rules find, or the customer's ID found in the ledger, or else a new account
+    ''' made from the customer's details.
     ''' </summary>
     Private Function FindOrCreateAccount(ByVal FullOrder As OrderInfo, ByVal Ledger As Object) As String
         Dim Job As DataDataSet.JobsRow = FullOrder.ActiveJob
@@ -314,6 +315,18 @@ Partial Public Class Form1
         Dim AccountRef As String = If(UseExisting AndAlso Job.CustomerAssociationAccNo <> "", Job.CustomerAssociationAccNo, Customer.CustomerID).ToUpper
 
         Dim Accounts As New Customers(Ledger)
+        If Not UseExisting Then
+            Dim Matching As Boolean = False
+            For Each Rule As DataDataSet.CustomerMatchFieldsRow In AppDataSet.CustomerMatchFields.Select("JobID=" & Job.JobID)
+                Dim Value As String = CustomerValue(Job, Customer, Rule.ImportField)
+                If Value <> "" AndAlso SageFieldNames.ContainsKey(Rule.SageField) Then
+                    Accounts.Fields.Item(SageFieldNames(Rule.SageField)).Value = Value
+                    Matching = True
+                End If
+            Next
+            If Matching AndAlso Accounts.Find(False) Then AccountRef = Accounts.AccountRef
+            Accounts.MoveFirst()
+        End If
         Accounts.Fields.Item("ACCOUNT_REF").Value = AccountRef
         If Accounts.Find(False) Then
             If Accounts.AccountOnHold AndAlso Not Job.IgnoreAccountOnHold Then Throw New Exception("Account """ & AccountRef & """ is on hold in Sage")
@@ -342,6 +355,20 @@ Partial Public Class Form1
 
         Customer.SageAccount = AccountRef
         Return AccountRef
+    End Function
+
+    ''' <summary>
+    ''' A customer's value of a match rule's field: a column of the customer, or else the imported
+    ''' value of the job's customer custom field of that name.
+    ''' </summary>
+    Private Shared Function CustomerValue(ByVal Job As DataDataSet.JobsRow, ByVal Customer As DataDataSet.CustomersRow, ByVal ImportField As String) As String
+        If Customer.Table.Columns.Contains(ImportField) Then Return "" & Customer(ImportField)
+        For Each Field As DataRow In AppDataSet.CustomFields.Select("JobID=" & Job.JobID & " AND AppTable=" & CInt(AppTableNumber.Customer) & " AND ImportField='" & ImportField.Replace("'", "''") & "'")
+            For Each Data As DataRow In AppDataSet.CustomFieldData.Select("JobID=" & Job.JobID & " AND CustomFieldID=" & Field("CustomFieldID") & " AND CustomerID='" & Customer.CustomerID.Replace("'", "''") & "'")
+                Return "" & Data("ImportValue")
+            Next
+        Next
+        Return ""
     End Function
 
     ''' <summary>

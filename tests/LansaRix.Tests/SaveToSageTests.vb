@@ -2,6 +2,10 @@ Imports System.IO
 Imports LansaRix
 Imports SageSDOObjects.Sage
 
+''' <summary>
+''' Runs through the program's one AppDataSet, which no two tests may change at once.
+''' </summary>
+<Collection("AppDataSet")>
 Public Class SaveToSageTests
 
     ''' <summary>Makes a demo company with the SDO stand-in's script, as the README tells.</summary>
