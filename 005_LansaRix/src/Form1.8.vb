@@ -54,8 +54,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Posts each unsaved order of the job that passes ValidateOrder into the job's Sage company,
     ''' marks it saved and adds it to the job's history archive. An order that fails is marked
-    ''' invalid with its reason and the run goes on. In simulate mode, or when Sage cannot be
-    ''' connected to, the orders are marked saved and nothing is written to Sage.
+    ''' invalid with its reason and the run goes on. In simulate mode, or with a developer licence
+    ''' (CanConnectToSage False), the orders are marked saved and nothing is written to Sage.
     ''' </summary>
     Public Sub SaveToSage(ByVal Job As DataDataSet.JobsRow)
         Dim Orders As List(Of DataDataSet.OrdersRow) = AppDataSet.Orders.Where(Function(Rows) Rows.RowState <> DataRowState.Deleted AndAlso Rows.JobID = Job.JobID AndAlso Not Rows.SavedToSage AndAlso Not Rows.SaveToSageInvalid).ToList
@@ -79,10 +79,13 @@ Partial Public Class Form1
             PurchaseRecord = SageConnetion.CreateObject("PurchaseRecord")
             StockRecord = SageConnetion.CreateObject("StockRecord")
             BankRecord = SageConnetion.CreateObject("BankRecord")
+            SetupData = SageConnetion.CreateObject("SetupData")
             TaxRates = GetTaxRatesFromSage(SageConnetion)
-            DecimalPlaces = If(GetSetupDataValue(Job, "UNIT_DP"), 2)
-            QuantityPlaces = If(GetSetupDataValue(Job, "QTY_DP"), 2)
-            AllowNegativeStock = Convert.ToBoolean(GetSetupDataValue(Job, "ALLOW_NEGATIVE_STOCK"))
+            ' The company's decimal places of prices and quantities, and whether its stock may go
+            ' below nothing; a field the company does not hold leaves the default.
+            DecimalPlaces = If(SetupData.Fields.Item("UNIT_DP").Value, 2)
+            QuantityPlaces = If(SetupData.Fields.Item("QTY_DP").Value, 2)
+            AllowNegativeStock = Convert.ToBoolean(SetupData.Fields.Item("ALLOW_NEGATIVE_STOCK").Value)
         End If
 
         For Each Order As DataDataSet.OrdersRow In Orders
@@ -149,14 +152,29 @@ Partial Public Class Form1
                 Throw New Exception("Unknown Insert As """ & InsertAs & """")
         End Select
 
+        Dim Lines As List(Of SageLine) = FullOrder.OrderItems.Cast(Of DataRowView).Select(Function(ItemRow) MakeLine(Job, ItemRow.Row)).ToList
+
+        ' A sale takes its items out of stock: when the job manages stock, all of them must be
+        ' there, unless the company lets stock go below nothing.
+        If Post.Type <> ObjectType.POP AndAlso Job.ManageStock AndAlso Not AllowNegativeStock Then
+            Dim Required As New Dictionary(Of String, Double)
+            For Each Line As SageLine In Lines
+                Required(Line.Code) = If(Required.ContainsKey(Line.Code), Required(Line.Code), 0) + Line.Quantity
+            Next
+            If Not SageConnetion.HasSufficientStock(StockRecord, Required) Then Throw New Exception("Sage does not hold the stock of this order: " & String.Join(", ", Required.Select(Function(Stock) Stock.Value & " " & Stock.Key)))
+        End If
+
         Dim Ledger As Object = If(Post.Type = ObjectType.POP, PurchaseRecord, SalesRecord)
         Post.ACCOUNT_REF = FindOrCreateAccount(FullOrder, Ledger)
 
         For f As Integer = 0 To AccountFields.GetUpperBound(0)
+            Dim FieldName As String = AccountFields(f, 0)
             Dim Value As String = Pick(Order(AccountFields(f, 1)), FullOrder.Customer(AccountFields(f, 1)))
-            If Value = "" AndAlso f = 0 Then Value = Pick(Order.ContactName, FullOrder.Customer.ContactName)
+            ' Without a company name the order is in its contact's name.
+            If Value = "" AndAlso FieldName = "NAME" Then Value = Pick(Order.ContactName, FullOrder.Customer.ContactName)
             If Value = "" AndAlso Job.GetMissingCustomerDataFromSage Then Value = "" & Ledger.Fields.Item(AccountFields(f, 2)).Value
-            If Value <> "" Then Post(If(f = 7 AndAlso Post.Type = ObjectType.POP, "SUPP_TEL_NUMBER", AccountFields(f, 0))) = Value
+            If FieldName = "CUST_TEL_NUMBER" AndAlso Post.Type = ObjectType.POP Then FieldName = "SUPP_TEL_NUMBER"
+            If Value <> "" Then Post(FieldName) = Value
         Next
 
         Dim OrderDate As Date = If(IsDate(Order.OrderDate), CDate(Order.OrderDate), Date.Today)
@@ -223,8 +241,9 @@ Partial Public Class Form1
 
         SetCustomFields(Job, AppTableNumber.Order, "OrderID='" & Order.OrderID.Replace("'", "''") & "'", Sub(FieldName, Value) Post(FieldName) = Value)
 
-        For Each ItemRow As DataRowView In FullOrder.OrderItems
-            Dim Line As SageLine = MakeLine(Job, ItemRow.Row, Post.Type <> ObjectType.POP)
+        For f As Integer = 0 To Lines.Count - 1
+            Dim Line As SageLine = Lines(f)
+            Dim ItemRow As DataRowView = FullOrder.OrderItems(f)
             Dim Item As InvoiceSopItem = Post.AddItem()
             Item.STOCK_CODE = Line.Code
             Item.DESCRIPTION = Line.Description
@@ -276,7 +295,7 @@ Partial Public Class Form1
 
         Dim Lines As New List(Of SageLine)
         For Each ItemRow As DataRowView In FullOrder.OrderItems
-            Dim Line As SageLine = MakeLine(Job, ItemRow.Row, False)
+            Dim Line As SageLine = MakeLine(Job, ItemRow.Row)
             If Line.Price = 0 AndAlso Job.TransSkipZeroPricedItems Then Continue For
             Lines.Add(Line)
         Next
@@ -373,10 +392,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Works out an item's line: its product in Sage as the job's product and stock options say,
-    ''' its nominal and tax codes, discount and tax. CheckStock is for the sales that take stock
-    ''' out.
+    ''' its nominal and tax codes, discount and tax.
     ''' </summary>
-    Private Function MakeLine(ByVal Job As DataDataSet.JobsRow, ByVal Item As DataDataSet.OrderItemsRow, ByVal CheckStock As Boolean) As SageLine
+    Private Function MakeLine(ByVal Job As DataDataSet.JobsRow, ByVal Item As DataDataSet.OrderItemsRow) As SageLine
         Dim Line As New SageLine With {.Code = Item.ProductCode, .Description = "" & Item("Description"), .Price = Amount(Item("Price")), .Nominal = "" & Item("NominalCode")}
         Line.Quantity = Math.Round(Amount(Item("Quantity")), QuantityPlaces)
         Line.TaxCode = If(IsNumeric(Item("TaxCode")), CInt(Item("TaxCode")), 1)
@@ -403,10 +421,6 @@ Partial Public Class Form1
                 If Not Product.SageObject.Update() Then Throw New Exception("Sage did not create product """ & Line.Code & """: " & SageConnetion.LastError)
             ElseIf Job.ProductMustExistInSage Then
                 Throw New Exception("Product """ & Line.Code & """ does not exist in Sage")
-            End If
-
-            If CheckStock AndAlso Job.ManageStock AndAlso Not AllowNegativeStock AndAlso Not SageConnetion.HasSufficientStock(StockRecord, Line.Code, Line.Quantity) Then
-                Throw New Exception("There is not enough stock of """ & Line.Code & """ in Sage for " & Line.Quantity)
             End If
         End If
 
