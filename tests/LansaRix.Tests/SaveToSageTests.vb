@@ -2,10 +2,6 @@ Imports System.IO
 Imports LansaRix
 Imports SageSDOObjects.Sage
 
-''' <summary>
-''' Runs through the program's one AppDataSet, which no two tests may change at once.
-''' </summary>
-<Collection("AppDataSet")>
 Public Class SaveToSageTests
 
     ''' <summary>Makes a demo company with the SDO stand-in's script, as the README tells.</summary>
@@ -44,12 +40,9 @@ Public Class SaveToSageTests
 
     <Fact>
     Public Sub ImportedOrdersAreSavedAsSalesOrdersOnceAndAnInvalidOneIsNot()
-        ' The program's start: the licence, then the data file.
-        MainModule.Applicense = New AppLicense
-        Assert.NotNull(MainModule.Applicense.License)
+        StartTests.UseNewDataFile()
+        StartTests.StartProgram()
         Dim Company As String = MakeDemoCompany()
-        Dim Settings = CType(GetType(Form1).Assembly.GetType("LansaRix.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
-        Settings("DataFilePath") = Path.Combine(Company, "OrderImporter.xml")
         ' Only a test may register SDO with the stand-in.
         SageDataObject.Engine.Registered = True
 
