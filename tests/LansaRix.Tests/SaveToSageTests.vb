@@ -43,8 +43,6 @@ Public Class SaveToSageTests
         StartTests.UseNewDataFile()
         StartTests.StartProgram()
         Dim Company As String = MakeDemoCompany()
-        ' Only a test may register SDO with the stand-in.
-        SageDataObject.Engine.Registered = True
 
         Dim Job As DataDataSet.JobsRow = AppDataSet.Jobs.NewJobsRow
         Job.JobName = "Web shop"
@@ -69,10 +67,16 @@ Public Class SaveToSageTests
         Dim Note As DataDataSet.CustomFieldsRow = AppDataSet.CustomFields.AddCustomFieldsRow(102, "Note", AppTableNumber.Order, Job.JobID, False)
         AppDataSet.CustomFieldData.AddCustomFieldDataRow(Job.JobID, AppTableNumber.Order, "", Run & "-1", Note.CustomFieldID, "Leave at the door", "")
 
-        Using Main As New Form1
-            Main.SaveToSage(Job)
-            Main.SaveToSage(Job)
-        End Using
+        ' Only a test may register SDO with the stand-in, and only for its own run.
+        SageDataObject.Engine.Registered = True
+        Try
+            Using Main As New Form1
+                Main.SaveToSage(Job)
+                Main.SaveToSage(Job)
+            End Using
+        Finally
+            SageDataObject.Engine.Registered = False
+        End Try
 
         Dim Conn As New SageConnector With {.CompanyPath = Company, .UserName = "MANAGER", .Password = ""}
         Assert.True(Conn.Connect(True))
