@@ -215,7 +215,7 @@ Partial Public Class JobWizard
         If row IsNot Nothing Then row.Activate()
     End Sub
 
-    Private Sub LstCompanyNameFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCompanyNameFormat.ValueChanged
+    Private Sub LstCompanyNameFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCompanyNameFormat.ValueChanged, WizardPage2.ShowFromNext
         ' The list order is fixed: sentence case, title case, lower case, upper case. The label
         ' previews the chosen style.
         Select Case LstCompanyNameFormat.SelectedIndex
@@ -230,7 +230,7 @@ Partial Public Class JobWizard
         End Select
     End Sub
 
-    Private Sub LstAddressFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstAddressFormat.ValueChanged
+    Private Sub LstAddressFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstAddressFormat.ValueChanged, WizardPage2.ShowFromNext
         Select Case LstAddressFormat.SelectedIndex
             Case 0
                 LblAddress1Sample.Text = "Sample text"
@@ -273,7 +273,7 @@ Partial Public Class JobWizard
     ''' <summary>
     ''' Back from any source page always returns to the source choice page.
     ''' </summary>
-    Private Sub Excel_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromBack
+    Private Sub Excel_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromBack, HTTP.CloseFromBack, SQLServer.CloseFromBack, Access.CloseFromBack
         e.Page = ImportSource
     End Sub
 
@@ -301,7 +301,7 @@ Partial Public Class JobWizard
         e.Page = ImportSource
     End Sub
 
-    Private Sub SFTP_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs)
+    Private Sub SFTP_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles SFTP.CloseFromNext
         If ValidateSFTPPage() Then
             e.Page = WizardPage2
         Else
@@ -309,7 +309,7 @@ Partial Public Class JobWizard
         End If
     End Sub
 
-    Private Sub SFTP_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs)
+    Private Sub SFTP_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles SFTP.CloseFromBack
         e.Page = ImportSource
     End Sub
 
@@ -499,7 +499,7 @@ Partial Public Class JobWizard
         End If
     End Sub
 
-    Private Sub SftpKeyFile_EditorButtonClick(sender As Object, e As EditorButtonEventArgs)
+    Private Sub SftpKeyFile_EditorButtonClick(sender As Object, e As EditorButtonEventArgs) Handles SftpKeyFile.EditorButtonClick
         ' An empty file name is ignored even after OK.
         If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             SftpKeyFile.Text = OpenFileDialog1.FileName
@@ -511,16 +511,258 @@ Partial Public Class JobWizard
     ''' cleared side is set to an empty string, which fails its own handler's test, so the two
     ''' handlers do not keep triggering each other.
     ''' </summary>
-    Private Sub SftpKeyFile_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SftpKeyFile_ValueChanged(sender As Object, e As EventArgs) Handles SftpKeyFile.ValueChanged
         If SftpKeyFile.Text <> "" Then
             'clear password
             SftpPassword.Value = ""
         End If
     End Sub
 
-    Private Sub SftpPassword_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SftpPassword_ValueChanged(sender As Object, e As EventArgs) Handles SftpPassword.ValueChanged
         If SftpPassword.Text <> "" Then
             SftpKeyFile.Value = ""
         End If
+    End Sub
+
+    Private Sub JobWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The invoice types offered for each way of saving an order: invoices take an SDO invoice
+        ' type, transactions the number of a Sage transaction type. ComboBox2 filters them.
+        Dim InvoiceTypes As DataTable = DSMisc.Tables("InvoiceTypes")
+        InvoiceTypes.Rows.Add("Invoice", "sdoProductInvoice", "Product Invoice")
+        InvoiceTypes.Rows.Add("Invoice", "sdoServiceInvoice", "Service Invoice")
+        InvoiceTypes.Rows.Add("Invoice", "sdoProductCredit", "Product Credit")
+        InvoiceTypes.Rows.Add("Invoice", "sdoServiceCredit", "Service Credit")
+        For Each Tt As SageSDOObjects.Sage.TransactionType In [Enum].GetValues(GetType(SageSDOObjects.Sage.TransactionType))
+            If Tt <> 0 Then InvoiceTypes.Rows.Add("Transaction", CInt(Tt).ToString, Tt.ToString)
+        Next
+    End Sub
+
+    Private Sub Wizard1_FinishClicked(ByVal sender As Object, ByVal e As BrabeVia.Wizard.FinishClickedEventArgs) Handles Wizard1.FinishClicked
+        ' The wizard then closes with OK, and Form1 saves the data file.
+        JobsBindingSource.EndEdit()
+        FieldMappingsBindingSource.EndEdit()
+    End Sub
+
+    Function ValidateGeneralPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("General"), True, False).IsValid
+    End Function
+
+    Function ValidateHTTPPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("HTTP"), True, False).IsValid
+    End Function
+
+    Function ValidateFTPPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("FTP"), True, False).IsValid
+    End Function
+
+    Function ValidateSFTPPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("SFTP"), True, False).IsValid
+    End Function
+
+    Function ValidateSQLServerPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("SQLServer"), True, False).IsValid
+    End Function
+
+    Function ValidateMySQLPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("MySql"), True, False).IsValid
+    End Function
+
+    Function ValidateAccessPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("Access"), True, False).IsValid
+    End Function
+
+    Function ValidateMyFavShopPage() As Boolean
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("MyFavShop"), True, False).IsValid
+    End Function
+
+    ''' <summary>
+    ''' The ports are plain text: one that is given and is not a number fails its page's check.
+    ''' </summary>
+    Private Sub UltraValidator1_ValidatingPort(ByVal sender As Object, ByVal e As Infragistics.Win.Misc.ValidatingEventArgs) Handles UltraValidator1.Validating
+        If (e.Control Is TxtMySqlPort OrElse e.Control Is TxtSqlServerPort) AndAlso e.Control.Text <> "" AndAlso Not IsNumeric(e.Control.Text) Then
+            e.IsValid = False
+        End If
+    End Sub
+
+    Private Sub General_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles General.CloseFromNext
+        If ValidateGeneralPage() = False Then e.Page = General
+    End Sub
+
+    ''' <summary>
+    ''' The page of the import source chosen on the ImportSource page, or that page itself while no
+    ''' known source is chosen.
+    ''' </summary>
+    Private Function SourcePage() As WizardPage
+        Select Case TxtImportSource.Text.ToUpper
+            Case "HTTP" : Return HTTP
+            Case "FTP" : Return FTP
+            Case "SFTP" : Return SFTP
+            Case "SQL SERVER DATABASE" : Return SQLServer
+            Case "MYSQL DATABASE" : Return MySql
+            Case "ACCESS DATABASE" : Return Access
+            Case "FLATFILE" : Return FlatFiles
+        End Select
+        Return ImportSource
+    End Function
+
+    Private Sub ImportSource_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles ImportSource.CloseFromNext
+        e.Page = SourcePage()
+    End Sub
+
+    Private Sub WizardPage2_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles WizardPage2.CloseFromBack
+        e.Page = SourcePage()
+    End Sub
+
+    Private Sub WizardPage2_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles WizardPage2.CloseFromNext
+        e.Page = Sage1
+    End Sub
+
+    Private Sub HTTP_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles HTTP.CloseFromNext
+        If ValidateHTTPPage() Then
+            e.Page = WizardPage2
+        Else
+            e.Page = HTTP
+        End If
+    End Sub
+
+    Private Sub SQLServer_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles SQLServer.CloseFromNext
+        e.Page = DatabasePageNext(SQLServer, ValidateSQLServerPage())
+    End Sub
+
+    Private Sub Access_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles Access.CloseFromNext
+        e.Page = DatabasePageNext(Access, ValidateAccessPage())
+    End Sub
+
+    ''' <summary>
+    ''' A database page moves on to WizardPage2 only when the page and the job's field map are
+    ''' valid; field map errors keep the wizard on the page and are listed in a viewer.
+    ''' </summary>
+    Private Function DatabasePageNext(ByVal Page As WizardPage, ByVal PageIsValid As Boolean) As WizardPage
+        If PageIsValid = False Then Return Page
+        Dim Valid As ValidationResult = ValidateFieldMap(Job, New DataView(Me.DataDataSet.FieldMappings, "JobID=" & JobID, "", DataViewRowState.CurrentRows))
+        If Valid.IsValid Then Return WizardPage2
+        Dim EV As New ErrorViewer
+        EV.TextBox1.Text = Valid.FailedReason
+        EV.Text = "Field Map Validation"
+        EV.GroupBox1.Text = "Field Map Validation"
+        EV.ShowDialog(Me)
+        EV.Close()
+        EV.Dispose()
+        Return Page
+    End Function
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ' The same connection the Access importer makes, for the field map editor to read.
+        Dim sb As New OleDbConnectionStringBuilder
+        Select Case IO.Path.GetExtension(TxtAccessMdbPath.Text).ToLower()
+            Case ".mdb"
+                sb.Provider = "Microsoft.Jet.OLEDB.4.0"
+            Case ".accdb"
+                sb.Provider = "Microsoft.ACE.OLEDB.12.0"
+        End Select
+        sb.DataSource = TxtAccessMdbPath.Text
+        sb.PersistSecurityInfo = False
+        If TxtAccessPassword.Text <> "" Then
+            sb("Database Password") = TxtAccessPassword.Text
+        End If
+        Dim cn As New OleDbConnection(sb.ConnectionString)
+        Try
+            cn.Open()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        Dim dbe As New DatabaseExplorer(cn)
+        dbe.DatabaseType = DatabaseTypes.Access
+        dbe.DatabaseName = TxtAccessMdbPath.Text
+        Dim fme As New FieldMapEditor(JobRecord, JobID, dbe)
+        fme.ShowDialog(Me)
+        cn.Close()
+        If fme.DialogResult <> DialogResult.OK Then
+            Me.DataDataSet.FieldMappings.RejectChanges()
+        End If
+        fme.Close()
+        fme.Dispose()
+    End Sub
+
+    Private Sub ChkUseHTTPAuthentication_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkUseHTTPAuthentication.CheckedChanged
+        ' The user name and password are used, and the user name required, only while
+        ' authentication is ticked.
+        TxtHTTPUserName.Enabled = ChkUseHTTPAuthentication.Checked
+        TxtHTTPPassword.Enabled = ChkUseHTTPAuthentication.Checked
+        UltraValidator1.GetValidationSettings(TxtHTTPUserName).IsRequired = ChkUseHTTPAuthentication.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Lists the Sage companies found under the Sage program folder and selects the job's own.
+    ''' </summary>
+    Private Sub FillSageCompanyPaths()
+        LstSageCompanys.Items.Clear()
+        For Each Company As DataRow In SageSDOObjects.[Shared].GetCompanyList(SagePath.Text, True).Rows
+            LstSageCompanys.Items.Add(Company("CompanyPath"), Company("CompanyName").ToString)
+        Next
+        LstSageCompanys.Value = TxtSagePath.Text.ToLower
+    End Sub
+
+    Private Sub Sage1_ShowFromNext(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sage1.ShowFromNext
+        FillSageCompanyPaths()
+    End Sub
+
+    Private Sub SagePath_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles SagePath.Validated
+        FillSageCompanyPaths()
+    End Sub
+
+    Private Sub LstSageCompanys_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstSageCompanys.ValueChanged
+        If LstSageCompanys.Value IsNot Nothing AndAlso LstSageCompanys.Text <> "" Then
+            TxtSagePath.Text = LstSageCompanys.Value.ToString
+            Job.SageCompany = LstSageCompanys.Text
+        End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' A company folder outside the Sage program folder.
+        If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            TxtSagePath.Text = FolderBrowserDialog1.SelectedPath.ToLower
+            Job.SageCompany = SageSDOObjects.[Shared].GetCompanyName(FolderBrowserDialog1.SelectedPath, True)
+        End If
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' Tests the company and login against Sage, and keeps the data version and edition that
+        ' the advanced options are offered for.
+        Dim oSage As New SageSDOObjects.Sage.SageConnector
+        oSage.CompanyPath = TxtSagePath.Text
+        If oSage.IsValidUser(TxtSagePath.Text, TxtUserName.Text, TxtPassword.Text) Then
+            CurrentSageVersion = oSage.Version
+            SageProgramType = oSage.GetProgramType(CurrentSageVersion)
+            MsgBox("Connected to Sage data version " & CurrentSageVersion & ".", MsgBoxStyle.Information)
+        Else
+            MsgBox("Could not log in to this Sage company.", MsgBoxStyle.Exclamation)
+        End If
+    End Sub
+
+    Private Sub Sage1_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles Sage1.CloseFromNext
+        If UltraValidator1.Validate(UltraValidator1.ValidationGroups("Sage1"), True, False).IsValid = False Then e.Page = Sage1
+    End Sub
+
+    Private Sub Sage2_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles Sage2.CloseFromNext
+        If UltraValidator1.Validate(UltraValidator1.ValidationGroups("Sage2"), True, False).IsValid = False Then e.Page = Sage2
+    End Sub
+
+    Private Sub LstCustomerAssociationType_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCustomerAssociationType.ValueChanged
+        ' The default account is the existing account the orders go to, so it is asked for only
+        ' when existing accounts are used.
+        TxtDefaultAccount.Enabled = ("" & LstCustomerAssociationType.Value).ToUpper = "USE EXISTING"
+    End Sub
+
+    Private Sub TxtDefaultAccount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtDefaultAccount.Leave
+        ' Sage account references are upper case.
+        TxtDefaultAccount.Text = TxtDefaultAccount.Text.Trim.ToUpper
+    End Sub
+
+    Private Sub ComboBox2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.ValueChanged
+        ' Only the types of the chosen way of saving are offered; the other ways take none.
+        BsInvoiceTypes.Filter = "InsertAs='" & ("" & ComboBox2.Value).Replace("'", "''") & "'"
+        DrpInvoiceType.Enabled = BsInvoiceTypes.Count > 0
     End Sub
 End Class

@@ -78,4 +78,22 @@ Partial Public Class JobWizard
     ''' </summary>
     Private SageProgramType As SageSDOObjects.Sage.ProgramType
 
+    ''' <summary>
+    ''' Opens the wizard on a job already in AppDataSet. The wizard edits AppDataSet itself, so
+    ''' Form1 saves its tables when the wizard returns OK and rolls them back otherwise.
+    ''' </summary>
+    Public Sub New(ByVal JobID As Integer)
+        Me.JobID = JobID
+        InitializeComponent()
+        DataDataSet = AppDataSet
+        JobRecord = New DataView(AppDataSet.Jobs, "JobID=" & JobID, "", DataViewRowState.CurrentRows)
+        JobsBindingSource.DataSource = JobRecord
+        ' Mono clears a DataView's RowFilter when the view is handed to a BindingSource, so the
+        ' filter is set again through the BindingSource.
+        JobsBindingSource.Filter = "JobID=" & JobID
+        Job = CType(JobRecord(0).Row, DataDataSet.JobsRow)
+        FieldMappingsBindingSource.DataSource = AppDataSet.FieldMappings
+        FieldMappingsBindingSource.Filter = "JobID=" & JobID
+    End Sub
+
 End Class
