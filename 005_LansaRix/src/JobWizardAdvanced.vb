@@ -4,6 +4,8 @@ Partial Public Class JobWizardAdvanced
 
 #Region " Windows Form Designer generated code "
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents CheckBox3 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents UltraToolTipManager1 As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
     Friend WithEvents Button1 As Infragistics.Win.Misc.UltraButton
