@@ -639,7 +639,6 @@ Partial Class EditOrder
         '
         Me.OrderItemsBindingSource.DataMember = "OrderItems"
         Me.OrderItemsBindingSource.DataSource = Me.DataDataSet
-        Me.OrderItemsBindingSource.Sort = "SortOrder"
         '
         'DataDataSet
         '
@@ -2472,6 +2471,8 @@ Partial Class EditOrder
         CType(Me.UltraGrid1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OrderItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted once its data set is initialised: Mono's BindingSource refuses a Sort before.
+        Me.OrderItemsBindingSource.Sort = "SortOrder"
         CType(Me.GroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
