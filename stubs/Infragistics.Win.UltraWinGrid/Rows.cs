@@ -20,7 +20,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal IList List;
         List<UltraGridRow> rows = new List<UltraGridRow>();
         Dictionary<object, UltraGridRow> byKey = new Dictionary<object, UltraGridRow>();
-        bool dirty = true;
+        bool dirty = true, all = true;
 
         internal RowsCollection(UltraGridBase grid, UltraGridBand band, UltraGridRow parent, IList list)
         {
@@ -33,11 +33,12 @@ namespace Infragistics.Win.UltraWinGrid
             if (List is IBindingList old) old.ListChanged -= ListChanged;
             List = list;
             if (list is IBindingList bindingList) bindingList.ListChanged += ListChanged;
-            dirty = true;
+            dirty = all = true;
         }
 
         void ListChanged(object sender, ListChangedEventArgs e)
         {
+            if (grid.IsDisposed) { SetList(null); return; }
             if (e.ListChangedType == ListChangedType.ItemChanged && !dirty && e.NewIndex >= 0 && e.NewIndex < List.Count)
             {
                 if (byKey.TryGetValue(KeyOf(List[e.NewIndex]), out var row)) grid.Initialize(row, true);
@@ -47,32 +48,38 @@ namespace Infragistics.Win.UltraWinGrid
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted
                 || e.ListChangedType == ListChangedType.PropertyDescriptorChanged || (e.ListChangedType == ListChangedType.Reset && parent == null))
                 grid.SchemaChanged();
+            all |= e.ListChangedType == ListChangedType.Reset;
             dirty = true;
             grid.ViewChanged();
         }
 
         static object KeyOf(object item) => item is DataRowView view ? view.Row : item;
 
-        /// <summary>Brings the rows in step with the list, keeping the row of each item it had, and raises InitializeRow for each.</summary>
+        /// <summary>Brings the rows in step with the list, keeping the row of each item it had. InitializeRow is raised
+        /// for each row after a bind or reset, else for the new rows.</summary>
         internal List<UltraGridRow> Ensure()
         {
             if (!dirty) return rows;
             dirty = false;
             var keys = new Dictionary<object, UltraGridRow>();
             var fresh = new List<UltraGridRow>();
+            var created = new HashSet<UltraGridRow>();
             if (List != null)
                 foreach (var item in List)
                 {
                     var key = KeyOf(item);
                     if (keys.ContainsKey(key)) continue;
-                    if (!byKey.TryGetValue(key, out var row)) row = new UltraGridRow(grid, Band, parent);
+                    if (!byKey.TryGetValue(key, out var row)) created.Add(row = new UltraGridRow(grid, Band, parent));
                     row.ListObject = item;
                     keys[key] = row;
                     fresh.Add(row);
                 }
             byKey = keys;
-            rows = Band.Order(fresh).OrderBy(r => !r.Fixed).ToList();
-            foreach (var row in rows) grid.Initialize(row, false);
+            rows = fresh;
+            Reorder();
+            var initialize = all ? rows : rows.Where(created.Contains).ToList();
+            all = false;
+            foreach (var row in initialize) grid.Initialize(row, false);
             return rows;
         }
 
@@ -148,7 +155,6 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal UltraGridChildBand(RowsCollection rows) { Rows = rows; }
         public RowsCollection Rows { get; }
-        public UltraGridBand Band => Rows.Band;
     }
 
     public class CellsCollection : IEnumerable<UltraGridCell>
@@ -156,7 +162,6 @@ namespace Infragistics.Win.UltraWinGrid
         readonly UltraGridRow row;
         internal CellsCollection(UltraGridRow row) { this.row = row; }
         public UltraGridCell this[string key] => this[row.Band.Columns[key]];
-        public UltraGridCell this[int index] => this[row.Band.Columns[index]];
         public UltraGridCell this[UltraGridColumn column]
         {
             get
@@ -165,7 +170,6 @@ namespace Infragistics.Win.UltraWinGrid
                 return cell;
             }
         }
-        public int Count => row.Band.Columns.Count(c => !c.IsChapter);
         public IEnumerator<UltraGridCell> GetEnumerator() => row.Band.Columns.Where(c => !c.IsChapter).Select(c => this[c]).ToList().GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
@@ -182,9 +186,8 @@ namespace Infragistics.Win.UltraWinGrid
         public object Value { get => Row[Column]; set => Row[Column] = value; }
         public Appearance Appearance => appearance ??= new Appearance();
         internal Appearance AppearanceIfSet => appearance;
-        public ColumnStyle Style { get => style != ColumnStyle.Default ? style : Column.Style; set { style = value; Column.Band.Layout?.Grid.ColumnsChanged(); } }
-        public IValueList ValueList { get => valueList ?? Column.ValueList; set { valueList = value; Column.Band.Layout?.Grid.ColumnsChanged(); } }
-        internal bool OwnValueList => valueList != null;
+        public ColumnStyle Style { get => style != ColumnStyle.Default ? style : Column.Style; set { style = value; Column.Band.Layout?.Grid.ViewChanged(); } }
+        public IValueList ValueList { get => valueList ?? Column.ValueList; set { valueList = value; Column.Band.Layout?.Grid.ViewChanged(); } }
         public Activation Activation { get => activation ?? Column.CellActivation; set => activation = value; }
 
         /// <summary>The cell's value as shown: a value list's display text, or the value in the column's format.</summary>
@@ -220,9 +223,8 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class InitializeRowEventArgs : EventArgs
     {
-        internal InitializeRowEventArgs(UltraGridRow row, bool reinitialize) { Row = row; ReInitialize = reinitialize; }
+        internal InitializeRowEventArgs(UltraGridRow row) { Row = row; }
         public UltraGridRow Row { get; }
-        public bool ReInitialize { get; }
     }
 
     public class CellEventArgs : EventArgs
