@@ -86,11 +86,15 @@ Partial Public Class EditOrder
         OrderItemsDV = New DataView(DataDataSet.OrderItems, "OrderID='" & OrderID.ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
         OrdersDV = New DataView(DataDataSet.Orders, "OrderID='" & OrderID.ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
         UltraGrid1.DataSource = OrderItemsDV
+        ' Each binding source takes its view's filter first: Mono's BindingSource otherwise sets
+        ' the view's RowFilter to its own empty one, and the view then shows every row.
+        OrdersSource1.Filter = OrdersDV.RowFilter
         OrdersSource1.DataSource = OrdersDV
         ' Everything after this relies on OrdersDV(0). With no match, the form closes and Load
         ' exits before FullOrder is filled.
         If OrdersDV.Count > 0 Then
             CustomersDV = New DataView(DataDataSet.Customers, "CustomerID='" & OrdersDV(0).Item("CustomerID").ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
+            CustomersSource.Filter = CustomersDV.RowFilter
             CustomersSource.DataSource = CustomersDV
         Else
             MsgBox("No Order found to edit")
@@ -106,10 +110,12 @@ Partial Public Class EditOrder
 
         CustomFieldsCustomersDV = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & AppTableType.Customers, "", DataViewRowState.CurrentRows)
 
+        CustomFieldsCustomersSource.Filter = CustomFieldsCustomersDV.RowFilter
         CustomFieldsCustomersSource.DataSource = CustomFieldsCustomersDV
 
         CustomFieldsOrdersDV = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & AppTableType.Orders, "", DataViewRowState.CurrentRows)
 
+        CustomFieldsOrdersSource.Filter = CustomFieldsOrdersDV.RowFilter
         CustomFieldsOrdersSource.DataSource = CustomFieldsOrdersDV
 
 
@@ -133,6 +139,7 @@ Partial Public Class EditOrder
             ' binding follows any edit to that ID. A row whose CustomerID changed would drop out
             ' of the old filter.
             CustomersDV = New DataView(DataDataSet.Customers, "CustomerID='" & OrdersDV(0).Item("CustomerID").ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
+            CustomersSource.Filter = CustomersDV.RowFilter
             CustomersSource.DataSource = CustomersDV
             Exit Sub
         End Try
@@ -149,6 +156,7 @@ Partial Public Class EditOrder
             ' This is the same rebuild as in the failed-EndEdit path, done before showing the
             ' errors so the form stays bound to the order's current customer.
             CustomersDV = New DataView(DataDataSet.Customers, "CustomerID='" & OrdersDV(0).Item("CustomerID").ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
+            CustomersSource.Filter = CustomersDV.RowFilter
             CustomersSource.DataSource = CustomersDV
             Dim errorsform As New ErrorViewer
             errorsform.Text = "Validation Failed"

@@ -5,6 +5,9 @@ Partial Public Class JobWizardAdvanced
     Private Sub JobWizardAdvanced_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DataDataSet = AppDataSet
+        ' Each binding source takes its view's filter first: Mono's BindingSource otherwise sets
+        ' the view's RowFilter to its own empty one, and the view then shows every row.
+        JobsBindingSource.Filter = JobRecord.RowFilter
         JobsBindingSource.DataSource = JobRecord
         ' This assumes a Jobs row exists for JobID; an empty result makes the (0) index throw.
         Job = AppDataSet.Jobs.Select("JobID=" & JobID)(0)
@@ -54,12 +57,16 @@ Partial Public Class JobWizardAdvanced
             Me.Text &= ": Sage Data Version " & SageVersion
 
             'configure custom field data grids
+            CustomerBindingSource.Filter = "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer
             CustomerBindingSource.DataSource = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, _
                                                       "", DataViewRowState.CurrentRows)
+            OrdersBindingSource.Filter = "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Order
             OrdersBindingSource.DataSource = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Order, _
                                                      "", DataViewRowState.CurrentRows)
+            OrderItemsBindingSource.Filter = "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.OrderItem
             OrderItemsBindingSource.DataSource = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.OrderItem, _
                                                      "", DataViewRowState.CurrentRows)
+            ProductsBindingSource.Filter = "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Product
             ProductsBindingSource.DataSource = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Product, _
                                                     "", DataViewRowState.CurrentRows)
 
@@ -90,6 +97,7 @@ Partial Public Class JobWizardAdvanced
             LblCustomFieldWarning.Visible = True
         End If
 
+        CustomerMatchFieldsBindingSource.Filter = "JobID=" & JobID
         CustomerMatchFieldsBindingSource.DataSource = New DataView(DataDataSet.CustomerMatchFields, "JobID=" & JobID, "", DataViewRowState.CurrentRows)
         'rule value list - used for custom fields as well as sage fields
         Dim RuleFieldValueList As Infragistics.Win.ValueList
@@ -235,6 +243,7 @@ Partial Public Class JobWizardAdvanced
         'set up default field/value info in grid
 
         Dim Defaults As New DataView(AppDataSet.DefaultValues, "JobID=" & JobID, "", DataViewRowState.CurrentRows)
+        BsDefaultValues.Filter = Defaults.RowFilter
         BsDefaultValues.DataSource = Defaults
 
         'remove customerid and orderid from lists, they will almost certainly be overridden when importing from another order system
