@@ -53,7 +53,7 @@ Public Class AdvancedOptionsAndEditOrderTests
         Dim CsvFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
         File.WriteAllText(Path.Combine(CsvFolder, "orders.csv"), "Ref,Buyer,Town" & vbCrLf & "1001,Ann Smith,Leeds" & vbCrLf)
 
-        Using Advanced As New JobWizardAdvanced(New DataView(AppDataSet.Jobs), 21, SageSDOObjects.Sage.ProgramType.Accounts)
+        Using Advanced As New JobWizardAdvanced(New DataView(AppDataSet.Jobs, "JobID=" & Job.JobID, "", DataViewRowState.CurrentRows), 21, SageSDOObjects.Sage.ProgramType.Accounts)
             Advanced.Show()
             Advanced.GridCustomerSoiFields.Rows(0).ChildBands(0).Rows.First(Function(Row) Row.Cells("Name").Text = "CountryCode").Cells("DefaultValue").Value = "GB"
 
