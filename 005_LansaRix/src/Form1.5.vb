@@ -86,10 +86,8 @@ Partial Public Class Form1
                     Dim jobnodes = (From nodes As Infragistics.Win.UltraWinTree.UltraTreeNode In ofrm.UltraTree1.Nodes Where nodes.CheckedState = CheckState.Checked)
                     If jobnodes.Count > 0 Then
 
-                        ''First Delete the selected jobs which already exist - to avoid error checks later along the line.
-
-                        ''problem is jobs may already be loaded in the jobs data, which must be cleared before loading other tables....only want to delete where jobid matches
-                        Dim existingjobs = (From j1 As DataDataSet.JobsRow In ds2.Jobs Where (From nodes As Infragistics.Win.UltraWinTree.UltraTreeNode In jobnodes Where CInt(nodes.Tag.ToString) = j1.JobID).Count > 0).ToList
+                        ''First Delete the jobs that were not selected, so only the selected jobs are restored.
+                        Dim existingjobs = (From j1 As DataDataSet.JobsRow In ds2.Jobs Where (From nodes As Infragistics.Win.UltraWinTree.UltraTreeNode In jobnodes Where CInt(nodes.Tag.ToString) = j1.JobID).Count = 0).ToList
                         ' existingjobs is materialised with ToList first, so deleting rows does
                         ' not change the collection being enumerated. Each node's Tag must hold a
                         ' numeric job id, or CInt throws.
@@ -343,6 +341,10 @@ Partial Public Class Form1
 
 
     Private Sub ShowHistoryReports()
+        Dim NewForm As New Reports()
+        NewForm.ShowDialog(Me)
+        NewForm.Close()
+        NewForm.Dispose()
     End Sub
 
 #End Region

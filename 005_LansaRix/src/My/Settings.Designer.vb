@@ -324,5 +324,14 @@ Namespace My
                 Return CType(Me("OrderImporter_SubscriptionService_WebService"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18080/liveupdate/CheckForUpdates")>  _
+        Public ReadOnly Property LiveUpdateURL() As String
+            Get
+                Return CType(Me("LiveUpdateURL"), String)
+            End Get
+        End Property
     End Class
 End Namespace
