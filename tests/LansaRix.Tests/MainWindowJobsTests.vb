@@ -1,0 +1,108 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports LansaRix
+Imports Xunit
+
+''' <summary>
+''' The main window's other jobs: backup and restore, the password check and the history report.
+''' </summary>
+Public Class MainWindowJobsTests
+
+    ''' <summary>
+    ''' Presses the default button of each modal dialog that opens while Job runs, after Answer
+    ''' has had its say on it.
+    ''' </summary>
+    Private Shared Sub AnsweringDialogs(ByVal Job As Action, ByVal Answer As Action(Of Form))
+        Using Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler Answerer.Tick, Sub()
+                                          For Each Dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                                              Answer(Dialog)
+                                              Dialog.AcceptButton.PerformClick()
+                                          Next
+                                      End Sub
+            Answerer.Start()
+            Job()
+        End Using
+    End Sub
+
+    Private Shared Function AddJob(ByVal Name As String) As DataDataSet.JobsRow
+        Dim Job = AppDataSet.Jobs.NewJobsRow
+        Job.JobName = Name
+        AppDataSet.Jobs.AddJobsRow(Job)
+        Dim Order = AppDataSet.Orders.NewOrdersRow
+        Order("JobID") = Job.JobID
+        Order("OrderID") = Name & "-1"
+        Order("CustomerID") = "C1"
+        AppDataSet.Orders.AddOrdersRow(Order)
+        Return Job
+    End Function
+
+    <Fact>
+    Public Sub BackupThenRestoreKeepsTheChosenJobs()
+        Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "lansarix" & Guid.NewGuid.ToString("N"))).FullName
+        Global.LansaRix.My.MySettings.Default.DataFilePath = Path.Combine(Folder, "OrderImporter.xml")
+        AppDataSet.Clear()
+        AddJob("North")
+        AddJob("South")
+        AddJob("West")
+        AppDataSet.AcceptChanges()
+
+        Dim Main As New Form1
+        Main.SaveFileDialogBackup.InitialDirectory = Folder
+        Dim Run = Sub(Name As String) GetType(Form1).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, Nothing)
+        ' The backup leaves West out; the restore, into an empty data file, takes all it finds.
+        AnsweringDialogs(Sub() Run("Backup"), Sub(Dialog)
+                                                  If TypeOf Dialog Is BackupOptions Then CType(Dialog, BackupOptions).UltraTree1.Nodes.Cast(Of Infragistics.Win.UltraWinTree.UltraTreeNode).Single(Function(n) n.Text = "West").CheckedState = CheckState.Unchecked
+                                              End Sub)
+        AppDataSet.Clear()
+        Main.OpenFileDialogRestore.FileName = Main.SaveFileDialogBackup.FileName
+        AnsweringDialogs(Sub() Run("Restore"), Sub(Dialog)
+                                               End Sub)
+
+        Assert.Equal({"North", "South"}, AppDataSet.Jobs.Select(Function(j) j.JobName).OrderBy(Function(n) n).ToArray)
+        Assert.Equal({"North-1", "South-1"}, AppDataSet.Orders.Select(Function(o) o.OrderID).OrderBy(Function(n) n).ToArray)
+        Assert.True(File.Exists(Global.LansaRix.My.MySettings.Default.DataFilePath))
+        Main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CheckLoginRefusesAWrongPassword()
+        Global.LansaRix.My.MySettings.Default.AdminPassword = "secret"
+        For Each Typed In {"wrong", "secret"}
+            Using Login As New CheckLogin
+                Login.Show()
+                Login.TxtPassword.Text = Typed
+                Login.OK_Button.PerformClick()
+                Assert.Equal(Typed = "secret", Login.DialogResult = DialogResult.OK)
+            End Using
+        Next
+        Global.LansaRix.My.MySettings.Default.AdminPassword = ""
+    End Sub
+
+    <Fact>
+    Public Sub HistoryReportHoldsTheArchivedOrders()
+        AppDataSet.Clear()
+        Dim Job = AddJob("History")
+        ' The archive file of one day, as saving to Sage leaves it: "<JobID>-<yyyy-MM-dd>.xml".
+        Dim ArchiveFolder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\Archive")
+        Directory.CreateDirectory(ArchiveFolder)
+        Dim ArchiveFile = Path.Combine(ArchiveFolder, Job.JobID & "-" & Date.Today.ToString("yyyy-MM-dd") & ".xml")
+        Dim Archived As New DsArchive
+        Archived.Archive.AddArchiveRow("H-1", Job.JobID, Date.Now, "", "Ann", "Ann's Shop", Date.Today)
+        Archived.Archive.AddArchiveRow("H-2", Job.JobID, Date.Now, "", "Bob", "Bob's Shop", Date.Today)
+        Archived.WriteXml(ArchiveFile)
+        Try
+            Using Report As New Reports
+                Report.Show()
+                Report.Button1.PerformClick()
+                Dim Sources = Report.ReportViewer1.LocalReport.DataSources.ToDictionary(Function(s) s.Name, Function(s) CType(s.Value, BindingSource))
+                Assert.Equal({"H-1", "H-2"}, Sources("DataDataSet_OrdersArchive").Cast(Of DataRowView).Select(Function(r) CStr(r("OrderID"))).OrderBy(Function(n) n).ToArray)
+                Assert.Equal("History", CStr(Sources("DataDataSet_Jobs").Cast(Of DataRowView).Single()("JobName")))
+            End Using
+        Finally
+            File.Delete(ArchiveFile)
+        End Try
+    End Sub
+
+End Class
