@@ -33,7 +33,7 @@ namespace Infragistics.Win.UltraWinEditors
         protected override void InsertItem(int index, EditorButton item)
         {
             base.InsertItem(index, item);
-            var button = new Button { Text = item.Text, Dock = DockStyle.Right, Width = 22, Cursor = Cursors.Default, TabStop = false };
+            var button = new Label { Text = item.Text, Dock = DockStyle.Right, Width = 22, Cursor = Cursors.Default, BackColor = SystemColors.Control, BorderStyle = BorderStyle.FixedSingle, TextAlign = ContentAlignment.MiddleCenter };
             button.Click += (s, e) => owner.OnEditorButtonClick(new EditorButtonEventArgs(item));
             owner.Controls.Add(button);
         }
@@ -76,6 +76,7 @@ namespace Infragistics.Win.UltraWinEditors
     public class UltraComboEditor : ComboBox, ISupportInitialize
     {
         ValueListSortStyle sortStyle;
+        object wanted;
         public UltraComboEditor()
         {
             Items = new ValueListItemsCollection();
@@ -106,7 +107,7 @@ namespace Infragistics.Win.UltraWinEditors
         {
             get
             {
-                if (DataSource != null && SelectedIndex >= 0) return SelectedValue;
+                if (DataSource != null && SelectedIndex >= 0) return string.IsNullOrEmpty(ValueMember) ? Text : SelectedValue;
                 var item = SelectedItem as ValueListItem;
                 if (item != null) return item.DataValue;
                 return base.DropDownStyle == ComboBoxStyle.DropDownList || Text.Length == 0 ? null : Text;
@@ -114,9 +115,13 @@ namespace Infragistics.Win.UltraWinEditors
             set
             {
                 if (value == DBNull.Value) value = null;
+                wanted = value;
                 if (DataSource != null)
                 {
-                    if (value == null) SelectedIndex = -1; else SelectedValue = value;
+                    if (value == null) SelectedIndex = -1;
+                    else if (!string.IsNullOrEmpty(ValueMember)) SelectedValue = value;
+                    else SelectedIndex = FindStringExact(Convert.ToString(value));
+                    if (SelectedIndex < 0 && value != null && base.DropDownStyle != ComboBoxStyle.DropDownList) Text = Convert.ToString(value);
                     return;
                 }
                 var item = base.Items.Cast<ValueListItem>().FirstOrDefault(i => Equals(i.DataValue, value) || (value != null && Convert.ToString(i.DataValue) == Convert.ToString(value)));
@@ -125,6 +130,9 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
+        /// <summary>A value set before the list (or its value member) arrives is chosen once it does.</summary>
+        protected override void OnDataSourceChanged(EventArgs e) { base.OnDataSourceChanged(e); if (wanted != null) Value = wanted; }
+        protected override void OnValueMemberChanged(EventArgs e) { base.OnValueMemberChanged(e); if (wanted != null && DataSource != null) Value = wanted; }
         protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); ValueChanged?.Invoke(this, e); }
         protected override void OnTextChanged(EventArgs e)
         {
