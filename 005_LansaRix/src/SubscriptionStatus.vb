@@ -20,7 +20,7 @@ Public Class SubscriptionStatus
     End Sub
 
     Private Sub BtnRenew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRenew.Click
-        Process.Start("http://www.vendor-site.example/products.aspx?SerialNo=" & MainModule.Applicense.License.SerialNumber)
+        Process.Start("http://www.vendor-site.example/products.aspx?SerialNo=" & Applicense.License.SerialNumber)
     End Sub
 
 End Class

@@ -7,7 +7,7 @@ Public Class TransferLicense
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim ResultText As String = ""
         Cursor = Cursors.WaitCursor
-        Dim Deactivated As Boolean = MainModule.Applicense.License.Deactivate(ResultText)
+        Dim Deactivated As Boolean = Applicense.License.Deactivate(ResultText)
         Cursor = Cursors.Default
         LabelResult.Text = ResultText
         If Deactivated Then

@@ -31,44 +31,41 @@ Public Class MainWindowJobsTests
         Job.JobName = Name
         AppDataSet.Jobs.AddJobsRow(Job)
         Dim Order = AppDataSet.Orders.NewOrdersRow
-        Order("JobID") = Job.JobID
-        Order("OrderID") = Name & "-1"
-        Order("CustomerID") = "C1"
+        Order.JobID = Job.JobID
+        Order.OrderID = Name & "-1"
+        Order.CustomerID = "C1"
         AppDataSet.Orders.AddOrdersRow(Order)
         Return Job
     End Function
 
     <Fact>
     Public Sub BackupThenRestoreKeepsTheChosenJobs()
-        Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "lansarix" & Guid.NewGuid.ToString("N"))).FullName
-        Global.LansaRix.My.MySettings.Default.DataFilePath = Path.Combine(Folder, "OrderImporter.xml")
-        AppDataSet.Clear()
+        StartTests.UseNewDataFile()
         AddJob("North")
         AddJob("South")
         AddJob("West")
-        AppDataSet.AcceptChanges()
 
         Dim Main As New Form1
-        Main.SaveFileDialogBackup.InitialDirectory = Folder
+        Main.SaveFileDialogBackup.InitialDirectory = Directory.CreateDirectory(Path.GetDirectoryName(LansaRix.My.MySettings.Default.DataFilePath)).FullName
         Dim Run = Sub(Name As String) GetType(Form1).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, Nothing)
         ' The backup leaves West out; the restore, into an empty data file, takes all it finds.
         AnsweringDialogs(Sub() Run("Backup"), Sub(Dialog)
                                                   If TypeOf Dialog Is BackupOptions Then CType(Dialog, BackupOptions).UltraTree1.Nodes.Cast(Of Infragistics.Win.UltraWinTree.UltraTreeNode).Single(Function(n) n.Text = "West").CheckedState = CheckState.Unchecked
                                               End Sub)
-        AppDataSet.Clear()
+        StartTests.UseNewDataFile()
         Main.OpenFileDialogRestore.FileName = Main.SaveFileDialogBackup.FileName
         AnsweringDialogs(Sub() Run("Restore"), Sub(Dialog)
                                                End Sub)
 
         Assert.Equal({"North", "South"}, AppDataSet.Jobs.Select(Function(j) j.JobName).OrderBy(Function(n) n).ToArray)
         Assert.Equal({"North-1", "South-1"}, AppDataSet.Orders.Select(Function(o) o.OrderID).OrderBy(Function(n) n).ToArray)
-        Assert.True(File.Exists(Global.LansaRix.My.MySettings.Default.DataFilePath))
+        Assert.True(File.Exists(LansaRix.My.MySettings.Default.DataFilePath))
         Main.Dispose()
     End Sub
 
     <Fact>
     Public Sub CheckLoginRefusesAWrongPassword()
-        Global.LansaRix.My.MySettings.Default.AdminPassword = "secret"
+        LansaRix.My.MySettings.Default.AdminPassword = "secret"
         For Each Typed In {"wrong", "secret"}
             Using Login As New CheckLogin
                 Login.Show()
@@ -77,24 +74,27 @@ Public Class MainWindowJobsTests
                 Assert.Equal(Typed = "secret", Login.DialogResult = DialogResult.OK)
             End Using
         Next
-        Global.LansaRix.My.MySettings.Default.AdminPassword = ""
+        LansaRix.My.MySettings.Default.AdminPassword = ""
     End Sub
 
     <Fact>
     Public Sub HistoryReportHoldsTheArchivedOrders()
-        AppDataSet.Clear()
+        StartTests.UseNewDataFile()
         Dim Job = AddJob("History")
-        ' The archive file of one day, as saving to Sage leaves it: "<JobID>-<yyyy-MM-dd>.xml".
-        Dim ArchiveFolder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\Archive")
-        Directory.CreateDirectory(ArchiveFolder)
-        Dim ArchiveFile = Path.Combine(ArchiveFolder, Job.JobID & "-" & Date.Today.ToString("yyyy-MM-dd") & ".xml")
+        ' The job's history file of one day, named as saving to Sage names it; a day long past, so
+        ' that no other history file falls in the report's dates.
+        Dim Day As New Date(2001, 2, 3)
+        Dim ArchiveFolder = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\Archive")).FullName
+        Dim ArchiveFile = Path.Combine(ArchiveFolder, Job.JobID & "-" & Day.ToShortDateString.Replace("/", "-") & ".xml")
         Dim Archived As New DsArchive
-        Archived.Archive.AddArchiveRow("H-1", Job.JobID, Date.Now, "", "Ann", "Ann's Shop", Date.Today)
-        Archived.Archive.AddArchiveRow("H-2", Job.JobID, Date.Now, "", "Bob", "Bob's Shop", Date.Today)
+        Archived.Archive.AddArchiveRow("H-1", Job.JobID, Day, "", "Ann", "Ann's Shop", Day)
+        Archived.Archive.AddArchiveRow("H-2", Job.JobID, Day, "", "Bob", "Bob's Shop", Day)
         Archived.WriteXml(ArchiveFile)
         Try
             Using Report As New Reports
                 Report.Show()
+                Report.DateStart.Value = Day
+                Report.DateEnd.Value = Day.AddDays(1).AddSeconds(-1)
                 Report.Button1.PerformClick()
                 Dim Sources = Report.ReportViewer1.LocalReport.DataSources.ToDictionary(Function(s) s.Name, Function(s) CType(s.Value, BindingSource))
                 Assert.Equal({"H-1", "H-2"}, Sources("DataDataSet_OrdersArchive").Cast(Of DataRowView).Select(Function(r) CStr(r("OrderID"))).OrderBy(Function(n) n).ToArray)
