@@ -9,10 +9,10 @@ Imports LansaRix
 Public Class StartTests
 
     ''' <summary>
-    ''' Points the program at a new, empty data file.
+    ''' Points the program at a new, empty data file, in a folder of its own.
     ''' </summary>
     Friend Shared Sub UseNewDataFile()
-        LansaRix.My.MySettings.Default.DataFilePath = Path.Combine(Path.GetTempPath(), "LansaRixTests", Guid.NewGuid().ToString() & ".xml")
+        LansaRix.My.MySettings.Default.DataFilePath = Path.Combine(Path.GetTempPath(), "LansaRixTests", Guid.NewGuid().ToString(), "OrderImporter.xml")
         MainModule.AppDataSet = New DataDataSet
     End Sub
 
