@@ -75,9 +75,10 @@ Partial Public Class Form1
                     TransferLicense()
                 End If
 
-                ' Application.Exit does not stop this handler, so Exit Sub is needed to skip the
-                ' rest of the form setup during a licence transfer.
-                Application.Exit()
+                ' The exit waits for the message loop: ending the application inside Load leaves
+                ' the start-up to show a disposed form. Exit Sub skips the rest of the form setup
+                ' during a licence transfer.
+                BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
                 Exit Sub
             Else
                 ' any other command line means the program was started by the task scheduler to import the data
@@ -162,9 +163,9 @@ Partial Public Class Form1
 
         If IsRunningTask Then
             ' A scheduled run retrieves the orders of the jobs named on its command line, as
-            ' Timer1_Tick does, then quits.
+            ' Timer1_Tick does, then quits once the message loop runs.
             RetrieveOrders()
-            Application.Exit()
+            BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
         End If
 
 

@@ -12,10 +12,6 @@ Namespace My
         Public Property CanConnectToSage As Boolean = True
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
-            If My.Settings.DataFilePath = "" Then
-                My.Settings.DataFilePath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\OrderImporter.xml")
-            End If
-
             LoadData()
             CheckData()
 

@@ -1,0 +1,17 @@
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+
+        ''' <summary>
+        ''' With no data file chosen, the data file sits in the user's local application data. This
+        ''' runs whenever the settings are loaded, so an upgrade or reload keeps it too.
+        ''' </summary>
+        Private Sub MySettings_SettingsLoaded(ByVal sender As Object, ByVal e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            If DataFilePath = "" Then
+                DataFilePath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "NorvaTor\Order Importer\OrderImporter.xml")
+            End If
+        End Sub
+
+    End Class
+
+End Namespace
