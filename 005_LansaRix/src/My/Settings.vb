@@ -12,6 +12,16 @@ Namespace My
             End If
         End Sub
 
+        ''' <summary>
+        ''' Mono saves a user setting that still holds its default value as blank, so each user
+        ''' setting is given its value again before a save.
+        ''' </summary>
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each Setting As System.Configuration.SettingsProperty In Properties
+                If Setting.Attributes(GetType(System.Configuration.UserScopedSettingAttribute)) IsNot Nothing Then Me(Setting.Name) = Me(Setting.Name)
+            Next
+        End Sub
+
     End Class
 
 End Namespace
