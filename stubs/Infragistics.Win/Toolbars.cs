@@ -252,7 +252,8 @@ namespace Infragistics.Win.UltraWinToolbars
                 else
                 {
                     item = onToolbar ? (ToolStripItem)new ToolStripButton() : new ToolStripMenuItem();
-                    item.Click += (s, e) => ToolClick?.Invoke(this, new ToolClickEventArgs(root));
+                    // The strip lets go of the mouse first, so a long ToolClick can still be cancelled with a click.
+                    item.Click += (s, e) => { if (item.Owner != null) item.Owner.Capture = false; ToolClick?.Invoke(this, new ToolClickEventArgs(root)); };
                 }
                 item.Tag = onToolbar;
                 List<ToolStripItem> list;
