@@ -42,9 +42,12 @@ Partial Public Class Form1
     End Class
 
     ''' <summary>
-    ''' Saves the unsaved orders of every enabled job. A cancel stops the jobs after it too.
+    ''' Saves the unsaved orders of every enabled job. A cancel stops the jobs after it too; one
+    ''' left over from an earlier task, which a job with nothing to save does not clear, is
+    ''' cleared first.
     ''' </summary>
     Public Sub SaveAllToSage()
+        Progress.Cancel = False
         For Each Job As DataDataSet.JobsRow In AppDataSet.Jobs.Where(Function(Rows) Rows.RowState <> DataRowState.Deleted AndAlso Rows.Enabled).ToList
             SaveToSage(Job)
             If Progress.Cancel Then Exit For

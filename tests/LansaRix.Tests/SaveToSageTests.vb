@@ -17,6 +17,17 @@ Public Class SaveToSageTests
         Return Folder
     End Function
 
+    Private Shared Sub AddCustomer(ByVal Job As DataDataSet.JobsRow)
+        Dim Customer As DataDataSet.CustomersRow = AppDataSet.Customers.NewCustomersRow
+        Customer.JobID = Job.JobID
+        Customer.CustomerID = "WEB001"
+        Customer.ContactName = "Ann Smith"
+        Customer.CompanyName = "Smith Retail"
+        Customer.Address1 = "1 Mill Lane"
+        Customer.Town = "York"
+        AppDataSet.Customers.AddCustomersRow(Customer)
+    End Sub
+
     Private Shared Sub AddOrder(ByVal Job As DataDataSet.JobsRow, ByVal OrderID As String, ByVal ParamArray Items()() As String)
         Dim Order As DataDataSet.OrdersRow = AppDataSet.Orders.NewOrdersRow
         Order.JobID = Job.JobID
@@ -51,14 +62,7 @@ Public Class SaveToSageTests
         Job.SagePassword = ""
         Job.InsertAs = "Sales Order (SOP)"
         AppDataSet.Jobs.AddJobsRow(Job)
-        Dim Customer As DataDataSet.CustomersRow = AppDataSet.Customers.NewCustomersRow
-        Customer.JobID = Job.JobID
-        Customer.CustomerID = "WEB001"
-        Customer.ContactName = "Ann Smith"
-        Customer.CompanyName = "Smith Retail"
-        Customer.Address1 = "1 Mill Lane"
-        Customer.Town = "York"
-        AppDataSet.Customers.AddCustomersRow(Customer)
+        AddCustomer(Job)
         Dim Run As String = Guid.NewGuid.ToString("N").Substring(0, 8)
         AddOrder(Job, Run & "-1", {"WIDGET-01", "3", "4.99"}, {"GADGET-01", "1", "19.99"})
         AddOrder(Job, Run & "-2", {"WIDGET-01", "1", "4.99"})
@@ -117,6 +121,25 @@ Public Class SaveToSageTests
             Archive.ReadXml(FileName)
         Next
         Assert.Equal({Run & "-1", Run & "-2"}, Archive.Archive.Cast(Of DsArchive.ArchiveRow).Select(Function(Row) Row.OrderID).Where(Function(ID) ID.StartsWith(Run)).OrderBy(Function(ID) ID).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAllIsNotStoppedByACancelOfAnEarlierTask()
+        StartTests.UseNewDataFile()
+        StartTests.StartProgram()
+        ' The start's Demo Job comes first with nothing to save; this job simulates its saves.
+        Dim Job As DataDataSet.JobsRow = AppDataSet.Jobs.NewJobsRow
+        Job.JobName = "Simulated"
+        Job.SimulateSaveToSage = True
+        AppDataSet.Jobs.AddJobsRow(Job)
+        AddCustomer(Job)
+        AddOrder(Job, "1", {"WIDGET-01", "1", "4.99"})
+
+        Progress.Cancel = True
+        Using Main As New Form1
+            Main.SaveAllToSage()
+        End Using
+        Assert.True(AppDataSet.Orders.Single(Function(Order) Order.JobID = Job.JobID).SavedToSage)
     End Sub
 
 End Class
