@@ -947,7 +947,7 @@ Partial Class Form1
         MnuTools1.SharedPropsInternal.Caption = "Tools"
         MnuErrorLog.InstanceProps.IsFirstInGroup = True
         BtnPreferences.InstanceProps.IsFirstInGroup = True
-        MnuTools1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuScheduling, MnuErrorLog, BtnPreferences, BtnEditSageFields})
+        MnuTools1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuScheduling, MnuErrorLog, BtnPreferences, BtnEditSageFields, MenuHistory})
         MenuHelp1.SharedPropsInternal.Caption = "Help"
         BtnTransferLicense.InstanceProps.IsFirstInGroup = True
         MenuHelp1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuHelpContents, BtnSampleFiles, BtnWebsite, BtnTransferLicense, MnuHelpAbout})
@@ -1004,7 +1004,7 @@ Partial Class Form1
         JobsCntxMnu1.SharedPropsInternal.Caption = "Job"
         BtnExportJob1.InstanceProps.IsFirstInGroup = True
         BtnDeleteJob1.InstanceProps.IsFirstInGroup = True
-        JobsCntxMnu1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuEditJob1, BtnExportJob1, BtnImportJob1, BtnDeleteJob1})
+        JobsCntxMnu1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuEditJob1, BtnExportJob1, BtnImportJob1, BtnDeleteJob1, JobsHistory})
         OrdersCntxMnu.SharedPropsInternal.Caption = "Orders"
         BtnOrdersImport1.InstanceProps.IsFirstInGroup = True
         OrdersCntxMnu.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {BtnOrdersRetrieveOrders, BtnOrdersSaveToSage, BtnOrdersClearSavedOrders, BtnOrdersImport1})
