@@ -714,7 +714,10 @@ Partial Public Class JobWizard
 
     Private Sub LstSageCompanys_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstSageCompanys.ValueChanged
         If LstSageCompanys.Value IsNot Nothing AndAlso LstSageCompanys.Text <> "" Then
-            TxtSagePath.Text = LstSageCompanys.Value.ToString
+            ' The company's path goes into the row, and the program folder shown is written to it
+            ' first: a change to the row shows the row again in every bound box.
+            SagePath.DataBindings("Text").WriteValue()
+            Job.SageAccDataPath = LstSageCompanys.Value.ToString
             Job.SageCompany = LstSageCompanys.Text
         End If
     End Sub
@@ -722,7 +725,7 @@ Partial Public Class JobWizard
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' A company folder outside the Sage program folder.
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            TxtSagePath.Text = FolderBrowserDialog1.SelectedPath.ToLower
+            Job.SageAccDataPath = FolderBrowserDialog1.SelectedPath.ToLower
             Job.SageCompany = SageSDOObjects.[Shared].GetCompanyName(FolderBrowserDialog1.SelectedPath, True)
         End If
     End Sub
