@@ -203,8 +203,9 @@ Partial Public Class JobWizard
 
 
     Private Sub GridImportSource_AfterRowActivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridImportSource.AfterRowActivate
-        ' This assumes an active row exists whenever the event fires.
-        TxtImportSource.Text = GridImportSource.ActiveRow.Cells("ImportSource").Text
+        ' This assumes an active row exists whenever the event fires. The source goes into the
+        ' row, which shows it in TxtImportSource: text set in that box alone never reaches the row.
+        Job.ImportSource = GridImportSource.ActiveRow.Cells("ImportSource").Text
     End Sub
 
     Private Sub ImportSource_ShowFromNext(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportSource.ShowFromNext
