@@ -45,6 +45,7 @@ Partial Class ErrorViewer
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox1.Size = New System.Drawing.Size(444, 271)
         Me.TextBox1.TabIndex = 0
         Me.TextBox1.WordWrap = False
         '

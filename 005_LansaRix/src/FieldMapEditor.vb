@@ -53,6 +53,9 @@ Public Class FieldMapEditor
             If Mapped.Length > 0 Then DbField = Mapped(0)("DbField").ToString
             GridFields.Rows.Add(F.SoiModule, F.Name, [Enum].GetName(GetType(TableID), F.SoiModule) & ": " & F.Description, DbField)
         Next
+        ' Mono moves the current cell while the rows are added: the columns offered are those of the
+        ' current row's table once all rows are in.
+        GridFields_CurrentCellChanged(GridFields, e)
     End Sub
 
     ''' <summary>
