@@ -82,4 +82,28 @@ Public Class JobWizardTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheSourceAndSageCompanyChosenInTheirListsReachTheJob()
+        Dim Job As DataDataSet.JobsRow = NewJob("HTTP")
+        Using Wizard As New JobWizard(Job.JobID)
+            Wizard.Show()
+            Assert.Equal("ImportSource", PageAfter(Wizard, "next"))
+            Dim Grid = CType(Find(Wizard, "GridImportSource"), Infragistics.Win.UltraWinGrid.UltraGrid)
+            Grid.Rows.First(Function(Row) Row.Cells("ImportSource").Text = "FLATFILE").Activate()
+            Assert.Equal("FLATFILE", Job.ImportSource)
+            Assert.Equal("FlatFiles", PageAfter(Wizard, "next"))
+            Find(Wizard, "TxtExcelDir").Text = IO.Path.GetTempPath()
+            Assert.Equal("WizardPage2", PageAfter(Wizard, "next"))
+            Assert.Equal("Sage1", PageAfter(Wizard, "next"))
+
+            Find(Wizard, "SagePath").Text = "/sage"
+            Dim Companies = CType(Find(Wizard, "LstSageCompanys"), Infragistics.Win.UltraWinEditors.UltraComboEditor)
+            Companies.Items.Add("/sage/company", "Company Ltd")
+            Companies.Value = "/sage/company"
+            Assert.Equal("/sage/company", Job.SageAccDataPath)
+            Assert.Equal("/sage", Job.SagePath)
+            Assert.Equal("FLATFILE", Job.ImportSource)
+        End Using
+    End Sub
+
 End Class
