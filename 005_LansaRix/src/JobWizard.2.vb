@@ -203,8 +203,9 @@ Partial Public Class JobWizard
 
 
     Private Sub GridImportSource_AfterRowActivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridImportSource.AfterRowActivate
-        ' This assumes an active row exists whenever the event fires.
-        TxtImportSource.Text = GridImportSource.ActiveRow.Cells("ImportSource").Text
+        ' This assumes an active row exists whenever the event fires. The source goes into the
+        ' row, which shows it in TxtImportSource: text set in that box alone never reaches the row.
+        Job.ImportSource = GridImportSource.ActiveRow.Cells("ImportSource").Text
     End Sub
 
     Private Sub ImportSource_ShowFromNext(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportSource.ShowFromNext
@@ -714,7 +715,10 @@ Partial Public Class JobWizard
 
     Private Sub LstSageCompanys_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstSageCompanys.ValueChanged
         If LstSageCompanys.Value IsNot Nothing AndAlso LstSageCompanys.Text <> "" Then
-            TxtSagePath.Text = LstSageCompanys.Value.ToString
+            ' The company's path goes into the row, and the program folder shown is written to it
+            ' first: a change to the row shows the row again in every bound box.
+            SagePath.DataBindings("Text").WriteValue()
+            Job.SageAccDataPath = LstSageCompanys.Value.ToString
             Job.SageCompany = LstSageCompanys.Text
         End If
     End Sub
@@ -722,7 +726,7 @@ Partial Public Class JobWizard
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' A company folder outside the Sage program folder.
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            TxtSagePath.Text = FolderBrowserDialog1.SelectedPath.ToLower
+            Job.SageAccDataPath = FolderBrowserDialog1.SelectedPath.ToLower
             Job.SageCompany = SageSDOObjects.[Shared].GetCompanyName(FolderBrowserDialog1.SelectedPath, True)
         End If
     End Sub
