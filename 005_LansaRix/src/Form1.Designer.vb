@@ -1004,7 +1004,7 @@ Partial Class Form1
         JobsCntxMnu1.SharedPropsInternal.Caption = "Job"
         BtnExportJob1.InstanceProps.IsFirstInGroup = True
         BtnDeleteJob1.InstanceProps.IsFirstInGroup = True
-        JobsCntxMnu1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuEditJob1, BtnExportJob1, BtnImportJob1, BtnDeleteJob1, JobsHistory})
+        JobsCntxMnu1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {MnuEditJob1, BtnExportJob1, BtnImportJob1, BtnDeleteJob1, JobsHistory, JobsExport, BtnImportJob})
         OrdersCntxMnu.SharedPropsInternal.Caption = "Orders"
         BtnOrdersImport1.InstanceProps.IsFirstInGroup = True
         OrdersCntxMnu.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {BtnOrdersRetrieveOrders, BtnOrdersSaveToSage, BtnOrdersClearSavedOrders, BtnOrdersImport1})
