@@ -734,15 +734,20 @@ Partial Public Class JobWizard
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Tests the company and login against Sage, and keeps the data version and edition that
         ' the advanced options are offered for.
+        ' A folder holding no Sage data gives SageConnector no engine, and its calls throw.
         Dim oSage As New SageSDOObjects.Sage.SageConnector
         oSage.CompanyPath = TxtSagePath.Text
-        If oSage.IsValidUser(TxtSagePath.Text, TxtUserName.Text, TxtPassword.Text) Then
-            CurrentSageVersion = oSage.Version
-            SageProgramType = oSage.GetProgramType(CurrentSageVersion)
-            MsgBox("Connected to Sage data version " & CurrentSageVersion & ".", MsgBoxStyle.Information)
-        Else
-            MsgBox("Could not log in to this Sage company.", MsgBoxStyle.Exclamation)
-        End If
+        Try
+            If oSage.IsValidUser(TxtSagePath.Text, TxtUserName.Text, TxtPassword.Text) Then
+                CurrentSageVersion = oSage.Version
+                SageProgramType = oSage.GetProgramType(CurrentSageVersion)
+                MsgBox("Connected to Sage data version " & CurrentSageVersion & ".", MsgBoxStyle.Information)
+            Else
+                MsgBox("Could not log in to this Sage company.", MsgBoxStyle.Exclamation)
+            End If
+        Catch ex As Exception
+            MsgBox("Could not connect to Sage data in this folder: " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Sage1_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles Sage1.CloseFromNext
