@@ -1,6 +1,8 @@
 // Stands in for the maker's licence / subscription / update server, which can't be had.
 // A tiny HTTP server on 127.0.0.1 that always refuses: POST .../deactivate answers
-// {"Success":false,"ResultText":<reason>}; POST .../SubscriptionService.asmx answers a SOAP fault. Start: mono VendorServer.exe [port] (default 18080);
+// {"Success":false,"ResultText":<reason>}; POST .../SubscriptionService.asmx answers a SOAP fault;
+// GET .../CheckForUpdates answers the newest build it was given. Start: mono VendorServer.exe
+// [port] [newest build] (defaults 18080 and 1.0.0.0);
 // tests start it in-process with new Server(port).Start(). Further endpoints go into Routes,
 // keyed by HTTP method and the last segment of the path.
 using System;
@@ -17,6 +19,9 @@ namespace VendorServer
     {
         public const int DefaultPort = 18080;
 
+        // The build the update check answers as the newest one.
+        public static string NewestBuild = "1.0.0.0";
+
         // What a handler answers: the content type and the body.
         public class Reply
         {
@@ -30,6 +35,7 @@ namespace VendorServer
             {
                 { "POST deactivate", Deactivate },
                 { "POST SubscriptionService.asmx", GetExpiryDate },
+                { "GET CheckForUpdates", request => new Reply { ContentType = "text/plain", Body = NewestBuild } },
             };
 
         private readonly HttpListener listener = new HttpListener();
@@ -133,6 +139,7 @@ namespace VendorServer
         public static void Main(string[] args)
         {
             var port = args.Length > 0 ? int.Parse(args[0]) : DefaultPort;
+            if (args.Length > 1) NewestBuild = args[1];
             var server = new Server(port);
             server.Start();
             Console.WriteLine("VendorServer stand-in listening on http://127.0.0.1:" + port + "/");
