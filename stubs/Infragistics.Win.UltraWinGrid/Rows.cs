@@ -114,8 +114,17 @@ namespace Infragistics.Win.UltraWinGrid
         public Appearance Appearance => appearance ??= new Appearance();
         internal Appearance AppearanceIfSet => appearance;
 
-        /// <summary>The child bands of this row, one for each band whose parent is this row's band.</summary>
-        public ChildBandsCollection ChildBands => childBands ??= new ChildBandsCollection(grid, this);
+        /// <summary>The child bands of this row, one for each band whose parent is this row's band; their lists are
+        /// fetched again once the row's key to them changes, so a renamed order keeps its items.</summary>
+        public ChildBandsCollection ChildBands
+        {
+            get
+            {
+                if (childBands == null) childBands = new ChildBandsCollection(grid, this);
+                else childBands.Follow(this);
+                return childBands;
+            }
+        }
 
         public bool Selected { get => grid.IsSelected(this); set => grid.Select(this, value); }
         public void Activate() => grid.Activate(this);
@@ -142,10 +151,29 @@ namespace Infragistics.Win.UltraWinGrid
     public class ChildBandsCollection
     {
         readonly List<UltraGridChildBand> bands = new List<UltraGridChildBand>();
+        string key;
         internal ChildBandsCollection(UltraGridBase grid, UltraGridRow row)
         {
             foreach (var band in grid.DisplayLayout.Bands.Where(b => b.ParentIndex == row.Band.Index && b.Relation != null))
                 bands.Add(new UltraGridChildBand(new RowsCollection(grid, band, row, band.Relation.GetValue(row.ListObject) as IList)));
+            key = KeyOf(row);
+        }
+
+        /// <summary>The values of the row's parent columns in its relations to the child bands.</summary>
+        string KeyOf(UltraGridRow row)
+        {
+            if (!(row.ListObject is DataRowView view) || view.Row.RowState == DataRowState.Deleted || view.Row.RowState == DataRowState.Detached) return key;
+            var relations = view.Row.Table.ChildRelations;
+            return string.Join("\n", bands.Where(b => relations.Contains(b.Rows.Band.Key))
+                .SelectMany(b => relations[b.Rows.Band.Key].ParentColumns).Select(c => Convert.ToString(view.Row[c])));
+        }
+
+        internal void Follow(UltraGridRow row)
+        {
+            var now = KeyOf(row);
+            if (now == key) return;
+            key = now;
+            foreach (var band in bands) band.Rows.SetList(band.Rows.Band.Relation.GetValue(row.ListObject) as IList);
         }
         public int Count => bands.Count;
         public UltraGridChildBand this[int index] => bands[index];
