@@ -54,8 +54,6 @@ Partial Public Class JobWizardAdvanced
         ' The SageField choices below are filtered by SageVersion, so with version 0 the
         ' custom-field tabs stay disabled and the warning shows instead.
         If SageVersion > 0 Then
-            Me.Text &= ": Sage Data Version " & SageVersion
-
             'configure custom field data grids
             CustomerBindingSource.Filter = "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer
             CustomerBindingSource.DataSource = New DataView(DataDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, _
