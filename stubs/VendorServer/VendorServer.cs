@@ -30,6 +30,7 @@ namespace VendorServer
             {
                 { "POST deactivate", Deactivate },
                 { "POST SubscriptionService.asmx", GetExpiryDate },
+                { "GET CheckForUpdates", LiveUpdate.Check },
             };
 
         private readonly HttpListener listener = new HttpListener();
@@ -133,6 +134,7 @@ namespace VendorServer
         public static void Main(string[] args)
         {
             var port = args.Length > 0 ? int.Parse(args[0]) : DefaultPort;
+            if (args.Length > 1) LiveUpdate.NewestBuild = args[1];
             var server = new Server(port);
             server.Start();
             Console.WriteLine("VendorServer stand-in listening on http://127.0.0.1:" + port + "/");
