@@ -108,6 +108,9 @@ namespace Infragistics.Win.UltraWinEditors
             get
             {
                 if (DataSource != null && SelectedIndex >= 0) return string.IsNullOrEmpty(ValueMember) ? Text : SelectedValue;
+                // Mono shows a bound list's current item without selecting it when the rows come after the binding.
+                int shown = DataSource != null && !string.IsNullOrEmpty(ValueMember) ? FindStringExact(Text) : -1;
+                if (shown >= 0) return FilterItemOnProperty(base.Items[shown], ValueMember);
                 var item = SelectedItem as ValueListItem;
                 if (item != null) return item.DataValue;
                 return base.DropDownStyle == ComboBoxStyle.DropDownList || Text.Length == 0 ? (object)DBNull.Value : Text;
