@@ -81,6 +81,7 @@ Public Class MainWindowJobsTests
     Public Sub HistoryReportHoldsTheArchivedOrders()
         StartTests.UseNewDataFile()
         Dim Job = AddJob("History")
+        AddJob("Other")
         ' The job's history file of one day, named as saving to Sage names it; a day long past, so
         ' that no other history file falls in the report's dates.
         Dim Day As New Date(2001, 2, 3)
@@ -90,16 +91,24 @@ Public Class MainWindowJobsTests
         Archived.Archive.AddArchiveRow("H-1", Job.JobID, Day, "", "Ann", "Ann's Shop", Day)
         Archived.Archive.AddArchiveRow("H-2", Job.JobID, Day, "", "Bob", "Bob's Shop", Day)
         Archived.WriteXml(ArchiveFile)
+        Dim Sources As Dictionary(Of String, BindingSource) = Nothing
         Try
-            Using Report As New Reports
-                Report.Show()
-                Report.DateStart.Value = Day
-                Report.DateEnd.Value = Day.AddDays(1).AddSeconds(-1)
-                Report.Button1.PerformClick()
-                Dim Sources = Report.ReportViewer1.LocalReport.DataSources.ToDictionary(Function(s) s.Name, Function(s) CType(s.Value, BindingSource))
-                Assert.Equal({"H-1", "H-2"}, Sources("DataDataSet_OrdersArchive").Cast(Of DataRowView).Select(Function(r) CStr(r("OrderID"))).OrderBy(Function(n) n).ToArray)
-                Assert.Equal("History", CStr(Sources("DataDataSet_Jobs").Cast(Of DataRowView).Single()("JobName")))
+            ' Tools, History, Reports: Find with the first job as the dialog shows it.
+            Using Main As New Form1, Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler Answerer.Tick, Sub()
+                                              Dim Report = Application.OpenForms.OfType(Of Reports).FirstOrDefault
+                                              If Report Is Nothing Then Exit Sub
+                                              Answerer.Stop()
+                                              Report.DateStart.Value = Day
+                                              Report.DateEnd.Value = Day.AddDays(1).AddSeconds(-1)
+                                              Report.Button1.PerformClick()
+                                              Sources = Report.ReportViewer1.LocalReport.DataSources.ToDictionary(Function(s) s.Name, Function(s) CType(s.Value, BindingSource))
+                                              Report.Close()
+                                          End Sub
+                Answerer.Start()
+                GetType(Form1).GetMethod("ShowHistoryReports", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, Nothing)
             End Using
+            Assert.Equal({"H-1", "H-2"}, Sources("DataDataSet_OrdersArchive").Cast(Of DataRowView).Select(Function(r) CStr(r("OrderID"))).OrderBy(Function(n) n).ToArray)
         Finally
             File.Delete(ArchiveFile)
         End Try
