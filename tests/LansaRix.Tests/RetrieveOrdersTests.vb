@@ -17,7 +17,6 @@ Public Class RetrieveOrdersTests
     Private Shared ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
     Private Shared ReadOnly DemoData As String = Path.Combine(Root, "005_LansaRix", "src", "Demo Data")
     Private Shared ReadOnly ExcelFile As String = Path.Combine(Root, "tests", "LansaRix.Tests", "Data", "Orders.xlsx")
-    Private Shared ReadOnly Program As Reflection.Assembly = GetType(Form1).Assembly
 
     Private ReadOnly Main As New Form1
     Private ReadOnly Data As New DataDataSet
@@ -26,15 +25,10 @@ Public Class RetrieveOrdersTests
     Public Sub New()
         ' The start: the licence (trial mode) first, then the program's data; a task run shows no
         ' message boxes.
-        SetMain("Applicense", New ProgramLicense)
-        SetMain("IsRunningTask", True)
-        SetMain("AppDataSet", Data)
-        Dim Settings As Object = Program.GetType("LansaRix.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        CType(Settings, System.Configuration.ApplicationSettingsBase)("DataFilePath") = DataFile
-    End Sub
-
-    Private Shared Sub SetMain(ByVal Name As String, ByVal Value As Object)
-        Program.GetType("LansaRix.MainModule").GetField(Name).SetValue(Nothing, Value)
+        MainModule.Applicense = New ProgramLicense
+        MainModule.IsRunningTask = True
+        MainModule.AppDataSet = Data
+        LansaRix.My.MySettings.Default.DataFilePath = DataFile
     End Sub
 
     Private Shared Function FindRoot(ByVal Folder As String) As String
