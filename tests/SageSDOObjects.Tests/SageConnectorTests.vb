@@ -143,6 +143,15 @@ Public Class SageConnectorTests
         Assert.Equal(1, CInt(StockTran.Count))
         Assert.Equal("RET-1", StockTran.Fields.Item("REFERENCE").Value)
         Assert.Equal(CInt(StockTransactionType.GoodsReturned), CInt(StockTran.Fields.Item("TYPE").Value))
+
+        Assert.True(Conn.PostStockAjustmentIn("ADJ-2", Nothing, New Dictionary(Of String, Double) From {{"WIDGET-01", 1}, {"GADGET-01", 4}}))
+        Assert.False(Conn.PostStockAjustmentIn("ADJ-3", Nothing, New Dictionary(Of String, Double) From {{"NO-SUCH-CODE", 1}, {"GADGET-01", 2}}))
+        StockTran = Conn.CreateObject("StockTran")
+        Dim Posted As New List(Of String)
+        Do
+            Posted.Add($"{StockTran.Fields.Item("REFERENCE").Value} {StockTran.Fields.Item("STOCK_CODE").Value} {StockTran.Fields.Item("QUANTITY").Value}")
+        Loop While StockTran.MoveNext()
+        Assert.Equal({"RET-1 WIDGET-01 2", "ADJ-2 WIDGET-01 1", "ADJ-2 GADGET-01 4", "ADJ-3 GADGET-01 2"}, Posted)
     End Sub
 
     <Fact>

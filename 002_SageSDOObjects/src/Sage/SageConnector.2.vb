@@ -481,13 +481,15 @@ Partial Public Class SageConnector
     Public Function PostStockAjustmentIn(ByVal ReferenceNumber As String, ByVal StockRecord As Object, ByVal StockLevelChanges As Dictionary(Of String, Double), Optional ByVal IsReturnedGoods As Boolean = False) As Boolean
 
         If StockRecord Is Nothing Then StockRecord = CreateObject("StockRecord")
+        Dim Posted = True
         For Each key As String In StockLevelChanges.Keys
             ' Posts one adjustment per stock code, all under the same reference and returned-goods
-            ' flag, reusing one record.
-            PostStockAjustmentIn(ReferenceNumber, StockRecord, key, StockLevelChanges(key), IsReturnedGoods)
+            ' flag, reusing one record. A failed code does not stop the rest, but answers False.
+            Posted = PostStockAjustmentIn(ReferenceNumber, StockRecord, key, StockLevelChanges(key), IsReturnedGoods) AndAlso Posted
 
         Next
 
+        Return Posted
 
     End Function
 
