@@ -64,13 +64,20 @@ namespace BrabeVia.Wizard
 
         /// <summary>
         /// Next and Back: the current step's close event may redirect the move through e.Page, or
-        /// keep the current step by setting it there; Next on the last step finishes.
+        /// keep the current step by setting it there; Next on the last step finishes unless the
+        /// step's close event keeps it.
         /// </summary>
         private void Step(bool forward)
         {
             int index = Pages.IndexOf(active);
             if (forward && index == Pages.Count - 1)
             {
+                var finish = new PageEventArgs(null);
+                active.OnCloseFromNext(finish);
+                if (finish.Page == active)
+                {
+                    return;
+                }
                 FinishClicked?.Invoke(this, new FinishClickedEventArgs());
                 CloseForm(DialogResult.OK);
                 return;

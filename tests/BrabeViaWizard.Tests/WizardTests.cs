@@ -48,8 +48,10 @@ namespace BrabeViaWizard.Tests
         [Fact]
         public void CloseFromNextRedirectsOrKeepsThePage()
         {
-            bool valid = false;
+            bool valid = false, finished = false;
             first.CloseFromNext += (s, e) => e.Page = valid ? last : first;
+            last.CloseFromNext += (s, e) => e.Page = valid ? e.Page : last;
+            wizard.FinishClicked += (s, e) => finished = true;
             form.Show();
 
             Click("next");
@@ -61,6 +63,14 @@ namespace BrabeViaWizard.Tests
             Assert.True(last.Visible);
             Assert.False(second.Visible);
             Assert.Equal(new[] { "next to last" }, log);
+
+            valid = false;
+            Click("next");
+            Assert.True(last.Visible);
+            Assert.False(finished);
+            valid = true;
+            Click("next");
+            Assert.True(finished);
             form.Close();
         }
 
