@@ -25,7 +25,7 @@ namespace Infragistics.Win.UltraWinEditors
         public EditorButton Button { get; }
     }
 
-    /// <summary>The buttons at the right edge of a text editor; each shows as a small button inside it.</summary>
+    /// <summary>The buttons at the right edge of a text editor; each shows as a small button inside it, and a click puts the focus in the editor.</summary>
     public class EditorButtonsCollection : Collection<EditorButton>
     {
         readonly UltraTextEditor owner;
@@ -34,7 +34,7 @@ namespace Infragistics.Win.UltraWinEditors
         {
             base.InsertItem(index, item);
             var button = new Label { Text = item.Text, Dock = DockStyle.Right, Width = 22, Cursor = Cursors.Default, BackColor = SystemColors.Control, BorderStyle = BorderStyle.FixedSingle, TextAlign = ContentAlignment.MiddleCenter };
-            button.Click += (s, e) => owner.OnEditorButtonClick(new EditorButtonEventArgs(item));
+            button.Click += (s, e) => { owner.Focus(); owner.OnEditorButtonClick(new EditorButtonEventArgs(item)); };
             owner.Controls.Add(button);
         }
     }

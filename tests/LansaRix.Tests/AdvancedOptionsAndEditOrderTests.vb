@@ -121,7 +121,8 @@ Public Class AdvancedOptionsAndEditOrderTests
                                                    End Sub)
             ' The "..." button of the Sage account box.
             Click(Editor.TextBox51.Controls(0))
-            Type(Editor.TextBox51, Editor.TextBox51.Text)
+            ' The click puts the focus in the box, so moving on to Save validates it and the binding keeps the account.
+            Editor.Button1.Focus()
 
             ' An empty required field: the order is refused, with the reason, and stays open.
             Type(Editor.TextBox11, "")
