@@ -483,6 +483,7 @@ Partial Class Form1
         '
         'UltraGrid1
         '
+        Me.UltraToolbarsManager1.SetContextMenuUltra(Me.UltraGrid1, "PopupMenuGrids")
         Me.UltraGrid1.DataSource = Me.BsOrders
         Me.UltraGrid1.DisplayLayout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
         UltraGridColumn32.AutoCompleteMode = Infragistics.Win.AutoCompleteMode.Append

@@ -163,8 +163,10 @@ Partial Public Class Form1
 
         If IsRunningTask Then
             ' A scheduled run retrieves the orders of the jobs named on its command line, as
-            ' Timer1_Tick does, then quits once the message loop runs.
+            ' Timer1_Tick does, saves what it logged (its only record), then quits once the
+            ' message loop runs.
             RetrieveOrders()
+            SaveData(False)
             BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
         End If
 

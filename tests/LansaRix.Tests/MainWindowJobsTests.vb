@@ -64,6 +64,24 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheOrdersGridsMenuDeletesTheChosenOrder()
+        StartTests.UseNewDataFile()
+        Dim Job = AddJob("North")
+        StartTests.StartProgram()
+        Using Main As New Form1
+            Main.Show()
+            ' Right-click on the job's unsaved order, then Delete Order, answered Yes.
+            Main.TreeView1.Nodes(0).Nodes("Unsaved" & Job.JobID).Selected = True
+            Main.UltraGrid1.Rows(0).Selected = True
+            Main.UltraGrid1.ContextMenuStrip.Show(Main.UltraGrid1, Drawing.Point.Empty)
+            Dim Delete = Main.UltraGrid1.ContextMenuStrip.Items.Cast(Of ToolStripItem).Single(Function(Item) Item.Text = "Delete Order")
+            AnsweringDialogs(Sub() Delete.PerformClick(), Sub(Dialog)
+                                                         End Sub)
+        End Using
+        Assert.Empty(AppDataSet.Orders)
+    End Sub
+
+    <Fact>
     Public Sub CheckLoginRefusesAWrongPassword()
         LansaRix.My.MySettings.Default.AdminPassword = "secret"
         For Each Typed In {"wrong", "secret"}

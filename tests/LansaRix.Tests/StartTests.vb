@@ -17,10 +17,11 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' Starts the program as My.Application does, with no command line: the data, then the licence.
+    ''' Starts the program as My.Application does, with the command line given (none for an
+    ''' interactive start): the data, then the licence.
     ''' </summary>
-    Friend Shared Sub StartProgram()
-        GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(LansaRix.My.MyProject.Application, New ReadOnlyCollection(Of String)(New String() {}), Nothing)
+    Friend Shared Sub StartProgram(ParamArray CommandLine As String())
+        GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(LansaRix.My.MyProject.Application, New ReadOnlyCollection(Of String)(CommandLine), Nothing)
         MainModule.IsRunningTask = False
         LoadData()
         CheckData()
@@ -90,6 +91,27 @@ Public Class StartTests
             Assert.Equal("Saved (3)", JobNode.Nodes("Saved" & Job.JobID).Text)
             Assert.Contains("Evaluation", Main.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AScheduledRunSavesTheErrorItLoggedBeforeItQuits()
+        UseNewDataFile()
+        Dim Job As DataDataSet.JobsRow = AddJobWithOrders("Web shop")
+        Job.ImportSource = "FLATFILE"
+        Job.FilesDirectory = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        SaveData(False)
+        MainModule.AppDataSet = New DataDataSet
+        StartProgram("/" & Job.JobID)
+
+        ' LansaRix.exe /<JobID>: the window loads, retrieves, and quits once the message loop runs.
+        Using Main As New Form1
+            Main.Show()
+            System.Windows.Forms.Application.DoEvents()
+            Assert.True(Main.IsDisposed)
+        End Using
+        MainModule.AppDataSet = New DataDataSet
+        LoadData()
+        Assert.Equal({"Cannot import"}, AppDataSet.Events.Select(Function(Row) Row.Title).ToArray())
     End Sub
 
 End Class
