@@ -525,19 +525,6 @@ Partial Public Class JobWizard
         End If
     End Sub
 
-    Private Sub JobWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The invoice types offered for each way of saving an order: invoices take an SDO invoice
-        ' type, transactions the number of a Sage transaction type. ComboBox2 filters them.
-        Dim InvoiceTypes As DataTable = DSMisc.Tables("InvoiceTypes")
-        InvoiceTypes.Rows.Add("Invoice", "sdoProductInvoice", "Product Invoice")
-        InvoiceTypes.Rows.Add("Invoice", "sdoServiceInvoice", "Service Invoice")
-        InvoiceTypes.Rows.Add("Invoice", "sdoProductCredit", "Product Credit")
-        InvoiceTypes.Rows.Add("Invoice", "sdoServiceCredit", "Service Credit")
-        For Each Tt As SageSDOObjects.Sage.TransactionType In [Enum].GetValues(GetType(SageSDOObjects.Sage.TransactionType))
-            If Tt <> 0 Then InvoiceTypes.Rows.Add("Transaction", CInt(Tt).ToString, Tt.ToString)
-        Next
-    End Sub
-
     Private Sub Wizard1_FinishClicked(ByVal sender As Object, ByVal e As BrabeVia.Wizard.FinishClickedEventArgs) Handles Wizard1.FinishClicked
         ' The wizard then closes with OK, and Form1 saves the data file.
         JobsBindingSource.EndEdit()

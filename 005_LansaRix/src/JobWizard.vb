@@ -85,6 +85,17 @@ Partial Public Class JobWizard
     Public Sub New(ByVal JobID As Integer)
         Me.JobID = JobID
         InitializeComponent()
+        ' The invoice types offered for each way of saving an order: invoices take an SDO invoice
+        ' type, transactions the number of a Sage transaction type. ComboBox2 filters them, so they are
+        ' there before the job's row is bound.
+        Dim InvoiceTypes As DataTable = DSMisc.Tables("InvoiceTypes")
+        InvoiceTypes.Rows.Add("Invoice", "sdoProductInvoice", "Product Invoice")
+        InvoiceTypes.Rows.Add("Invoice", "sdoServiceInvoice", "Service Invoice")
+        InvoiceTypes.Rows.Add("Invoice", "sdoProductCredit", "Product Credit")
+        InvoiceTypes.Rows.Add("Invoice", "sdoServiceCredit", "Service Credit")
+        For Each Tt As SageSDOObjects.Sage.TransactionType In [Enum].GetValues(GetType(SageSDOObjects.Sage.TransactionType))
+            If Tt <> 0 Then InvoiceTypes.Rows.Add("Transaction", CInt(Tt).ToString, Tt.ToString)
+        Next
         DataDataSet = AppDataSet
         JobRecord = New DataView(AppDataSet.Jobs, "JobID=" & JobID, "", DataViewRowState.CurrentRows)
         JobsBindingSource.DataSource = JobRecord

@@ -96,13 +96,30 @@ Public Class JobWizardTests
             Assert.Equal("WizardPage2", PageAfter(Wizard, "next"))
             Assert.Equal("Sage1", PageAfter(Wizard, "next"))
 
-            Find(Wizard, "SagePath").Text = "/sage"
+            ' A folder that exists: the Sage folder is searched for companies once it loses the focus.
+            Dim SageDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "WizardSage")).FullName
+            Find(Wizard, "SagePath").Text = SageDir
             Dim Companies = CType(Find(Wizard, "LstSageCompanys"), Infragistics.Win.UltraWinEditors.UltraComboEditor)
-            Companies.Items.Add("/sage/company", "Company Ltd")
-            Companies.Value = "/sage/company"
-            Assert.Equal("/sage/company", Job.SageAccDataPath)
-            Assert.Equal("/sage", Job.SagePath)
+            Companies.Items.Add(SageDir & "/company", "Company Ltd")
+            Companies.Value = SageDir & "/company"
+            Assert.Equal(SageDir & "/company", Job.SageAccDataPath)
+            Assert.Equal(SageDir, Job.SagePath)
             Assert.Equal("FLATFILE", Job.ImportSource)
+
+            Find(Wizard, "TxtUserName").Text = "MANAGER"
+            Assert.Equal("Sage2", PageAfter(Wizard, "next"))
+            CType(Find(Wizard, "LstCustomerAssociationType"), Infragistics.Win.UltraWinEditors.UltraComboEditor).Value = "Find/Create"
+            Dim InvoiceType = CType(Find(Wizard, "DrpInvoiceType"), Infragistics.Win.UltraWinEditors.UltraComboEditor)
+            Assert.True(InvoiceType.Enabled)
+            InvoiceType.Value = "sdoServiceInvoice"
+            CType(Find(Wizard, "next"), Button).PerformClick()
+        End Using
+        Assert.Equal("sdoServiceInvoice", Job.InvoiceSOPType)
+        Using Wizard As New JobWizard(Job.JobID)
+            Wizard.Show()
+            Dim InvoiceType = CType(Find(Wizard, "DrpInvoiceType"), Infragistics.Win.UltraWinEditors.UltraComboEditor)
+            Assert.True(InvoiceType.Enabled)
+            Assert.Equal("Service Invoice", InvoiceType.Text)
         End Using
     End Sub
 
