@@ -70,23 +70,12 @@ namespace BrabeVia.Wizard
         private void Step(bool forward)
         {
             int index = Pages.IndexOf(active);
-            if (forward && index == Pages.Count - 1)
-            {
-                var finish = new PageEventArgs(null);
-                active.OnCloseFromNext(finish);
-                if (finish.Page == active)
-                {
-                    return;
-                }
-                FinishClicked?.Invoke(this, new FinishClickedEventArgs());
-                CloseForm(DialogResult.OK);
-                return;
-            }
+            bool finishing = forward && index == Pages.Count - 1;
             if (!forward && index <= 0)
             {
                 return;
             }
-            var e = new PageEventArgs(Pages[forward ? index + 1 : index - 1]);
+            var e = new PageEventArgs(finishing ? null : Pages[forward ? index + 1 : index - 1]);
             if (forward)
             {
                 active.OnCloseFromNext(e);
@@ -94,6 +83,12 @@ namespace BrabeVia.Wizard
             else
             {
                 active.OnCloseFromBack(e);
+            }
+            if (finishing && e.Page != active)
+            {
+                FinishClicked?.Invoke(this, new FinishClickedEventArgs());
+                CloseForm(DialogResult.OK);
+                return;
             }
             if (e.Page == null || e.Page == active)
             {
