@@ -44,7 +44,7 @@ namespace MiviRio {
         public static string FixForXML(string Input) {
             // Escaping every & then folding "&amp;amp;" back keeps an already escaped &amp; from
             // doubling. Control characters 0x01 to 0x1F, tab and newline included, are removed.
-            return Regex.Replace(Regex.Replace(Regex.Replace(Input, "&", "&amp;", RegexOptions.IgnoreCase), "&amp;amp;", "&amp;", RegexOptions.IgnoreCase), @"[\x01-\x1F]+", "");
+            return Regex.Replace(Regex.Replace(Regex.Replace(Input, "&", "&amp;", RegexOptions.IgnoreCase), "&amp;amp;", "&amp;", RegexOptions.IgnoreCase).Replace("<", "&lt;").Replace(">", "&gt;"), @"[\x01-\x1F]+", "");
         }
     }
 }
