@@ -22,6 +22,7 @@ namespace MiviRio.Tests {
         [Fact]
         public void FixForXmlEscapesAmpersandsOnceAndDropsControlCharacters() {
             Assert.Equal("Tom &amp; Jerry &amp; Co", Text.FixForXML("Tom & Jerry &amp; \tCo"));
+            Assert.Equal("&lt;b&gt;Tom&lt;/b&gt;", Text.FixForXML("<b>Tom</b>"));
         }
 
         [Fact]
