@@ -15,7 +15,7 @@ Public Class RetrieveOrdersTests
     Private Const Password As String = "soi-pass-1"
     Private Shared ReadOnly KeyFile As String = Path.Combine(If(Environment.GetEnvironmentVariable("SOI_SERVERS"), "/tmp/soi-servers"), "client_ed25519")
     Private Shared ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
-    Private Shared ReadOnly DemoData As String = Path.Combine(Root, "005_LansaRix", "src", "Demo Data")
+    Private Shared ReadOnly DemoData As String = Path.Combine(Root, "LansaRix", "Demo Data")
     Private Shared ReadOnly ExcelFile As String = Path.Combine(Root, "tests", "LansaRix.Tests", "Data", "Orders.xlsx")
 
     Private ReadOnly Main As New Form1
