@@ -10,8 +10,366 @@ Imports System.Diagnostics
 Partial Public Class SageData
     Inherits System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class StockRecordRow
         Inherits System.Data.DataRow
+        
+        ''' <summary>
+        ''' Only the owning table creates rows, by passing a DataRowBuilder, which is why this
+        ''' constructor is Friend. Caching the typed table once saves every accessor a cast on each
+        ''' call.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            ' The cast throws if the row's table is not a StockRecordDataTable, so a
+            ' StockRecordRow cannot be built for any other table.
+            Me.tableStockRecord = CType(Me.Table,StockRecordDataTable)
+        End Sub
+        
+        ''' <summary>
+        ''' Reading this property throws StrongTypingException when the cell holds DBNull. There is
+        ''' no fallback default, so call IsNull on the column first if the value may be missing. A
+        ''' Short only holds -32768 to 32767.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ASSEMBLY_LEVEL() As Short
+            Get
+                Try 
+                    ' Converting a DBNull cell throws InvalidCastException. That is the only
+                    ' exception caught here, so an overflow or any other error reaches the caller
+                    ' unchanged.
+                    Return CType(Me(Me.tableStockRecord.ASSEMBLY_LEVELColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    ' The message always says DBNull, whatever caused the cast to fail. The
+                    ' original exception is kept as the inner exception, so check it before
+                    ' assuming the cell was empty.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ASSEMBLY_LEVEL' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                ' Writes go through the DataRow indexer, so column-change events fire and the
+                ' table's constraints are checked on assignment. A rejected value throws here, not
+                ' later.
+                Me(Me.tableStockRecord.ASSEMBLY_LEVELColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' This follows the same rule as ASSEMBLY_LEVEL: reading throws StrongTypingException on
+        ''' DBNull, and writing stores the Double as given.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AVERAGE_COST_PRICE() As Double
+            Get
+                Try 
+                    ' Only DBNull makes this read fail. A stored NaN or infinity comes back as a
+                    ' normal Double, so range checks belong to the caller.
+                    Return CType(Me(Me.tableStockRecord.AVERAGE_COST_PRICEColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AVERAGE_COST_PRICE' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.AVERAGE_COST_PRICEColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' BF and FUTURE sit beside the twelve monthly columns but are stored on their own.
+        ''' Changing one never changes the monthly values.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_BF() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_BFColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_BF' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_BFColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_FUTURE() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_FUTUREColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_FUTURE' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_FUTUREColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The BUDGET_QTY_SOLD_ values are fourteen separate columns: MTH1 to MTH12, plus BF and
+        ''' FUTURE. There is no indexed access, so a total across all of them must name each of the
+        ''' 14 properties.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH1' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH1Column) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The members are declared in text order, so MTH10, MTH11 and MTH12 come before MTH2. Code
+        ''' that walks these members in order must sort by the trailing number to get months 1 to
+        ''' 12.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH10() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH10Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH10' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH11() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH11Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH11' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH11Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH12() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH12Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH12' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH2() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH2Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH2' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH3() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH3Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH3' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH4() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH4Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH4' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH5() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH5Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH5' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH6() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH6Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH6' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH7() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH7Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH7' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH8() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH8Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH8' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_QTY_SOLD_MTH9() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH9Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_QTY_SOLD_MTH9' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_QTY_SOLD_MTH9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_SALES_BF() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_SALES_BFColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_SALES_BF' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_SALES_BFColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_SALES_FUTURE() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_SALES_FUTUREColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_SALES_FUTURE' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_SALES_FUTUREColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The BUDGET_SALES_ columns follow the same MTH, BF and FUTURE naming as the quantity
+        ''' columns. Like them, they are separate Double columns, and each throws on DBNull.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_SALES_MTH1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_SALES_MTH1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_SALES_MTH1' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_SALES_MTH1Column) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Like MTH10 above, this sorts before MTH2 in declaration order.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BUDGET_SALES_MTH10() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockRecord.BUDGET_SALES_MTH10Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BUDGET_SALES_MTH10' in table 'StockRecord' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockRecord.BUDGET_SALES_MTH10Column) = value
+            End Set
+        End Property
         
         ''' <summary>
         ''' Clearing a column writes DBNull.Value through the row indexer, so it behaves like any
