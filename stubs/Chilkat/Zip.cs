@@ -1,5 +1,5 @@
 // Stand-in for Chilkat's Zip and ZipEntry classes, which can't be had here. Only the members
-// 005's Backup (Form1.4.vb) and Restore (Form1.5.vb) call; the work is handed on to
+// 005's Backup (Form1.MenuClicksAndBackup.vb) and Restore (Form1.RestoreHistoryAndSecurity.vb) call; the work is handed on to
 // System.IO.Compression.
 using System;
 using System.Collections.Generic;
