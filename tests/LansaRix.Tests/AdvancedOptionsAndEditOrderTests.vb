@@ -5,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports LansaRix
 
 ''' <summary>
-''' The two jobs of issue 15 through the forms' own code: Advanced Options on a job, and Edit Order
+''' Two jobs through the forms' own code: Advanced Options on a job, and Edit Order
 ''' with its customer chooser. They use LansaRix's Friend members (AppDataSet, the forms'
 ''' controls), which the main project lets this project see.
 ''' </summary>
