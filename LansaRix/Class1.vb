@@ -54,13 +54,13 @@ Public Class Class1
             Exit Sub
         End If
 
-        Dim directoryCaller As String
+        Dim handle As String
         ' OpenDir returns a handle string that the server keeps open until CloseHandle below
         ' releases it.
-        directoryCaller = sftp.OpenDir("/files")
+        handle = sftp.OpenDir("/files")
 
         Dim listing As Chilkat.SFtpDir
-        listing = sftp.ReadDir(directoryCaller)
+        listing = sftp.ReadDir(handle)
         ' The temp folder is deleted with all its contents and created again on every run, so
         ' files left from an earlier run are lost and the loop always downloads into an empty
         ' folder.
@@ -103,7 +103,7 @@ Public Class Class1
         End If
 
         ' Close the directory
-        success = sftp.CloseHandle(directoryCaller)
+        success = sftp.CloseHandle(handle)
         If (success <> True) Then
             Console.WriteLine(sftp.LastErrorText)
             Exit Sub
