@@ -11,7 +11,7 @@ Public Class CheckForUpdates
     ''' Starts the check in the background; the label shows the update server's answer once it
     ''' comes.
     ''' </summary>
-    Public Sub bk()
+    Public Sub CheckInBackground()
         Label1.Text = "Checking for updates, please wait..."
         BackgroundWorker1.RunWorkerAsync()
     End Sub

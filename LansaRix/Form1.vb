@@ -266,7 +266,7 @@ Partial Public Class Form1
         End If
 
         Dim f As New CheckForUpdates(CheckDetails)
-        f.bk()
+        f.CheckInBackground()
         f.ShowDialog(Me)
         f.Close()
         f.Dispose()
