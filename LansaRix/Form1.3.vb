@@ -44,16 +44,16 @@ Partial Public Class Form1
                     For Each ojobrow As DataRow In DataSet1.Jobs.Rows
                         NewJobRow = AppDataSet.Jobs.NewJobsRow
 
-                        Dim OriginalITemChapter As String = ojobrow("JobName")
-                        Dim newItemChapter As String = OriginalITemChapter
-                        Dim iNewChap As Integer = 1
+                        Dim OriginalJobName As String = ojobrow("JobName")
+                        Dim NewJobName As String = OriginalJobName
+                        Dim NameNumber As Integer = 1
 
                         ' The while loop keeps the imported job's name unique. Quotes are
                         ' doubled for the DataTable.Select filter. Numbering starts at 2: if
                         ' "Orders" and "Orders2" both exist, the job becomes "Orders3".
-                        While AppDataSet.Jobs.Select("JobName='" & newItemChapter.Replace("'", "''") & "'").Length > 0
-                            iNewChap += 1
-                            newItemChapter = OriginalITemChapter & iNewChap
+                        While AppDataSet.Jobs.Select("JobName='" & NewJobName.Replace("'", "''") & "'").Length > 0
+                            NameNumber += 1
+                            NewJobName = OriginalJobName & NameNumber
                         End While
 
                         For Each oColumn As DataColumn In DataSet1.Jobs.Columns
@@ -63,7 +63,7 @@ Partial Public Class Form1
                                 NewJobRow.Item(oColumn.ColumnName) = ojobrow(oColumn.ColumnName)
                             End If
                         Next
-                        NewJobRow.JobName = newItemChapter
+                        NewJobRow.JobName = NewJobName
 
                         AppDataSet.Jobs.AddJobsRow(NewJobRow)
                     Next
