@@ -53,8 +53,8 @@ Partial Public Class Form1
         ' ToList snapshots the matches before any Delete, so the loop never changes the collection
         ' it walks. Rows already deleted are skipped first, because reading fields of a deleted
         ' row throws.
-        Dim Jobs = (From rows In AppDataSet.Orders Where rows.RowState <> DataRowState.Deleted AndAlso (rows.JobID = ActiveJob.JobID And rows.SavedToSage)).ToList
-        For Each row In Jobs
+        Dim SavedOrders = (From rows In AppDataSet.Orders Where rows.RowState <> DataRowState.Deleted AndAlso (rows.JobID = ActiveJob.JobID And rows.SavedToSage)).ToList
+        For Each row In SavedOrders
           row.Delete()
         Next
         ' Deleting orders can leave customers with no orders, so those are removed in the same
@@ -64,8 +64,8 @@ Partial Public Class Form1
         SaveData(False)
       Case "ClearSavedOrdersAll"
         ' Same as above, but across every job.
-        Dim Jobs = (From rows In AppDataSet.Orders Where rows.RowState <> DataRowState.Deleted AndAlso rows.SavedToSage).ToList
-        For Each row In Jobs
+        Dim SavedOrders = (From rows In AppDataSet.Orders Where rows.RowState <> DataRowState.Deleted AndAlso rows.SavedToSage).ToList
+        For Each row In SavedOrders
           row.Delete()
         Next
         ClearCustomersWithNoOrders(AppDataSet.Customers)
@@ -114,9 +114,9 @@ Partial Public Class Form1
       If CheckedNodes.Count > 0 Then
         ' A copy is trimmed, so the live AppDataSet keeps every job.
         Dim BackupDataSet = CType(AppDataSet.Copy, DataDataSet)
-        Dim OrdersToDelete = BackupDataSet.Jobs.Where(Function(Rows) Not CheckedNodes.Any(Function(nodes) CType(nodes.DataKey, Integer) = Rows.JobID)).ToList
-        For Each OrderRow In OrdersToDelete
-          OrderRow.Delete()
+        Dim JobsToDelete = BackupDataSet.Jobs.Where(Function(Rows) Not CheckedNodes.Any(Function(nodes) CType(nodes.DataKey, Integer) = Rows.JobID)).ToList
+        For Each JobRow In JobsToDelete
+          JobRow.Delete()
         Next
         ' AcceptChanges drops the deleted rows, so Jobs.Count and GetXml below see only the
         ' checked jobs.
