@@ -10,7 +10,7 @@ Public Class Scheduler
     ''' </summary>
     Dim DoCheckChangeAction As Boolean = False
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Scheduler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load tasks into list
         TxtUser.Text = System.Environment.MachineName & "\" & System.Environment.UserName
 
