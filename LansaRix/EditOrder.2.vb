@@ -48,7 +48,6 @@ Partial Public Class EditOrder
         If My.Application.CanConnectToSage Then
             Dim sdo As New SageSDOObjects.Sage.SageConnector
             sdo.CompanyPath = Job.SageAccDataPath
-            Dim ver As Integer = sdo.Version
             If sdo.Version >= 12 Then
                 DrpPaymentType.Items.Add("25", "25 Purchase Receipt (PR)")
             End If

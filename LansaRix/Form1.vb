@@ -302,8 +302,6 @@ Partial Public Class Form1
 
     Public Sub DisplayJobDetails(ByVal Job As DataDataSet.JobsRow)
 
-        Dim StrPassedValues() As String = New String() {}
-
         ' The JobDetails resource is an HTML template whose bracketed placeholders are replaced
         ' here.
         Dim T As String = My.Resources.JobDetails

@@ -460,22 +460,19 @@ Partial Public Class JobWizard
 
     Private Sub UltraValidator1_Validating(ByVal sender As Object, ByVal e As Infragistics.Win.Misc.ValidatingEventArgs) Handles UltraValidator1.Validating
         If Job.SimulateSaveToSage = True Or My.Application.CanConnectToSage = False Then
-            Dim SageImportAllowed As Boolean = True
             ' When saving to Sage is only simulated, or Sage cannot be reached, each Sage setting
             ' control is forced valid. This lets the wizard be completed without a Sage install.
-            ' SageImportAllowed is always True, so each test reduces to checking which control is
-            ' being validated.
-            If SageImportAllowed = (e.Control Is SagePath) Then 'Sage Path
+            If e.Control Is SagePath Then 'Sage Path
                 e.IsValid = True
-            ElseIf SageImportAllowed = (e.Control Is LstSageCompanys) Then 'Sage Company Code
+            ElseIf e.Control Is LstSageCompanys Then 'Sage Company Code
                 e.IsValid = True
-            ElseIf SageImportAllowed = (e.Control Is TxtSagePath) Then
+            ElseIf e.Control Is TxtSagePath Then
                 e.IsValid = True
-            ElseIf SageImportAllowed = (e.Control Is TxtUserName) Then 'Sage UserName
+            ElseIf e.Control Is TxtUserName Then 'Sage UserName
                 e.IsValid = True
-            ElseIf SageImportAllowed = (e.Control Is LstCustomerAssociationType) Then 'Sage Way to associate Customer Account with email addres
+            ElseIf e.Control Is LstCustomerAssociationType Then 'Sage Way to associate Customer Account with email addres
                 e.IsValid = True
-            ElseIf SageImportAllowed = (e.Control Is ComboBox2) Then 'Sage Way to associate Customer Account with email addres
+            ElseIf e.Control Is ComboBox2 Then 'Sage Way to associate Customer Account with email addres
                 e.IsValid = True
             End If
         End If

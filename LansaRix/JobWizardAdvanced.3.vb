@@ -192,7 +192,6 @@ Partial Public Class JobWizardAdvanced
                     Dim TblData As DataTable = rdr.ReadToEnd(ChkFirstRowIsFieldNames.Checked)
 
                     If ChkFirstRowIsFieldNames.Checked Then
-                        Dim x As String() = rdr.Headers
                         ColumnsAreValid = CsvColumnsAreValid(rdr.Headers)
                     End If
 
@@ -215,7 +214,6 @@ Partial Public Class JobWizardAdvanced
                 ' Only the first sheet of a workbook is read.
                 rdr.CurrentSheet = 0
                 If ChkFirstRowIsFieldNames.Checked Then
-                    Dim x As String() = rdr.Headers
                     ColumnsAreValid = CsvColumnsAreValid(rdr.Headers)
                 End If
 
@@ -231,7 +229,6 @@ Partial Public Class JobWizardAdvanced
                 rdr.Settings.HasHeaders = ChkFirstRowIsFieldNames.Checked
                 rdr.CurrentSheet = 0
                 If ChkFirstRowIsFieldNames.Checked Then
-                    Dim x As String() = rdr.Headers
                     ColumnsAreValid = CsvColumnsAreValid(rdr.Headers)
                 End If
 
