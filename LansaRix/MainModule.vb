@@ -195,8 +195,7 @@ Public Class RenvozaCrypto
         Using Md5 As New Global.System.Security.Cryptography.MD5CryptoServiceProvider, Des As New Global.System.Security.Cryptography.TripleDESCryptoServiceProvider
             Des.Key = Md5.ComputeHash(Text.Encoding.UTF8.GetBytes(Key))
             Des.Mode = Global.System.Security.Cryptography.CipherMode.ECB
-            Dim Transformer = IIf(Encrypt, Des.CreateEncryptor(), Des.CreateDecryptor())
-            Return CType(Transformer, Global.System.Security.Cryptography.ICryptoTransform).TransformFinalBlock(Data, 0, Data.Length)
+            Return If(Encrypt, Des.CreateEncryptor(), Des.CreateDecryptor()).TransformFinalBlock(Data, 0, Data.Length)
         End Using
     End Function
 
