@@ -21,7 +21,7 @@ Public Class BaseDatabaseImporter
     ''' overwrites ImportValue instead of adding a second row.
     ''' </summary>
     Protected Sub ImportCustomFieldDataCustomers(ByVal ImportedRow As DataRow, ByVal CustomerIDField As String)
-        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 1, "", DataViewRowState.CurrentRows)
+        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, "", DataViewRowState.CurrentRows)
         If CFView.Count > 0 Then
             For Each CFRowView As DataRowView In CFView
                 ' Concatenating with "" turns a DBNull ImportField into an empty string, so a
@@ -37,7 +37,7 @@ Public Class BaseDatabaseImporter
                         If ExistingRows.Length = 0 Then
                             Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                             NewRow.CustomerID = ImportedRow(CustomerIDField)
-                            NewRow.AppTable = 1
+                            NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Customer
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
                             ' "" & stores an empty string rather than DBNull when the source cell
                             ' is empty.
@@ -58,7 +58,7 @@ Public Class BaseDatabaseImporter
     ''' and custom field.
     ''' </summary>
     Protected Sub ImportCustomFieldDataOrders(ByVal ImportedRow As DataRow, ByVal OrderIDField As String)
-        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 2, "", DataViewRowState.CurrentRows)
+        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Order, "", DataViewRowState.CurrentRows)
         If CFView.Count > 0 Then
             For Each CFRowView As DataRowView In CFView
                 Dim FieldName As String = "" & CFRowView("ImportField")
@@ -68,7 +68,7 @@ Public Class BaseDatabaseImporter
                         If ExistingRows.Length = 0 Then
                             Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                             NewRow.OrderID = ImportedRow(OrderIDField)
-                            NewRow.AppTable = 2
+                            NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Order
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
                             NewRow.ImportValue = "" & ImportedRow(FieldName)
                             NewRow.JobID = Job.JobID
@@ -87,7 +87,7 @@ Public Class BaseDatabaseImporter
     ''' product line of an order holds its own value.
     ''' </summary>
     Protected Sub ImportCustomFieldDataOrderItems(ByVal ImportedRow As DataRow, ByVal OrderIDField As String, ByVal ProductCodeField As String)
-        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 3, "", DataViewRowState.CurrentRows)
+        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.OrderItem, "", DataViewRowState.CurrentRows)
         If CFView.Count > 0 Then
             For Each CFRowView As DataRowView In CFView
                 Dim FieldName As String = "" & CFRowView("ImportField")
@@ -98,7 +98,7 @@ Public Class BaseDatabaseImporter
                             Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                             NewRow.OrderID = ImportedRow(OrderIDField)
                             NewRow.ProductCode = ImportedRow("ProductCode")
-                            NewRow.AppTable = 3
+                            NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.OrderItem
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
                             NewRow.ImportValue = ImportedRow(FieldName)
                             NewRow.JobID = Job.JobID
@@ -117,7 +117,7 @@ Public Class BaseDatabaseImporter
     ''' field.
     ''' </summary>
     Protected Sub ImportCustomFieldDataProducts(ByVal ImportedRow As DataRow, ByVal OrderIDField As String, ByVal ProductCodeField As String)
-        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 5, "", DataViewRowState.CurrentRows)
+        Dim CFView As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Product, "", DataViewRowState.CurrentRows)
         If CFView.Count > 0 Then
             For Each CFRowView As DataRowView In CFView
                 Dim FieldName As String = "" & CFRowView("ImportField")
@@ -128,7 +128,7 @@ Public Class BaseDatabaseImporter
                             Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                             NewRow.OrderID = ImportedRow(OrderIDField)
                             NewRow.ProductCode = ImportedRow("ProductCode")
-                            NewRow.AppTable = 5
+                            NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Product
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
                             NewRow.ImportValue = ImportedRow(FieldName)
                             NewRow.JobID = Job.JobID

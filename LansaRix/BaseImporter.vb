@@ -454,7 +454,7 @@ Public Class BaseImporter
     ''' </summary>
     Protected Sub ImportCustomFieldDataCustomers(ByVal ImportedRow As DataRow)
 
-        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 1, "", DataViewRowState.CurrentRows)
+        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, "", DataViewRowState.CurrentRows)
         If CustomFields.Count > 0 Then
             For Each CustomField As DataRowView In CustomFields
 
@@ -466,7 +466,7 @@ Public Class BaseImporter
                     If Rows.Length = 0 Then
                         Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                         NewRow.CustomerID = ImportedRow("CustomerID")
-                        NewRow.AppTable = 1
+                        NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Customer
                         NewRow.CustomFieldID = CustomField("CustomFieldID")
                         NewRow.ImportValue = "" & ImportedRow(CustomField("ImportField"))
                         NewRow.JobID = Job.JobID
@@ -492,7 +492,7 @@ Public Class BaseImporter
     ''' </summary>
     Protected Sub ImportCustomFieldDataOrders(ByVal ImportedRow As DataRow)
 
-        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 2, "", DataViewRowState.CurrentRows)
+        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Order, "", DataViewRowState.CurrentRows)
         If CustomFields.Count > 0 Then
             For Each CustomField As DataRowView In CustomFields
                 If ImportedRow.Table.Columns.Contains(CustomField("ImportField")) Then
@@ -501,7 +501,7 @@ Public Class BaseImporter
                     If Rows.Length = 0 Then
                         Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                         NewRow.OrderID = ImportedRow("OrderID")
-                        NewRow.AppTable = 2
+                        NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Order
                         NewRow.CustomFieldID = CustomField("CustomFieldID")
                         NewRow.ImportValue = "" & ImportedRow(CustomField("ImportField"))
                         NewRow.JobID = Job.JobID
@@ -525,7 +525,7 @@ Public Class BaseImporter
     ''' </summary>
     Protected Sub ImportCustomFieldDataOrderItems(ByVal ImportedRow As DataRow)
 
-        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 3, "", DataViewRowState.CurrentRows)
+        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.OrderItem, "", DataViewRowState.CurrentRows)
         If CustomFields.Count > 0 Then
             For Each CustomField As DataRowView In CustomFields
                 If ImportedRow.Table.Columns.Contains(CustomField("ImportField")) Then
@@ -535,7 +535,7 @@ Public Class BaseImporter
                         Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                         NewRow.OrderID = ImportedRow("OrderID")
                         NewRow.ProductCode = ImportedRow("ProductCode")
-                        NewRow.AppTable = 3
+                        NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.OrderItem
                         NewRow.CustomFieldID = CustomField("CustomFieldID")
                         NewRow.ImportValue = "" & ImportedRow(CustomField("ImportField"))
                         NewRow.JobID = Job.JobID
@@ -559,7 +559,7 @@ Public Class BaseImporter
     ''' </summary>
     Protected Sub ImportCustomFieldDataProducts(ByVal ImportedRow As DataRow)
 
-        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & 5, "", DataViewRowState.CurrentRows)
+        Dim CustomFields As New DataView(AppDataSet.CustomFields, "JobID=" & Job.JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Product, "", DataViewRowState.CurrentRows)
         If CustomFields.Count > 0 Then
             For Each CustomField As DataRowView In CustomFields
                 If ImportedRow.Table.Columns.Contains(CustomField("ImportField")) Then
@@ -569,7 +569,7 @@ Public Class BaseImporter
                         Dim NewRow As DataDataSet.CustomFieldDataRow = AppDataSet.CustomFieldData.NewCustomFieldDataRow
                         NewRow.OrderID = ImportedRow("OrderID")
                         NewRow.ProductCode = ImportedRow("ProductCode")
-                        NewRow.AppTable = 5
+                        NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Product
                         NewRow.CustomFieldID = CustomField("CustomFieldID")
                         NewRow.ImportValue = "" & ImportedRow(CustomField("ImportField"))
                         NewRow.JobID = Job.JobID

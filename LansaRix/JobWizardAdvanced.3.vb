@@ -15,7 +15,7 @@ Partial Public Class JobWizardAdvanced
         For i As Integer = 0 To e.Rows.Length - 1
             ' AppTable 1 is the number this handler uses for the customer grid. The Customer Match
             ' Rules tab reads the same number when it lists customer custom fields.
-            Dim view As New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & 1 & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows)
+            Dim view As New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows)
             Dim cfv As New CustomFieldDataWrapper(view)
             cfv.DeleteAll()
 
@@ -35,7 +35,7 @@ Partial Public Class JobWizardAdvanced
         For i As Integer = 0 To e.Rows.Length - 1
             ' Order custom fields are stored under AppTable 2. The number must match the one used
             ' when their values were saved.
-            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & 2 & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
+            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Order & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
             cfv.DeleteAll()
         Next
 
@@ -45,7 +45,7 @@ Partial Public Class JobWizardAdvanced
 
         For i As Integer = 0 To e.Rows.Length - 1
             ' Order item custom fields are stored under AppTable 3.
-            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & 3 & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
+            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.OrderItem & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
             cfv.DeleteAll()
         Next
 
@@ -55,7 +55,7 @@ Partial Public Class JobWizardAdvanced
 
         For i As Integer = 0 To e.Rows.Length - 1
             ' Product custom fields are stored under AppTable 5.
-            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & 5 & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
+            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Product & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
             cfv.DeleteAll()
         Next
 
@@ -126,8 +126,8 @@ Partial Public Class JobWizardAdvanced
 
             Case "CustomerMatchRules"
                 ' must update the imported fields in customer match rules within import field column
-                Dim ValueList As Infragistics.Win.ValueList = SharedCode.ValueListFromDataView(New DataView(SoiFieldList1.Fields, "SoiModule=" & 1, "Name", DataViewRowState.CurrentRows), "Name", "Name")
-                Dim dv As New DataView(AppDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & 1, "", DataViewRowState.CurrentRows)
+                Dim ValueList As Infragistics.Win.ValueList = SharedCode.ValueListFromDataView(New DataView(SoiFieldList1.Fields, "SoiModule=" & SageSDOObjects.Sage.AppTableNumber.Customer, "Name", DataViewRowState.CurrentRows), "Name", "Name")
+                Dim dv As New DataView(AppDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, "", DataViewRowState.CurrentRows)
                 For Each dr As DataRowView In dv
                     ValueList.ValueListItems.Add(dr("ImportField"), CStr(dr("ImportField")))
                 Next

@@ -12,9 +12,9 @@ Public Class MySqlImporter
 
         ' AppTable 1, 2 and 3 select the customer, order and order item mappings. The same numbers
         ' are used as SoiModule for the default values.
-        CustomerMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = 1))
-        OrderMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = 2))
-        OrderItemMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = 3))
+        CustomerMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = TableID.Customers))
+        OrderMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = TableID.Orders))
+        OrderItemMapping = FieldMappingsDataRows.Where(Function(Rows) ((Rows.JobID = Job.JobID) And Rows.AppTable = TableID.OrderItems))
 
     End Sub
 
@@ -202,9 +202,9 @@ Public Class MySqlImporter
 
                 ' From here the merge runs to the end, and the cancel flag is no longer checked.
                 Dim DefaultVals As EnumerableRowCollection(Of DataDataSet.DefaultValuesRow) = MainModule.AppDataSet.DefaultValues.Where(Function(Rows) (Rows.RowState <> DataRowState.Deleted) AndAlso Rows.JobID = Job.JobID)
-                Dim CustRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = 1)
-                Dim OrdRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = 2)
-                Dim ItemRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = 3)
+                Dim CustRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.SalesOrderProcessing)
+                Dim OrdRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis)
+                Dim ItemRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.Stock)
 
                 For Each CustRow In TblCust.Select()
 
