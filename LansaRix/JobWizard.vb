@@ -94,7 +94,7 @@ Partial Public Class JobWizard
         InvoiceTypes.Rows.Add("Invoice", "sdoProductCredit", "Product Credit")
         InvoiceTypes.Rows.Add("Invoice", "sdoServiceCredit", "Service Credit")
         For Each Tt As SageSDOObjects.Sage.TransactionType In [Enum].GetValues(GetType(SageSDOObjects.Sage.TransactionType))
-            If Tt <> 0 Then InvoiceTypes.Rows.Add("Transaction", CInt(Tt).ToString, Tt.ToString)
+            If Tt <> SageSDOObjects.Sage.TransactionType.None Then InvoiceTypes.Rows.Add("Transaction", CInt(Tt).ToString, Tt.ToString)
         Next
         DataDataSet = AppDataSet
         JobRecord = New DataView(AppDataSet.Jobs, "JobID=" & JobID, "", DataViewRowState.CurrentRows)

@@ -84,7 +84,7 @@ Partial Public Class JobWizardAdvanced
     ''' <summary>
     ''' The shown constructor always overwrites this starting value with the edition passed in.
     ''' </summary>
-    Private SageProgramType As Sage.ProgramType = CType(1, Sage.ProgramType)
+    Private SageProgramType As Sage.ProgramType = Sage.ProgramType.AccountsProfessional
 
     ''' <summary>
     ''' Takes the job's stored record, the accounting package's version and its edition. Everything

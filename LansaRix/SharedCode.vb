@@ -850,13 +850,13 @@ Module SharedCode
                 End If
                 Select Case Tt
 
-                    Case 0 'not set
+                    Case TransactionType.None
                         vr.IsValid = False
                         vr.FailedReason &= "No Transaction/Payment type set" & vbNewLine
 
                     ' These transaction types need a bank account, taken from the order or, when
                     ' the order has none, from the job.
-                    Case 3, 11, 25
+                    Case TransactionType.SalesReceipt, TransactionType.BankPayment, TransactionType.PurchaseReceipt
                         Dim bankaccount As String = FullOrder.Order.BankAccount
                         If bankaccount = "" Then
                             bankaccount = FullOrder.ActiveJob.BankAccount
