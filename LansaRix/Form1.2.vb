@@ -13,10 +13,8 @@ Partial Public Class Form1
                 Dim JID As String = theNode.Tag.ToString
                 Dim theView As New DataView(AppDataSet.Jobs, ("JobID=" & JID), "", DataViewRowState.CurrentRows)
                 If (theView.Count > 0) Then
-                    ' OkCancel (1) Or AbortRetryIgnore (2) gives 3, the YesNoCancel button set, so
-                    ' the dialog shows Yes/No/Cancel and only Yes goes ahead. Passing Confirm =
-                    ' False skips the dialog.
-                    If (Confirm = False) OrElse (MsgBox(("Deleting this job will also erase its associated current orders and order history content, Do you still wish to delete job: " & Chr(34) & theNode.Text & Chr(34)), (MsgBoxStyle.Question Or (MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)), "Confirm Delete") = MsgBoxResult.Yes) Then
+                    ' Only Yes goes ahead. Passing Confirm = False skips the dialog.
+                    If (Confirm = False) OrElse (MsgBox(("Deleting this job will also erase its associated current orders and order history content, Do you still wish to delete job: " & Chr(34) & theNode.Text & Chr(34)), (MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel), "Confirm Delete") = MsgBoxResult.Yes) Then
                         Dim theRows() As DataRow
                         ' Every row carrying this JobID in the dependent tables is deleted before
                         ' the job row, so no row still points at the job when the job row itself
@@ -376,9 +374,8 @@ Partial Public Class Form1
         If (My.Settings.LockOrderEditor = False OrElse IsLoggedIn()) Then
             If TheGrid.Selected.Rows.Count > 0 Then
                 Dim RowCount As Integer = TheGrid.Selected.Rows.Count
-                ' Same 1 Or 2 = 3 style as in DeleteJob: a Yes/No/Cancel dialog where anything but
-                ' Yes exits before any row is touched.
-                If Prompt = True AndAlso MsgBox("Are you sure you want to delete the selected order/s", MsgBoxStyle.Question Or (MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore), "Confirm Delete") <> MsgBoxResult.Yes Then Exit Sub
+                ' As in DeleteJob, anything but Yes exits before any row is touched.
+                If Prompt = True AndAlso MsgBox("Are you sure you want to delete the selected order/s", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "Confirm Delete") <> MsgBoxResult.Yes Then Exit Sub
                 Progress.Reset(True)
                 Progress.Maximum = TheGrid.Selected.Rows.Count
                 Progress.Text = "Deleting, please wait"
@@ -453,7 +450,7 @@ Partial Public Class Form1
 
     Private Sub EraseJobHistory()
         If (My.Settings.LockHistoryData = False OrElse IsLoggedIn()) Then
-            If MsgBox("This will erase all history items for the selected job, are you sure?", (MsgBoxStyle.Question Or (MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)), "Confirm") = MsgBoxResult.Yes Then
+            If MsgBox("This will erase all history items for the selected job, are you sure?", (MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel), "Confirm") = MsgBoxResult.Yes Then
                 ClearHistory(GetActiveJob().JobID)
                 MsgBox("History items the selected job erased", MsgBoxStyle.Information, "Done")
             End If
