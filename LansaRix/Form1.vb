@@ -266,7 +266,7 @@ Partial Public Class Form1
         End If
 
         Dim f As New CheckForUpdates(CheckDetails)
-        f.bk()
+        f.CheckInBackground()
         f.ShowDialog(Me)
         f.Close()
         f.Dispose()
@@ -301,8 +301,6 @@ Partial Public Class Form1
     End Sub
 
     Public Sub DisplayJobDetails(ByVal Job As DataDataSet.JobsRow)
-
-        Dim StrPassedValues() As String = New String() {}
 
         ' The JobDetails resource is an HTML template whose bracketed placeholders are replaced
         ' here.
