@@ -332,10 +332,10 @@ Partial Public Class SageConnector
 
     Public Sub FillSchema(SQL As String, Tbl As DataTable)
 
-        ' State 0 is ConnectionState.Closed. The connection is reopened lazily with a single
+        ' The connection is reopened lazily with a single
         ' attempt using the current CompanyPath, UserName and Password; the other ODBC helpers
         ' below follow the same rule.
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -346,7 +346,7 @@ Partial Public Class SageConnector
 
     Public Sub OdbcFill(SQL As String, Tbl As DataTable)
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -354,7 +354,7 @@ Partial Public Class SageConnector
     End Sub
     Public Sub OdbcFill(SQL As String, Ds As DataSet, TableName As String)
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -363,7 +363,7 @@ Partial Public Class SageConnector
 
     Public Function ObdcExecuteReader(SQL As String, Optional CmdBehavior As CommandBehavior = CommandBehavior.Default) As OdbcDataReader
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
 
@@ -376,7 +376,7 @@ Partial Public Class SageConnector
 
     End Function
     Public Function ObdcExecuteScalar(SQL As String) As Object
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
 
