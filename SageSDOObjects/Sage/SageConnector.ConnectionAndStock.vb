@@ -455,7 +455,7 @@ Partial Public Class SageConnector
         ' item type, counts as sufficient. Free stock is QTY_IN_STOCK minus QTY_ALLOCATED. For
         ' example, 10 in stock with 4 allocated gives 6, so a request of 7 returns False and a
         ' request of 6 passes.
-        If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = 0 AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < Quantity Then
+        If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = StockItemTypes.sdoStockItem AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < Quantity Then
             Return False
         End If
 
@@ -470,7 +470,7 @@ Partial Public Class SageConnector
             StockRecord.Fields.Item("STOCK_CODE").Value = key
             ' Same rule as the single-code check, applied to each key in turn. It returns False at
             ' the first short code, and an empty dictionary returns True.
-            If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = 0 AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < StockRequired(key) Then
+            If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = StockItemTypes.sdoStockItem AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < StockRequired(key) Then
                 Return False
             End If
         Next
