@@ -149,18 +149,18 @@ Partial Public Class SageConnector
             If SageVersion >= 22 Then
 
                 ' For example, version 27 gives "Sage 50 Accounts Service v27".
-                Dim SerivceName = $"Sage 50 Accounts Service v{SageVersion}"
-                Dim sc As Object = New ServiceController(SerivceName)
+                Dim ServiceName = $"Sage 50 Accounts Service v{SageVersion}"
+                Dim sc As Object = New ServiceController(ServiceName)
                 If sc IsNot Nothing Then
                     ' From version 22 on, the connection is refused here unless this service is
                     ' running.
                     If sc.Status <> ServiceProcess.ServiceControllerStatus.Running Then
-                        LastException = New System.Exception($"Service {SerivceName} is not running")
+                        LastException = New System.Exception($"Service {ServiceName} is not running")
                         If Not Silent Then MsgBox(LastException.Message)
                         Return False
                     End If
                 Else
-                        LastException = New System.Exception($"Service {SerivceName} is not inslalled")
+                        LastException = New System.Exception($"Service {ServiceName} is not inslalled")
                     If Not Silent Then MsgBox(LastException.Message)
                     Return False
                     End If
