@@ -25,9 +25,7 @@ Namespace Sage
         ''' collection.
         ''' </summary>
         Public Function AddItem() As InvoiceSopItem
-            Dim objNewObject As InvoiceSopItem
-            objNewObject = New InvoiceSopItem(SageObject)
-            Return objNewObject
+            Return New InvoiceSopItem(SageObject)
         End Function
 
         ''' <summary>
