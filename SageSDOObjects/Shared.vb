@@ -232,7 +232,6 @@ Public Class [Shared]
                 For i As Integer = Buffer.GetLowerBound(0) To Buffer.GetUpperBound(0)
                     If Buffer(i) < 32 Then Buffer(i) = 32
                 Next
-                Dim AE As New System.Text.ASCIIEncoding()
                 Dim Row As DataRow = DT.NewRow
                 Row.Item("CompanyPath") = SetupPath.ToLower
                 Row.Item("CompanyName") = GetCompanyName(SetupPath, AppendVersionName)
