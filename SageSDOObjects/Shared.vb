@@ -221,9 +221,9 @@ Public Class [Shared]
         If SearchPath.Trim <> "" Then FindSageAccDateFolders(SearchPath, CoList)
         For Each Folder As String In CoList
             Dim SetupPath As String = IO.Path.Combine(SearchPath, Folder)
-            Dim AccDataDirPath As String = IO.Path.Combine(SetupPath, "setup.dta")
-            If IO.File.Exists(AccDataDirPath) Then
-                Dim BS As IO.FileStream = IO.File.OpenRead(AccDataDirPath)
+            Dim SetupFilePath As String = IO.Path.Combine(SetupPath, "setup.dta")
+            If IO.File.Exists(SetupFilePath) Then
+                Dim BS As IO.FileStream = IO.File.OpenRead(SetupFilePath)
                 BS.ReadByte() : BS.ReadByte() : BS.ReadByte()
                 Dim Buffer(59) As Byte
                 BS.Read(Buffer, 0, Buffer.Length)
@@ -246,10 +246,10 @@ Public Class [Shared]
     ''' </summary>
     Public Shared Function GetCompanyName(AccDataDir As String, Optional AppendVersionName As Boolean = False) As String
         Dim CompanyName As String = ""
-        Dim AccDataDirPath As String = IO.Path.Combine(AccDataDir, "setup.dta")
-        If IO.File.Exists(AccDataDirPath) Then
+        Dim SetupFilePath As String = IO.Path.Combine(AccDataDir, "setup.dta")
+        If IO.File.Exists(SetupFilePath) Then
 
-            Dim BS As IO.FileStream = IO.File.OpenRead(AccDataDirPath)
+            Dim BS As IO.FileStream = IO.File.OpenRead(SetupFilePath)
             BS.ReadByte() : BS.ReadByte() : BS.ReadByte()
             Dim Buffer(59) As Byte
             BS.Read(Buffer, 0, Buffer.Length)
@@ -263,7 +263,7 @@ Public Class [Shared]
 
             ' Passes the file path, which GetDataVersion accepts. A size it does not know gives
             ' the suffix " v0".
-            If AppendVersionName Then CompanyName = CompanyName & " v" & GetDataVersionName(AccDataDirPath)
+            If AppendVersionName Then CompanyName = CompanyName & " v" & GetDataVersionName(SetupFilePath)
         End If
         ' Strips non-ASCII characters that the UTF-8 decode can produce from bytes above 127. A
         ' missing setup.dta returns "".
