@@ -70,8 +70,8 @@ Public Class SageDataFinder
                     ' Paths are lowercased first, so matching ignores case; onedrive is skipped at
                     ' any depth, the rest only directly under a drive root. A skipped folder's
                     ' subfolders are never searched.
-                    Dim J As Boolean = P.IndexOf(":\system volume information") = -1 And P.IndexOf("\onedrive") = -1 And P.IndexOf(":\recycler") = -1 And P.IndexOf(":\$") = -1 And P.IndexOf(":\inetpub") = -1 And P.IndexOf(":\windows") = -1 And P.IndexOf(":\winnt") = -1
-                    If J Then
+                    Dim NotSkipped As Boolean = P.IndexOf(":\system volume information") = -1 And P.IndexOf("\onedrive") = -1 And P.IndexOf(":\recycler") = -1 And P.IndexOf(":\$") = -1 And P.IndexOf(":\inetpub") = -1 And P.IndexOf(":\windows") = -1 And P.IndexOf(":\winnt") = -1
+                    If NotSkipped Then
                         FindSage(D.FullName)
                     End If
                 Next
