@@ -6,8 +6,7 @@ Imports System.Resources
 Namespace Sage
 Partial Public Class SageConnector
 
-#Region "Events"
-    REM Occurs when the connection with Sage DB has been closed
+#Region "Invoice Type"
 
     ''' <summary>
     ''' Maps a numeric invoice kind to the InvoiceType enum of the SDO library that matches Version.

@@ -5,6 +5,7 @@ Namespace Sage
 #Region "Events"
 
         Public Event ConnectionOpened As ConnectionOpenedEventHandler
+        REM Occurs when the connection with Sage DB has been closed
         Public Event ConnectionClosed As ConnectionClosedEventHandler
 
 #End Region
