@@ -149,18 +149,18 @@ Partial Public Class SageConnector
             If SageVersion >= 22 Then
 
                 ' For example, version 27 gives "Sage 50 Accounts Service v27".
-                Dim SerivceName = $"Sage 50 Accounts Service v{SageVersion}"
-                Dim sc As Object = New ServiceController(SerivceName)
+                Dim ServiceName = $"Sage 50 Accounts Service v{SageVersion}"
+                Dim sc As Object = New ServiceController(ServiceName)
                 If sc IsNot Nothing Then
                     ' From version 22 on, the connection is refused here unless this service is
                     ' running.
                     If sc.Status <> ServiceProcess.ServiceControllerStatus.Running Then
-                        LastException = New System.Exception($"Service {SerivceName} is not running")
+                        LastException = New System.Exception($"Service {ServiceName} is not running")
                         If Not Silent Then MsgBox(LastException.Message)
                         Return False
                     End If
                 Else
-                        LastException = New System.Exception($"Service {SerivceName} is not inslalled")
+                        LastException = New System.Exception($"Service {ServiceName} is not inslalled")
                     If Not Silent Then MsgBox(LastException.Message)
                     Return False
                     End If
@@ -332,10 +332,10 @@ Partial Public Class SageConnector
 
     Public Sub FillSchema(SQL As String, Tbl As DataTable)
 
-        ' State 0 is ConnectionState.Closed. The connection is reopened lazily with a single
+        ' The connection is reopened lazily with a single
         ' attempt using the current CompanyPath, UserName and Password; the other ODBC helpers
         ' below follow the same rule.
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -346,7 +346,7 @@ Partial Public Class SageConnector
 
     Public Sub OdbcFill(SQL As String, Tbl As DataTable)
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -354,7 +354,7 @@ Partial Public Class SageConnector
     End Sub
     Public Sub OdbcFill(SQL As String, Ds As DataSet, TableName As String)
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
         Dim Da As New OdbcDataAdapter(SQL, Me.OdbcConnection)
@@ -363,7 +363,7 @@ Partial Public Class SageConnector
 
     Public Function ObdcExecuteReader(SQL As String, Optional CmdBehavior As CommandBehavior = CommandBehavior.Default) As OdbcDataReader
 
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
 
@@ -376,7 +376,7 @@ Partial Public Class SageConnector
 
     End Function
     Public Function ObdcExecuteScalar(SQL As String) As Object
-        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = 0 Then
+        If Me.OdbcConnection Is Nothing OrElse Me.OdbcConnection.State = ConnectionState.Closed Then
             ConnectWithODBC()
         End If
 
@@ -455,7 +455,7 @@ Partial Public Class SageConnector
         ' item type, counts as sufficient. Free stock is QTY_IN_STOCK minus QTY_ALLOCATED. For
         ' example, 10 in stock with 4 allocated gives 6, so a request of 7 returns False and a
         ' request of 6 passes.
-        If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = 0 AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < Quantity Then
+        If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = StockItemTypes.sdoStockItem AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < Quantity Then
             Return False
         End If
 
@@ -470,7 +470,7 @@ Partial Public Class SageConnector
             StockRecord.Fields.Item("STOCK_CODE").Value = key
             ' Same rule as the single-code check, applied to each key in turn. It returns False at
             ' the first short code, and an empty dictionary returns True.
-            If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = 0 AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < StockRequired(key) Then
+            If StockRecord.Find(False) AndAlso CInt(StockRecord.Fields.Item("ITEM_TYPE").Value) = StockItemTypes.sdoStockItem AndAlso CDbl(StockRecord.Fields.Item("QTY_IN_STOCK").Value) - CDbl(StockRecord.Fields.Item("QTY_ALLOCATED").Value) < StockRequired(key) Then
                 Return False
             End If
         Next
