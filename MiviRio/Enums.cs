@@ -52,10 +52,9 @@ namespace MiviRio {
                     NR["Value"] = Value;
                     var Txt = Enum.GetName((Type)TheEnum, Value);
                     NR["Text"] = Txt.Replace("_", " ");
-                    var O = TheEnum;
                     // GetMember is called by reflection on the runtime type of TheEnum, so TheEnum
                     // must be a Type (as the casts above require) for this to resolve.
-                    var MI = (MemberInfo[])O.GetType().InvokeMember("GetMember", BindingFlags.InvokeMethod, null, O, new object[] { Txt });
+                    var MI = (MemberInfo[])TheEnum.GetType().InvokeMember("GetMember", BindingFlags.InvokeMethod, null, TheEnum, new object[] { Txt });
                     // Members with no Description keep the underscore-to-space name, and those
                     // with no DefaultValue leave the DefaultValue column DBNull.
                     if (MI != null && MI.Length > 0) {
