@@ -1,5 +1,5 @@
 // Stand-in for Chilkat's Ftp2 class (FTP and FTPS client), which can't be had here.
-// Only the members 005's FTPImporter calls; the work is handed on to FluentFTP.
+// Only the members LansaRix's FTPImporter calls; the work is handed on to FluentFTP.
 using System;
 using System.IO;
 using System.Xml.Linq;

@@ -1,5 +1,5 @@
 // Stand-in for Chilkat's Http, HttpRequest and HttpResponse classes (HTTP client), which can't be
-// had here. Only the members 005's Norvator.HttpComponent sets and calls, and the response members
+// had here. Only the members LansaRix's Norvator.HttpComponent sets and calls, and the response members
 // its error report shows; the work is handed on to System.Net's HttpWebRequest.
 using System;
 using System.IO;

@@ -1,5 +1,5 @@
 // Stand-in for Chilkat's SFtp, SFtpDir, SFtpFile and SshKey classes (SFTP client), which can't be
-// had here. Only the members 005's SFTPImporter and Class1 call; the work is handed on to SSH.NET.
+// had here. Only the members LansaRix's SFTPImporter and Class1 call; the work is handed on to SSH.NET.
 using System;
 using System.Collections.Generic;
 using System.IO;

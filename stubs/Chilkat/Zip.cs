@@ -1,6 +1,6 @@
 // Stand-in for Chilkat's Zip and ZipEntry classes, which can't be had here. Only the members
-// 005's Backup (Form1.MenuClicksAndBackup.vb) and Restore (Form1.RestoreHistoryAndSecurity.vb) call; the work is handed on to
-// System.IO.Compression.
+// LansaRix's Backup (Form1.MenuClicksAndBackup.vb) and Restore (Form1.RestoreHistoryAndSecurity.vb)
+// call; the work is handed on to System.IO.Compression.
 using System;
 using System.Collections.Generic;
 using System.IO;
