@@ -79,7 +79,7 @@ Partial Public Class Form1
         Response.Dispose()
     End Sub
 
-    Private Sub DataGridViewUnsaved_InitializeRow(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles UltraGrid1.InitializeRow
+    Private Sub UltraGrid1_InitializeRow(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles UltraGrid1.InitializeRow
         If e.Row.Band.Index = 0 Then
             ' Prefixing "" turns DBNull or Nothing into an empty string, so empty dates are never
             ' cast.
@@ -111,11 +111,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridViewUnsaved_DoubleClickRow(sender As Object, e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles UltraGrid1.DoubleClickRow
+    Private Sub UltraGrid1_DoubleClickRow(sender As Object, e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles UltraGrid1.DoubleClickRow
         EditOrder(e.Row.Cells("OrderID").Value)
     End Sub
 
-    Private Sub DataGridViewUnsaved_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles UltraGrid1.MouseDown
+    Private Sub UltraGrid1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles UltraGrid1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Dim Grid As Infragistics.Win.UltraWinGrid.UltraGrid = CType(sender, Infragistics.Win.UltraWinGrid.UltraGrid)
             ' A right-click selects only the row under the pointer, so later row actions apply to
@@ -129,7 +129,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridViewInvalid_ClickCellButton(sender As Object, e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles UltraGrid1.ClickCellButton
+    Private Sub UltraGrid1_ClickCellButton(sender As Object, e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles UltraGrid1.ClickCellButton
         Select Case e.Cell.Column.Key
             Case "Edit"
                 EditOrder(e.Cell.Row.Cells("OrderID").Value)

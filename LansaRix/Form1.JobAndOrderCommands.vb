@@ -363,7 +363,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyUp
+    Private Sub UltraGrid1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyUp
         Select Case e.KeyCode
             Case Keys.Delete
                 DeleteOrders(UltraGrid1)

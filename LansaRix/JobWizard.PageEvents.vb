@@ -256,7 +256,7 @@ Partial Public Class JobWizard
     ''' Setting e.Page to the current page keeps the wizard on it until validation passes. Every
     ''' source page moves on to WizardPage2.
     ''' </summary>
-    Private Sub Excel_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromNext
+    Private Sub FlatFiles_CloseFromNext(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromNext
         If ValidateFlatFilePage() = False Then
             e.Page = FlatFiles
         Else
@@ -274,7 +274,7 @@ Partial Public Class JobWizard
     ''' <summary>
     ''' Back from any source page always returns to the source choice page.
     ''' </summary>
-    Private Sub Excel_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromBack, HTTP.CloseFromBack, SQLServer.CloseFromBack, Access.CloseFromBack
+    Private Sub FlatFiles_CloseFromBack(ByVal sender As System.Object, ByVal e As BrabeVia.Wizard.PageEventArgs) Handles FlatFiles.CloseFromBack, HTTP.CloseFromBack, SQLServer.CloseFromBack, Access.CloseFromBack
         e.Page = ImportSource
     End Sub
 
