@@ -331,14 +331,13 @@ Partial Public Class SageConnector
     ''' </summary>
     Public Sub Disconnect()
         Me.IsConnected = False
+        Dim closed As Boolean = False
 
         If Not i_Workspace Is Nothing Then
             ' Late-bound call on whatever workspace object was stored.
             i_Workspace.Disconnect()
-            ' Raised once for the workspace and again in the ODBC block below. A single call can
-            ' notify listeners twice, and a handler that reconnects will run between the two
-            ' steps.
-            RaiseEvent ConnectionClosed()
+            ' Listeners are notified once, after every step below has run.
+            closed = True
             i_Workspace = Nothing
         End If
 
@@ -355,9 +354,10 @@ Partial Public Class SageConnector
                 Me.OdbcConnection = Nothing
                 ' Raised after the field is set to Nothing, so handlers that read OdbcConnection
                 ' see Nothing.
-                RaiseEvent ConnectionClosed()
+                closed = True
             End If
         End If
+        If closed Then RaiseEvent ConnectionClosed()
     End Sub
 #End Region
 
