@@ -233,7 +233,7 @@ Namespace Sage
             Dim rec = CreateObject("ControlData")
             ' All tax codes are fields of one control record, so record 1 is read once. The range
             ' T0 to T99 is fixed, not counted.
-            [Shared].OnBeginToTable(99)
+            [Shared].OnBeginToTable(100)
             rec.read(1)
 
             For cnt As Integer = 0 To 99
@@ -248,10 +248,10 @@ Namespace Sage
                     NewRow.Item("NAME") = rec.Fields.Item("T" & cnt & "_DESCRIPTION").Value
                 End If
                 RetTable.Rows.Add(NewRow)
-                [Shared].OnRowAdded(99, RetTable.Rows.Count)
+                [Shared].OnRowAdded(100, RetTable.Rows.Count)
             Next
             RetTable.AcceptChanges()
-            [Shared].OnEndToTable(99)
+            [Shared].OnEndToTable(100)
 
             Return RetTable
         End Function
