@@ -139,6 +139,11 @@ Public Class DataCache
                 End If
             Next
 
+            If fieldList.Count = 0 Then
+                tblInfo.Data = New DataTable(TableName)
+                Return tblInfo.Data
+            End If
+
             sql = "SELECT " & String.Join(",", fieldList.ToArray) & " FROM " & TableName
             ' Only the schema is loaded first, because a column's DataType cannot be changed
             ' once it holds data. The fill comes after the types are set.
