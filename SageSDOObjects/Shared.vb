@@ -50,7 +50,8 @@ Public Class [Shared]
         RowCount = SdoRecordObject.Count
         SdoRecordObject.MoveFirst()
         RaiseEvent BeginToTable(RowCount)
-        If FieldMap IsNot Nothing Then ' Add data to DT using user defined field map.
+        If RowCount = 0 Then ' No records, so no rows are added.
+        ElseIf FieldMap IsNot Nothing Then ' Add data to DT using user defined field map.
             ' The body runs before MoveNext is tested, so the record at MoveFirst is copied first.
             Do
                 Dim NewRow As DataRow = DT.NewRow
@@ -220,7 +221,7 @@ Public Class [Shared]
         Dim CoList As New ArrayList
         If SearchPath.Trim <> "" Then FindSageAccDateFolders(SearchPath, CoList)
         For Each Folder As String In CoList
-            Dim SetupPath As String = IO.Path.Combine(SearchPath, Folder)
+            Dim SetupPath As String = Folder
             Dim SetupFilePath As String = IO.Path.Combine(SetupPath, "setup.dta")
             If IO.File.Exists(SetupFilePath) Then
                 Dim BS As IO.FileStream = IO.File.OpenRead(SetupFilePath)
