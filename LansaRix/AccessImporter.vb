@@ -55,167 +55,178 @@ Public Class AccessImporter
 			GoTo ExitImport
 		End Try
 
-		DbCmd.CommandText = GetRecordCountSQL()
+		Try
+			DbCmd.CommandText = GetRecordCountSQL()
 
-		Progress.Value = 0
-		' The count covers customers with unfetched orders, the same filter GetSelectCustomersSQL
-		' uses.
-		Progress.Maximum = DbCmd.ExecuteScalar()
-		Progress.Text = Job.JobName & " : " & "Fetching New Orders"
-		Progress.Show(True)
-		Application.DoEvents()
+			Progress.Value = 0
+			' The count covers customers with unfetched orders, the same filter GetSelectCustomersSQL
+			' uses.
+			Progress.Maximum = DbCmd.ExecuteScalar()
+			Progress.Text = Job.JobName & " : " & "Fetching New Orders"
+			Progress.Show(True)
+			Application.DoEvents()
 
-		DbAdapter.SelectCommand.CommandText = GetSelectCustomersSQL()
-		CustomerTbl = New DataTable
-		AddHandler CustomerTbl.RowChanged, AddressOf DataTable_RowChanged
-		DbAdapter.Fill(CustomerTbl)
-		RemoveHandler CustomerTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.SelectCommand.CommandText = GetSelectCustomersSQL()
+			CustomerTbl = New DataTable
+			AddHandler CustomerTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.Fill(CustomerTbl)
+			RemoveHandler CustomerTbl.RowChanged, AddressOf DataTable_RowChanged
 
-		DbAdapter.SelectCommand.CommandText = GetSelectOrdersSQL()
-		OrdersTbl = New DataTable
-		AddHandler OrdersTbl.RowChanged, AddressOf DataTable_RowChanged
-		DbAdapter.Fill(OrdersTbl)
-		RemoveHandler OrdersTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.SelectCommand.CommandText = GetSelectOrdersSQL()
+			OrdersTbl = New DataTable
+			AddHandler OrdersTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.Fill(OrdersTbl)
+			RemoveHandler OrdersTbl.RowChanged, AddressOf DataTable_RowChanged
 
-		DbAdapter.SelectCommand.CommandText = GetSelectItemsSQL()
-		ItemsTbl = New DataTable
-		AddHandler ItemsTbl.RowChanged, AddressOf DataTable_RowChanged
-		DbAdapter.Fill(ItemsTbl)
-		RemoveHandler ItemsTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.SelectCommand.CommandText = GetSelectItemsSQL()
+			ItemsTbl = New DataTable
+			AddHandler ItemsTbl.RowChanged, AddressOf DataTable_RowChanged
+			DbAdapter.Fill(ItemsTbl)
+			RemoveHandler ItemsTbl.RowChanged, AddressOf DataTable_RowChanged
 
-		If Progress.Cancel Then GoTo ExitImport
+			If Progress.Cancel Then GoTo ExitImport
 
-		Call UpdateDiscountsOrder(OrdersTbl)
-		Call UpdateDiscountsItems(ItemsTbl)
+			Call UpdateDiscountsOrder(OrdersTbl)
+			Call UpdateDiscountsItems(ItemsTbl)
 
-		Progress.Value = 0
-		Progress.Maximum = CustomerTbl.Rows.Count()
-		Progress.Text = Job.JobName & " : " & "Merging New Orders"
-		Application.DoEvents()
+			Progress.Value = 0
+			Progress.Maximum = OrdersTbl.Rows.Count()
+			Progress.Text = Job.JobName & " : " & "Merging New Orders"
+			Application.DoEvents()
 
-		If Progress.Cancel Then GoTo ExitImport
+			If Progress.Cancel Then GoTo ExitImport
 
-		' From here on the merge cannot be cancelled, so it cannot stop half-way through the
-		' store.
-		Progress.CanCancel = False
-		JobDefs = From Rows In AppDataSet.DefaultValues Where Rows.RowState <> DataRowState.Deleted AndAlso Rows.JobID = Job.JobID
-		CustomerDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.SalesOrderProcessing
-		OrdersDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis
-		ItemsDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.Stock
+			' From here on the merge cannot be cancelled, so it cannot stop half-way through the
+			' store.
+			Progress.CanCancel = False
+			JobDefs = From Rows In AppDataSet.DefaultValues Where Rows.RowState <> DataRowState.Deleted AndAlso Rows.JobID = Job.JobID
+			CustomerDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.SalesOrderProcessing
+			OrdersDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis
+			ItemsDefs = From Rows In JobDefs Where Rows.SoiModule = SOI_Modules.ModuleIDs.Stock
 
-		Rem Add the new order
-		For Each Row In OrdersTbl.Rows
-			' An order already in the store for this job is skipped, so fetching it again does not
-			' add a duplicate. Single quotes are doubled for the Select filter.
-			If AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & Row(Job.DbOrdTblOrderID).ToString().Replace("'", "''") & "'").Length = 0 Then
-				OrdRows = CustomerTbl.Select("[" & Job.DbCustTblCustID & "]='" & Row(Job.DbOrdTblCustID).ToString().Replace("'", "''") & "'")
-				' An order with no matching customer row or no item rows is not added. It stays in
-				' OrdersTbl, so it is still flagged at the source below.
-				If OrdRows.Length > 0 Then
-					ItemsRows = ItemsTbl.Select("[" & Job.DbItemsTblOrderID & "]='" & Row(Job.DbOrdTblOrderID).ToString().Replace("'", "''") & "'")
-					If ItemsRows.Length > 0 Then
-						Dim TheCustomer() As DataRow = AppDataSet.Customers.Select("JobID=" & Job.JobID & " AND CustomerID='" & OrdRows(0)(Job.DbCustTblCustID).ToString().Replace("'", "''") & "'")
-						Dim CustomerRow As DataRow = Nothing
-						' A new customer gets default values. An existing one only has its mapped
-						' fields overwritten.
-						If TheCustomer.Length = 0 Then
-							NewRow = Nothing
-							NewRow = AppDataSet.Customers.NewRow
+			Rem Add the new order
+			For Each Row In OrdersTbl.Rows
+				' An order already in the store for this job is skipped, so fetching it again does not
+				' add a duplicate. Single quotes are doubled for the Select filter.
+				If AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & Row(Job.DbOrdTblOrderID).ToString().Replace("'", "''") & "'").Length = 0 Then
+					OrdRows = CustomerTbl.Select("[" & Job.DbCustTblCustID & "]='" & Row(Job.DbOrdTblCustID).ToString().Replace("'", "''") & "'")
+					' An order with no matching customer row or no item rows is not added. One with no
+					' item rows stays in OrdersTbl, so it is still flagged at the source below.
+					If OrdRows.Length > 0 Then
+						ItemsRows = ItemsTbl.Select("[" & Job.DbItemsTblOrderID & "]='" & Row(Job.DbOrdTblOrderID).ToString().Replace("'", "''") & "'")
+						If ItemsRows.Length > 0 Then
+							Dim TheCustomer() As DataRow = AppDataSet.Customers.Select("JobID=" & Job.JobID & " AND CustomerID='" & OrdRows(0)(Job.DbCustTblCustID).ToString().Replace("'", "''") & "'")
+							Dim CustomerRow As DataRow = Nothing
+							' A new customer gets default values. An existing one only has its mapped
+							' fields overwritten.
+							If TheCustomer.Length = 0 Then
+								NewRow = Nothing
+								NewRow = AppDataSet.Customers.NewRow
 
-							NewRow("JobID") = Job.JobID
-							NewRow("CustomerID") = OrdRows(0)(Job.DbCustTblCustID)
-							For Each Map As DataDataSet.FieldMappingsRow In CustomerMapping
-								' A mapping whose AppField is not a column of the table is
-								' ignored.
-								If NewRow.Table.Columns.Contains(Map.AppField) Then
-									NewRow(Map.AppField) = OrdRows(0)(Map.DbField)
-								End If
-							Next
-							ApplyDefaultValuesToRow(NewRow, CustomerDefs)
-							AppDataSet.Customers.Rows.Add(NewRow)
+								NewRow("JobID") = Job.JobID
+								NewRow("CustomerID") = OrdRows(0)(Job.DbCustTblCustID)
+								For Each Map As DataDataSet.FieldMappingsRow In CustomerMapping
+									' A mapping whose AppField is not a column of the table is
+									' ignored.
+									If NewRow.Table.Columns.Contains(Map.AppField) Then
+										NewRow(Map.AppField) = OrdRows(0)(Map.DbField)
+									End If
+								Next
+								ApplyDefaultValuesToRow(NewRow, CustomerDefs)
+								AppDataSet.Customers.Rows.Add(NewRow)
 
-							CustomerRow = NewRow
-						Else
-							TheCustomer(0)("JobID") = Job.JobID
-							TheCustomer(0)("CustomerID") = OrdRows(0)(Job.DbCustTblCustID)
-							For Each Map As DataDataSet.FieldMappingsRow In CustomerMapping
-								If TheCustomer(0).Table.Columns.Contains(Map.AppField) Then
-									TheCustomer(0)(Map.AppField) = OrdRows(0)(Map.DbField)
-								End If
-							Next
-							CustomerRow = TheCustomer(0)
-						End If
-
-						Call ImportCustomFieldDataCustomers(OrdRows(0), Job.DbOrdTblCustID)
-						Call DoCustomerCommonActions(CustomerRow)
-
-						NewOrder = AppDataSet.Orders.NewOrdersRow
-						NewOrder("OrderID") = Row(Job.DbOrdTblOrderID)
-						NewOrder("CustomerID") = Row(Job.DbOrdTblCustID)
-						NewOrder("JobID") = Job.JobID
-						' New orders start as not posted and not marked invalid.
-						NewOrder("SavedToSage") = 0
-						NewOrder("SaveToSageInvalid") = 0
-						For Each Map As DataDataSet.FieldMappingsRow In OrderMapping
-							If NewOrder.Table.Columns.Contains(Map.AppField) Then
-								NewOrder(Map.AppField) = Row(Map.DbField)
+								CustomerRow = NewRow
+							Else
+								TheCustomer(0)("JobID") = Job.JobID
+								TheCustomer(0)("CustomerID") = OrdRows(0)(Job.DbCustTblCustID)
+								For Each Map As DataDataSet.FieldMappingsRow In CustomerMapping
+									If TheCustomer(0).Table.Columns.Contains(Map.AppField) Then
+										TheCustomer(0)(Map.AppField) = OrdRows(0)(Map.DbField)
+									End If
+								Next
+								CustomerRow = TheCustomer(0)
 							End If
-						Next
-						ApplyDefaultValuesToRow(NewOrder, OrdersDefs)
-						AppDataSet.Orders.Rows.Add(NewOrder)
 
-						SetOrderAddress(CustomerRow, NewOrder)
+							Call ImportCustomFieldDataCustomers(OrdRows(0), Job.DbOrdTblCustID)
+							Call DoCustomerCommonActions(CustomerRow)
 
-						Call DoOrderCommonActions(NewOrder)
-
-						For Each ItemsRow As DataRow In ItemsRows
-							NewItem = AppDataSet.OrderItems.NewRow
-							NewItem("JobID") = Job.JobID
-							NewItem("OrderID") = ItemsRow(Job.DbItemsTblOrderID)
-							For Each Map As DataDataSet.FieldMappingsRow In OrderItemMapping
-								If NewItem.Table.Columns.Contains(Map.AppField) Then
-									NewItem(Map.AppField) = ItemsRow(Map.DbField)
+							NewOrder = AppDataSet.Orders.NewOrdersRow
+							NewOrder("OrderID") = Row(Job.DbOrdTblOrderID)
+							NewOrder("CustomerID") = Row(Job.DbOrdTblCustID)
+							NewOrder("JobID") = Job.JobID
+							' New orders start as not posted and not marked invalid.
+							NewOrder("SavedToSage") = 0
+							NewOrder("SaveToSageInvalid") = 0
+							For Each Map As DataDataSet.FieldMappingsRow In OrderMapping
+								If NewOrder.Table.Columns.Contains(Map.AppField) Then
+									NewOrder(Map.AppField) = Row(Map.DbField)
 								End If
 							Next
+							ApplyDefaultValuesToRow(NewOrder, OrdersDefs)
+							AppDataSet.Orders.Rows.Add(NewOrder)
 
-							ApplyDefaultValuesToRow(NewItem, ItemsDefs)
-							AppDataSet.OrderItems.Rows.Add(NewItem)
+							SetOrderAddress(CustomerRow, NewOrder)
 
-							Call DoItemCommonActions(NewItem)
-						Next
+							Call DoOrderCommonActions(NewOrder)
 
-						' Discounts are applied only after every item of the order has been added.
-						Call ApplyDiscounts(NewOrder)
+							For Each ItemsRow As DataRow In ItemsRows
+								NewItem = AppDataSet.OrderItems.NewRow
+								NewItem("JobID") = Job.JobID
+								NewItem("OrderID") = ItemsRow(Job.DbItemsTblOrderID)
+								For Each Map As DataDataSet.FieldMappingsRow In OrderItemMapping
+									If NewItem.Table.Columns.Contains(Map.AppField) Then
+										NewItem(Map.AppField) = ItemsRow(Map.DbField)
+									End If
+								Next
+
+								ApplyDefaultValuesToRow(NewItem, ItemsDefs)
+								AppDataSet.OrderItems.Rows.Add(NewItem)
+
+								Call DoItemCommonActions(NewItem)
+							Next
+
+							' Discounts are applied only after every item of the order has been added.
+							Call ApplyDiscounts(NewOrder)
+						End If
 					End If
 				End If
-			End If
 
-			' This runs for every fetched order row, including skipped ones. Item custom data is
-			' imported only when a ProductCode mapping gives the SKU column.
-			Call ImportCustomFieldDataOrders(Row, Job.DbOrdTblOrderID)
-			Dim ItemSkuField2 As String = ""
-			For Each Map As DataDataSet.FieldMappingsRow In OrderItemMapping
-				If Map.AppField = "ProductCode" Then
-					ItemSkuField2 = Map.DbField
-				End If
-			Next
-			If ItemSkuField2 <> "" Then
-				For Each ItemsRow As DataRow In ItemsTbl.Rows
-					ImportCustomFieldDataOrderItems(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
-					ImportCustomFieldDataProducts(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
+				' This runs for every fetched order row, including skipped ones. Item custom data is
+				' imported only when a ProductCode mapping gives the SKU column.
+				Call ImportCustomFieldDataOrders(Row, Job.DbOrdTblOrderID)
+				Dim ItemSkuField2 As String = ""
+				For Each Map As DataDataSet.FieldMappingsRow In OrderItemMapping
+					If Map.AppField = "ProductCode" Then
+						ItemSkuField2 = Map.DbField
+					End If
 				Next
+				If ItemSkuField2 <> "" Then
+					For Each ItemsRow As DataRow In ItemsTbl.Rows
+						ImportCustomFieldDataOrderItems(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
+						ImportCustomFieldDataProducts(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
+					Next
+				End If
+				Progress.PerformStep(False)
+			Next
+
+			' Source flags are set only after the merge has finished. The ExitImport paths never set
+			' them.
+			FinishImport()
+
+			' An order whose customer row was not fetched is taken out, so it is not flagged and
+			' is fetched again on the next run.
+			For Each Row In OrdersTbl.Select()
+				If CustomerTbl.Select("[" & Job.DbCustTblCustID & "]='" & Row(Job.DbOrdTblCustID).ToString().Replace("'", "''") & "'").Length = 0 Then Row.Delete()
+			Next
+			OrdersTbl.AcceptChanges()
+
+			Rem Update Import Flags
+			If Not(Job.DisableFetchNotifications) And OrdersTbl.Rows.Count > 0 Then
+				Call UpdateStatusSQL(DbCmd, OrdersTbl)
 			End If
-			Progress.PerformStep(False)
-		Next
-
-		' Source flags are set only after the merge has finished. The ExitImport paths never set
-		' them.
-		FinishImport()
-
-		Rem Update Import Flags
-		If Not(Job.DisableFetchNotifications) And OrdersTbl.Rows.Count > 0 Then
-			Call UpdateStatusSQL(DbCmd, OrdersTbl)
-		End If
+		Finally
+			DbConn.Close()
+		End Try
 
 ExitImport:
 		Call DebugLogEvent("AccessImporter.ImportOrders End, Job=" & Job.JobName, Job, False)
