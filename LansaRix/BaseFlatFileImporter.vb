@@ -240,12 +240,12 @@ Public Class BaseFlatFileImporter
                                         Dim data As Boolean
                                         ' A value that fails to parse leaves the column at its
                                         ' default instead of stopping the import.
-                                        If Boolean.TryParse(FoundOrderItemRow(DestCol.ColumnName), data) = True Then
+                                        If Boolean.TryParse("" & FoundOrderItemRow(DestCol.ColumnName), data) = True Then
                                             NewItemRow(DestCol.ColumnName) = data
                                         End If
                                     Case "QUANTITY"
                                         Dim data As Double
-                                        If Double.TryParse(FoundOrderItemRow(DestCol.ColumnName), data) = True Then
+                                        If Double.TryParse("" & FoundOrderItemRow(DestCol.ColumnName), data) = True Then
                                             NewItemRow(DestCol.ColumnName) = data
                                         End If
                                     Case "TAXCODE" 'easipay uses T1 t1 etc for tax codes
