@@ -374,7 +374,7 @@ Public Class BaseImporter
         ElseIf Order.OrderDiscountAmount > 0 Then
             ' The percentage is derived from the amount and is not rounded. An amount of 8 on a
             ' Total of 80 gives 10.
-            Order.OrderDiscount = (Order.OrderDiscountAmount / Total) * 100
+            If Total <> 0 Then Order.OrderDiscount = (Order.OrderDiscountAmount / Total) * 100
         Else
             Order.OrderDiscount = 0
             Order.OrderDiscountAmount = 0
