@@ -226,6 +226,7 @@ Partial Public Class EditOrder
         Dim orderitemscreen As New EditOrderItem(OrderID, JobID, UltraGrid1.ActiveRow.Cells("ID").Value)
         orderitemscreen.ShowDialog(Me)
         orderitemscreen.Close()
+        orderitemscreen.Dispose()
     End Sub
     ''' <summary>
     ''' Both boxes share this handler. The sender is used so the chosen account goes back into the
