@@ -64,9 +64,9 @@ Public Class FTPImporter
                 Dim Files = From el In XElement.Parse(Ftp.DirTreeXml).Elements("file") Select el
 
                 Dim Count As Integer = Files.Count
-                ' An empty listing returns directly, so the FinishUp steps (disconnect,
-                ' FinishImport, temp cleanup) do not run.
-                If Count = 0 Then Exit Sub
+                ' An empty listing goes straight to the FinishUp steps (disconnect,
+                ' FinishImport, temp cleanup).
+                If Count = 0 Then GoTo FinishUp
 
                 Progress.Maximum = Count
                 Progress.Show(True)
@@ -110,12 +110,12 @@ Public Class FTPImporter
                             Progress.Text = Job.JobName & " : Importing: " & Path.GetFileName(foundFile.Value)
                             Application.DoEvents()
 
+                            If Not File.Exists(TempDir & "\" & Path.GetFileName(foundFile.Value)) Then Continue For
                             Dim C As New CSVImporter(Job)
-                            ' The import result is not checked, so the remote file is archived
-                            ' or deleted either way.
-                            C.ImportOrders(TempDir & "\" & Path.GetFileName(foundFile.Value), False, "")
+                            ' A file that fails to import stays in the pick folder.
+                            Dim Imported As Boolean = C.ImportOrders(TempDir & "\" & Path.GetFileName(foundFile.Value), False, "")
 
-                            If Job.DisableFetchNotifications = False Then
+                            If Job.DisableFetchNotifications = False AndAlso Imported Then
                                 If Job.FTPArchiveFiles Then
                                     Progress.Text = Job.JobName & " : Remote Archiving: " & Path.GetFileName(foundFile.Value)
                                     Application.DoEvents()
@@ -139,9 +139,9 @@ Public Class FTPImporter
                             Application.DoEvents()
 
                             Dim E As New ExcelImporter(Job)
-                            E.ImportOrders(TempDir & "\" & Path.GetFileName(foundFile.Value), False)
+                            Dim Imported As Boolean = E.ImportOrders(TempDir & "\" & Path.GetFileName(foundFile.Value), False)
 
-                            If Job.DisableFetchNotifications = False Then
+                            If Job.DisableFetchNotifications = False AndAlso Imported Then
                                 If Job.FTPArchiveFiles Then
                                     Progress.Text = Job.JobName & " : Remote Archiving: " & Path.GetFileName(foundFile.Value)
                                     Application.DoEvents()
@@ -160,6 +160,7 @@ Public Class FTPImporter
                             Progress.Text = Job.JobName & " : Importing: " & Path.GetFileName(foundFile.Value)
                             Application.DoEvents()
 
+                            If Not File.Exists(TempDir & "\" & Path.GetFileName(foundFile.Value)) Then Continue For
                             Dim Sr As StreamReader = File.OpenText(TempDir & "\" & Path.GetFileName(foundFile.Value))
                             Dim XmlString As String = Sr.ReadToEnd()
                             Sr.Close()
