@@ -95,6 +95,7 @@ Public Class FlatFileImporter
             ' Files are moved only when notifications are enabled and archiving is on.
             ' Otherwise they stay in the import folder.
             If Job.DisableFetchNotifications = False AndAlso Job.ArchiveImportedFiles Then
+                Dim Moved As Boolean = False
                 If Job.RenameArchivedFiles Then
                     Dim NewFileName As String = Path.GetFileNameWithoutExtension(F)
                     ' orders.csv becomes orders_yyyy.MM.dd_HH.mm.ss.csv, filled in with the
@@ -104,6 +105,7 @@ Public Class FlatFileImporter
                         ' Overwrite is True, so an archive file with the same name is
                         ' replaced.
                         My.Computer.FileSystem.MoveFile(F, Path.Combine(Job.ArchiveFilesDirectory, NewFileName), True)
+                        Moved = True
                     Catch ex As Exception
                         RaiseError(ex, "Post Import Error")
                     End Try
@@ -111,20 +113,23 @@ Public Class FlatFileImporter
                 Else
                     Try
                         My.Computer.FileSystem.MoveFile(F, Path.Combine(Job.ArchiveFilesDirectory, Path.GetFileName(F)), True)
+                        Moved = True
                     Catch ex As Exception
                         RaiseError(ex, "Post Import Error")
                     End Try
 
                 End If
 
-                ' This runs even when the move raised an error. After a successful move the
+                ' This runs only when the move succeeded. After a successful move the
                 ' file is gone, and File.Delete does not throw for a missing file.
-                Try
-                    File.Delete(F)
-                Catch ex As Exception
-                    RaiseError(ex, "Post Import Error")
+                If Moved Then
+                    Try
+                        File.Delete(F)
+                    Catch ex As Exception
+                        RaiseError(ex, "Post Import Error")
 
-                End Try
+                    End Try
+                End If
 
             End If
 
