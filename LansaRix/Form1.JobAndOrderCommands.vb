@@ -59,7 +59,7 @@ Partial Public Class Form1
                         End If
                         ClearHistory(CInt(JID))
                         theNode.Remove()
-                        If TreeView1.SelectedNodes.Count > 0 Then TreeView1.Nodes(0).Selected = True
+                        If TreeView1.Nodes.Count > 0 Then TreeView1.Nodes(0).Selected = True
                         TreeSelectionsChanged()
                     End If
                 End If
