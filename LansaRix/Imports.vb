@@ -41,6 +41,7 @@ Public Class CSVImporter : Inherits BaseFlatFileImporter
             dt = reader.ReadToEnd(Job.CsvHasHeaders)
         Catch ex As Exception
             Call ErrorHandlers.RaiseError(ex)
+            Return False
         Finally
             ' Closes the reader whether or not the read succeeded.
             reader.Close()
@@ -97,7 +98,7 @@ Public Class ExcelFilesImporter : Inherits BaseImporter
                     If Path.GetExtension(CurrentFile).ToLower = ".xls" Or Path.GetExtension(CurrentFile).ToLower = ".xlsx" Then
                         'Add orders to sage
                         Dim TheImporter As New ExcelImporter(Job)
-                        TheImporter.ImportOrders(CurrentFile, False)
+                        Dim Imported As Boolean = TheImporter.ImportOrders(CurrentFile, False)
 
                         ' When fetch notifications are disabled the file is left in the folder and
                         ' is imported again on the next run.
@@ -125,7 +126,7 @@ Public Class ExcelFilesImporter : Inherits BaseImporter
                                         Call ErrorHandlers.RaiseError(ex, "Post Import Error")
                                     End Try
                                 End If
-                            Else
+                            ElseIf Imported Then
                                 Try
                                     File.Delete(CurrentFile)
                                 Catch ex As Exception
@@ -214,17 +215,23 @@ Public Class ExcelImporter : Inherits BaseFlatFileImporter
         Select Case Path.GetExtension(ExcelFile).ToLower
             Case ".xls"
                 Dim reader As XlsReader = New XlsReader(ExcelFile)
-                reader.Settings.HasHeaders = Job.CsvHasHeaders
-                ' Only the first worksheet is read.
-                reader.CurrentSheet = 0
-                dt = reader.Table
-                reader.Close()
+                Try
+                    reader.Settings.HasHeaders = Job.CsvHasHeaders
+                    ' Only the first worksheet is read.
+                    reader.CurrentSheet = 0
+                    dt = reader.Table
+                Finally
+                    reader.Close()
+                End Try
             Case ".xlsx"
                 Dim reader As XlsxReader = New XlsxReader(ExcelFile)
-                reader.Settings.HasHeaders = Job.CsvHasHeaders
-                reader.CurrentSheet = 0
-                dt = reader.Table
-                reader.Close()
+                Try
+                    reader.Settings.HasHeaders = Job.CsvHasHeaders
+                    reader.CurrentSheet = 0
+                    dt = reader.Table
+                Finally
+                    reader.Close()
+                End Try
         End Select
 
         'Remap columns using csv mapping
@@ -361,6 +368,7 @@ Public Class SFTPImporter : Inherits BaseImporter
                         ' Runs the same check as the download loop, so the import never opens a
                         ' path outside the temp folder.
                         If LocalCopyPath(sfpCopyDir, Me.fileObj.Filename) Is Nothing Then Continue For
+                        If Not File.Exists(sfpCopyDir & "\" & Me.fileObj.Filename) Then Continue For
                         Select Case Path.GetExtension(Me.fileObj.Filename).ToLower
                             Case ".csv"
                                 Progress.Text = Job.JobName & " : Importing: " & Me.fileObj.Filename
@@ -368,10 +376,10 @@ Public Class SFTPImporter : Inherits BaseImporter
 
                                 'Add orders to sage
                                 Dim TheImporter As New CSVImporter(Job)
-                                TheImporter.ImportOrders(sfpCopyDir & "\" & Me.fileObj.Filename, False)
+                                Dim Imported As Boolean = TheImporter.ImportOrders(sfpCopyDir & "\" & Me.fileObj.Filename, False)
                                 ' When fetch notifications are disabled the remote file stays in
                                 ' the pick folder, so the next run downloads and imports it again.
-                                If Not Job.DisableFetchNotifications Then
+                                If Not Job.DisableFetchNotifications AndAlso Imported Then
                                     If Job.FTPArchiveFiles Then
                                         Progress.Text = Job.JobName & " : Remote Archiving: " & Me.fileObj.Filename
                                         Application.DoEvents()
@@ -391,8 +399,8 @@ Public Class SFTPImporter : Inherits BaseImporter
 
                                 'Add orders to sage
                                 Dim TheImporter As New ExcelImporter(Job)
-                                TheImporter.ImportOrders(sfpCopyDir & "\" & Me.fileObj.Filename, False)
-                                If Not Job.DisableFetchNotifications Then
+                                Dim Imported As Boolean = TheImporter.ImportOrders(sfpCopyDir & "\" & Me.fileObj.Filename, False)
+                                If Not Job.DisableFetchNotifications AndAlso Imported Then
                                     If Job.FTPArchiveFiles Then
                                         Progress.Text = Job.JobName & " : Remote Archiving: " & Me.fileObj.Filename
                                         Application.DoEvents()
