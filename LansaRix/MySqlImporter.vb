@@ -58,283 +58,291 @@ Public Class MySqlImporter
             GoTo CloseConnection
         End Try
 
-        Cmd.CommandText = GetRecordCountSQL()
-
-        ' Reset the status bar
-        MainModule.Progress.Value = 0
-        ' COUNT returns a 64-bit value; CInt narrows it and throws above Integer.MaxValue.
-        MainModule.Progress.Maximum = CInt(Cmd.ExecuteScalar())
-        MainModule.Progress.Text = Job.JobName & " : Fetching New Orders"
-        MainModule.Progress.Show(True)
-        Application.DoEvents()
-
-        Dim ds As New DataSet
-
-        DA.SelectCommand.CommandText = GetSelectCustomersSQL()
-        Dim TblCust As DataTable = ds.Tables.Add("Customers")
-        ' for speed disable all column notifications while filling the table
-        AddHandler TblCust.RowChanged, AddressOf DataTable_RowChanged
-        DA.Fill(TblCust)
-        RemoveHandler TblCust.RowChanged, AddressOf DataTable_RowChanged
-
-        DA.SelectCommand.CommandText = GetSelectOrdersSQL()
-        Dim TblOrders As DataTable = ds.Tables.Add("Orders")
-        ' for speed disable all column notifications while filling the table
-        AddHandler TblOrders.RowChanged, AddressOf DataTable_RowChanged
-        DA.Fill(TblOrders)
-        RemoveHandler TblOrders.RowChanged, AddressOf DataTable_RowChanged
-
-        DA.SelectCommand.CommandText = GetSelectItemsSQL()
-        Dim TblOrderItems As DataTable = ds.Tables.Add("OrderItems")
-        ' for speed disable all column notifications while filling the table
-        AddHandler TblOrderItems.RowChanged, AddressOf DataTable_RowChanged
-        DA.Fill(TblOrderItems)
-        RemoveHandler TblOrderItems.RowChanged, AddressOf DataTable_RowChanged
-
-        ' The relations are created without constraints, so duplicate or orphan keys do not throw.
-        ' Orders are only reached through a customer's child rows, so an order whose customer was
-        ' not fetched is never merged.
-        ds.Relations.Add("Customer_To_Orders", TblCust.Columns("SOI_CustomerID"), TblOrders.Columns("SOI_CustomerID"), False)
-        ds.Relations.Add("Orders_To_OrderItems", TblOrders.Columns("SOI_OrderID"), TblOrderItems.Columns("SOI_OrderID"), False)
-
-
-        UpdateDiscountsOrder(TblOrders)
-
-        UpdateDiscountsItems(TblOrderItems)
-
-
-        ' A cancel during the fetch leaves before any validation or merge.
-        If MainModule.Progress.Cancel = True Then
-            ' finish database import here
-            GoTo CloseConnection
-
-        Else
-            ' OK
-
-            ' It is possible that the SOI field mapping for orders contains the OrderID field twice. We need
-            ' to keep track of the database order field so we can use this to sort the OrderItems later
-            Dim SortFieldName As String = ""
-            ' The last ProductCode mapping wins. With none, SortFieldName stays empty and the
-            ' custom item and product data are skipped.
-            For Each dr In Me.OrderItemMapping
-                If dr.AppField = "ProductCode" Then SortFieldName = dr.DbField
-            Next
-
-            Dim RowCounter As Integer = 0
+        Try
+            Cmd.CommandText = GetRecordCountSQL()
 
             ' Reset the status bar
             MainModule.Progress.Value = 0
-            MainModule.Progress.Maximum = TblOrders.Rows.Count
-            MainModule.Progress.Text = Job.JobName & " : Validating Orders, Step 1"
+            ' COUNT returns a 64-bit value; CInt narrows it and throws above Integer.MaxValue.
+            MainModule.Progress.Maximum = CInt(Cmd.ExecuteScalar())
+            MainModule.Progress.Text = Job.JobName & " : Fetching New Orders"
+            MainModule.Progress.Show(True)
             Application.DoEvents()
 
-            ' Rows loaded by Fill are Unchanged, so Delete only marks them. They stay in Rows
-            ' until AcceptChanges, and Select in step 2 skips them because it reads current rows
-            ' only.
-            For orderCount As Integer = (TblOrders.Rows.Count - 1) To 0 Step -1 ' I use Rows.Count - 1 because some orders constituent could not be added
+            Dim ds As New DataSet
 
-                Dim dRow As DataRow = TblOrders.Rows(orderCount)
-                ' check if there are orderitems for this order
-                If CInt(TblOrderItems.Compute("COUNT(SOI_OrderID)", "SOI_OrderID='" & CStr(dRow("SOI_OrderID")).Replace("'", "''") & "'")) = 0 Then
-                    ' No Order Items 
-                    dRow.Delete()
+            DA.SelectCommand.CommandText = GetSelectCustomersSQL()
+            Dim TblCust As DataTable = ds.Tables.Add("Customers")
+            ' for speed disable all column notifications while filling the table
+            AddHandler TblCust.RowChanged, AddressOf DataTable_RowChanged
+            DA.Fill(TblCust)
+            RemoveHandler TblCust.RowChanged, AddressOf DataTable_RowChanged
 
-                ElseIf MainModule.AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & dRow("SOI_OrderID").ToString.Replace("'", "''") & "'").Length > 0 Then
-                    ' no duplicate orders from your datasource
-                    dRow.Delete()
+            DA.SelectCommand.CommandText = GetSelectOrdersSQL()
+            Dim TblOrders As DataTable = ds.Tables.Add("Orders")
+            ' for speed disable all column notifications while filling the table
+            AddHandler TblOrders.RowChanged, AddressOf DataTable_RowChanged
+            DA.Fill(TblOrders)
+            RemoveHandler TblOrders.RowChanged, AddressOf DataTable_RowChanged
 
-                Else
-                    ' order is OK
+            DA.SelectCommand.CommandText = GetSelectItemsSQL()
+            Dim TblOrderItems As DataTable = ds.Tables.Add("OrderItems")
+            ' for speed disable all column notifications while filling the table
+            AddHandler TblOrderItems.RowChanged, AddressOf DataTable_RowChanged
+            DA.Fill(TblOrderItems)
+            RemoveHandler TblOrderItems.RowChanged, AddressOf DataTable_RowChanged
+
+            ' The relations are created without constraints, so duplicate or orphan keys do not throw.
+            ' Orders are only reached through a customer's child rows, so an order whose customer was
+            ' not fetched is never merged.
+            ds.Relations.Add("Customer_To_Orders", TblCust.Columns("SOI_CustomerID"), TblOrders.Columns("SOI_CustomerID"), False)
+            ds.Relations.Add("Orders_To_OrderItems", TblOrders.Columns("SOI_OrderID"), TblOrderItems.Columns("SOI_OrderID"), False)
+
+
+            UpdateDiscountsOrder(TblOrders)
+
+            UpdateDiscountsItems(TblOrderItems)
+
+
+            ' A cancel during the fetch leaves before any validation or merge.
+            If MainModule.Progress.Cancel = True Then
+                ' finish database import here
+                GoTo CloseConnection
+
+            Else
+                ' OK
+
+                ' It is possible that the SOI field mapping for orders contains the OrderID field twice. We need
+                ' to keep track of the database order field so we can use this to sort the OrderItems later
+                Dim SortFieldName As String = ""
+                ' The last ProductCode mapping wins. With none, SortFieldName stays empty and the
+                ' custom item and product data are skipped.
+                For Each dr In Me.OrderItemMapping
+                    If dr.AppField = "ProductCode" Then SortFieldName = dr.DbField
+                Next
+
+                Dim RowCounter As Integer = 0
+
+                ' Reset the status bar
+                MainModule.Progress.Value = 0
+                MainModule.Progress.Maximum = TblOrders.Rows.Count
+                MainModule.Progress.Text = Job.JobName & " : Validating Orders, Step 1"
+                Application.DoEvents()
+
+                ' Rows loaded by Fill are Unchanged, so Delete only marks them. They stay in Rows
+                ' until AcceptChanges, and Select in step 2 skips them because it reads current rows
+                ' only.
+                For orderCount As Integer = (TblOrders.Rows.Count - 1) To 0 Step -1 ' I use Rows.Count - 1 because some orders constituent could not be added
+
+                    Dim dRow As DataRow = TblOrders.Rows(orderCount)
+                    ' check if there are orderitems for this order
+                    If CInt(TblOrderItems.Compute("COUNT(SOI_OrderID)", "SOI_OrderID='" & CStr(dRow("SOI_OrderID")).Replace("'", "''") & "'")) = 0 Then
+                        ' No Order Items 
+                        dRow.Delete()
+
+                    ElseIf MainModule.AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & dRow("SOI_OrderID").ToString.Replace("'", "''") & "'").Length > 0 Then
+                        ' no duplicate orders from your datasource
+                        dRow.Delete()
+
+                    ElseIf dRow.GetParentRows("Customer_To_Orders").Length = 0 Then
+                        ' no customer was fetched for this order
+                        dRow.Delete()
+
+                    Else
+                        ' order is OK
+                        If MainModule.Progress.Cancel = True Then
+                            ' finish database import here
+                            GoTo CloseConnection
+                        End If
+                    End If
+                Next
+
+                ' AcceptChanges physically removes the orders deleted above. Only the kept orders
+                ' reach the merge and the status update, so dropped orders are never flagged in the
+                ' source and are fetched again on the next run.
+                TblOrders.AcceptChanges()
+
+                ' Reset the status bar
+                MainModule.Progress.Value = 0
+                MainModule.Progress.Maximum = TblCust.Rows.Count
+                MainModule.Progress.Text = Job.JobName & " : Validating Orders, Step 2"
+                Application.DoEvents()
+
+                ' Customers with no remaining order are dropped, so no empty customer records are
+                ' created locally.
+                For cusCount As Integer = (TblCust.Rows.Count - 1) To 0 Step -1 ' I use Rows.Count - 1 because some customers constituent could not be added
+
+                    Dim Row As DataRow = TblCust.Rows(cusCount)
+
+                    If TblOrders.Select("SOI_CustomerID='" & Row("SOI_CustomerID").ToString.Replace("'", "''") & "'").Length = 0 Then
+                        ' the order will not be added to SOI. Remove this customer
+                        Row.Delete()
+                        ' don't continue checking other customers. This one will be removed from the customer table in the database
+                        ' processing stage where it is flagged so that it won't show up in the SQL next time
+                    End If
+
                     If MainModule.Progress.Cancel = True Then
                         ' finish database import here
                         GoTo CloseConnection
+
+                    Else
+                        ' OK
                     End If
-                End If
-            Next
+                Next
 
-            ' AcceptChanges physically removes the orders deleted above. Only the kept orders
-            ' reach the merge and the status update, so dropped orders are never flagged in the
-            ' source and are fetched again on the next run.
-            TblOrders.AcceptChanges()
+                TblCust.AcceptChanges()
 
-            ' Reset the status bar
-            MainModule.Progress.Value = 0
-            MainModule.Progress.Maximum = TblCust.Rows.Count
-            MainModule.Progress.Text = Job.JobName & " : Validating Orders, Step 2"
-            Application.DoEvents()
+                ' Reset the status bar
+                MainModule.Progress.Value = 0
+                MainModule.Progress.Maximum = TblCust.Rows.Count
+                MainModule.Progress.Text = Job.JobName & " : Merging New Orders..."
+                Application.DoEvents()
 
-            ' Customers with no remaining order are dropped, so no empty customer records are
-            ' created locally.
-            For cusCount As Integer = (TblCust.Rows.Count - 1) To 0 Step -1 ' I use Rows.Count - 1 because some customers constituent could not be added
-
-                Dim Row As DataRow = TblCust.Rows(cusCount)
-
-                If TblOrders.Select("SOI_CustomerID='" & Row("SOI_CustomerID").ToString.Replace("'", "''") & "'").Length = 0 Then
-                    ' the order will not be added to SOI. Remove this customer
-                    Row.Delete()
-                    ' don't continue checking other customers. This one will be removed from the customer table in the database
-                    ' processing stage where it is flagged so that it won't show up in the SQL next time
-                End If
-
+                ' just in case there is an error and we want to see what we did before terminating the app
                 If MainModule.Progress.Cancel = True Then
                     ' finish database import here
-                    GoTo CloseConnection
-
                 Else
-                    ' OK
-                End If
-            Next
+                    ' disable abort
+                    MainModule.Progress.CanCancel = False
 
-            TblCust.AcceptChanges()
+                    ' From here the merge runs to the end, and the cancel flag is no longer checked.
+                    Dim DefaultVals As EnumerableRowCollection(Of DataDataSet.DefaultValuesRow) = MainModule.AppDataSet.DefaultValues.Where(Function(Rows) (Rows.RowState <> DataRowState.Deleted) AndAlso Rows.JobID = Job.JobID)
+                    Dim CustRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.SalesOrderProcessing)
+                    Dim OrdRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis)
+                    Dim ItemRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.Stock)
 
-            ' Reset the status bar
-            MainModule.Progress.Value = 0
-            MainModule.Progress.Maximum = TblCust.Rows.Count
-            MainModule.Progress.Text = Job.JobName & " : Merging New Orders..."
-            Application.DoEvents()
+                    For Each CustRow In TblCust.Select()
 
-            ' just in case there is an error and we want to see what we did before terminating the app
-            If MainModule.Progress.Cancel = True Then
-                ' finish database import here
-            Else
-                ' disable abort
-                MainModule.Progress.CanCancel = False
+                        ' CStr fails on a DBNull customer id. An existing customer is reused and only
+                        ' its new orders are added.
+                        Dim AppCustomer As DataDataSet.CustomersRow = MainModule.AppDataSet.Customers.Where(Function(Rows) Rows.RowState <> DataRowState.Deleted AndAlso Rows.JobID = Job.JobID And Rows.CustomerID = CStr(CustRow("SOI_CustomerID"))).FirstOrDefault
 
-                ' From here the merge runs to the end, and the cancel flag is no longer checked.
-                Dim DefaultVals As EnumerableRowCollection(Of DataDataSet.DefaultValuesRow) = MainModule.AppDataSet.DefaultValues.Where(Function(Rows) (Rows.RowState <> DataRowState.Deleted) AndAlso Rows.JobID = Job.JobID)
-                Dim CustRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.SalesOrderProcessing)
-                Dim OrdRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.InvoicingAndSaleAnalysis)
-                Dim ItemRows = DefaultVals.Where(Function(Rows) Rows.SoiModule = SOI_Modules.ModuleIDs.Stock)
+                        If AppCustomer Is Nothing Then
 
-                For Each CustRow In TblCust.Select()
+                            ' Loop Through Orders For Customer.
 
-                    ' CStr fails on a DBNull customer id. An existing customer is reused and only
-                    ' its new orders are added.
-                    Dim AppCustomer As DataDataSet.CustomersRow = MainModule.AppDataSet.Customers.Where(Function(Rows) Rows.RowState <> DataRowState.Deleted AndAlso Rows.JobID = Job.JobID And Rows.CustomerID = CStr(CustRow("SOI_CustomerID"))).FirstOrDefault
+                            ' only add if new Customer
+                            AppCustomer = MainModule.AppDataSet.Customers.NewCustomersRow
+                            AppCustomer.JobID = Job.JobID
+                            AppCustomer.CustomerID = CustRow("SOI_CustomerID")
 
-                    If AppCustomer Is Nothing Then
-
-                        ' Loop Through Orders For Customer.
-
-                        ' only add if new Customer
-                        AppCustomer = MainModule.AppDataSet.Customers.NewCustomersRow
-                        AppCustomer.JobID = Job.JobID
-                        AppCustomer.CustomerID = CustRow("SOI_CustomerID")
-
-                        ' Only columns whose alias matches a local column name are copied. The
-                        ' aliases are the AppField values from the mappings.
-                        For Each ColSOI As DataColumn In CustRow.Table.Columns
-                            If AppCustomer.Table.Columns.Contains(ColSOI.ColumnName) Then
-                                AppCustomer(ColSOI.ColumnName) = CustRow(ColSOI.ColumnName)
-                            End If
-                        Next
-                        ' Import the custom field data now
-                        ImportCustomFieldDataCustomers(CustRow, "SOI_CustomerID")
-
-                        'Aplly Defaults for Customer
-                        ApplyDefaultValuesToRow(AppCustomer, CustRows)
-
-                        MainModule.AppDataSet.Customers.AddCustomersRow(AppCustomer)
-
-                    End If
-
-                    For Each OrderRow In CustRow.GetChildRows("Customer_To_Orders")
-
-                        ' This repeats the duplicate check because the same OrderID can come back
-                        ' twice in one fetch. The second copy finds the first one already added.
-                        If MainModule.AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & OrderRow("SOI_OrderID").ToString.Replace("'", "''") & "'").Length = 0 Then
-
-                            Dim AppOrder As DataDataSet.OrdersRow = MainModule.AppDataSet.Orders.NewOrdersRow
-
-                            AppOrder.OrderID = OrderRow("SOI_OrderID")
-                            AppOrder.CustomerID = AppCustomer.CustomerID
-                            AppOrder.JobID = Job.JobID
-
-                            AppOrder.SavedToSage = False
-                            AppOrder.SaveToSageInvalid = False
-
-                            ' Add the Base fields
-                            For Each ColSOI As DataColumn In OrderRow.Table.Columns
-                                If AppOrder.Table.Columns.Contains(ColSOI.ColumnName) Then
-                                    AppOrder(ColSOI.ColumnName) = OrderRow(ColSOI.ColumnName)
+                            ' Only columns whose alias matches a local column name are copied. The
+                            ' aliases are the AppField values from the mappings.
+                            For Each ColSOI As DataColumn In CustRow.Table.Columns
+                                If AppCustomer.Table.Columns.Contains(ColSOI.ColumnName) Then
+                                    AppCustomer(ColSOI.ColumnName) = CustRow(ColSOI.ColumnName)
                                 End If
                             Next
-
                             ' Import the custom field data now
-                            ImportCustomFieldDataOrders(OrderRow, "SOI_OrderID")
+                            ImportCustomFieldDataCustomers(CustRow, "SOI_CustomerID")
 
-                            ApplyDefaultValuesToRow(AppOrder, OrdRows)
+                            'Aplly Defaults for Customer
+                            ApplyDefaultValuesToRow(AppCustomer, CustRows)
 
-                            ' The order row is added before its items, which take their OrderID
-                            ' from it.
-                            MainModule.AppDataSet.Orders.AddOrdersRow(AppOrder)
+                            MainModule.AppDataSet.Customers.AddCustomersRow(AppCustomer)
 
-                            ' Set Shipping Address
-                            SetOrderAddress(AppCustomer, AppOrder)
+                        End If
 
-                            DoOrderCommonActions(AppOrder)
+                        For Each OrderRow In CustRow.GetChildRows("Customer_To_Orders")
 
+                            ' This repeats the duplicate check because the same OrderID can come back
+                            ' twice in one fetch. The second copy finds the first one already added.
+                            If MainModule.AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & OrderRow("SOI_OrderID").ToString.Replace("'", "''") & "'").Length = 0 Then
 
-                            For Each ItemRow In OrderRow.GetChildRows("Orders_To_OrderItems")
-                                Dim AppItem As DataDataSet.OrderItemsRow = MainModule.AppDataSet.OrderItems.NewOrderItemsRow
-                                AppItem.JobID = Job.JobID
-                                AppItem.OrderID = AppOrder.OrderID
+                                Dim AppOrder As DataDataSet.OrdersRow = MainModule.AppDataSet.Orders.NewOrdersRow
 
-                                ' Add the Base Fields
-                                For Each ColSOI As DataColumn In ItemRow.Table.Columns
-                                    If AppItem.Table.Columns.Contains(ColSOI.ColumnName) Then
-                                        AppItem(ColSOI.ColumnName) = ItemRow(ColSOI.ColumnName)
+                                AppOrder.OrderID = OrderRow("SOI_OrderID")
+                                AppOrder.CustomerID = AppCustomer.CustomerID
+                                AppOrder.JobID = Job.JobID
+
+                                AppOrder.SavedToSage = False
+                                AppOrder.SaveToSageInvalid = False
+
+                                ' Add the Base fields
+                                For Each ColSOI As DataColumn In OrderRow.Table.Columns
+                                    If AppOrder.Table.Columns.Contains(ColSOI.ColumnName) Then
+                                        AppOrder(ColSOI.ColumnName) = OrderRow(ColSOI.ColumnName)
                                     End If
                                 Next
 
-                                If SortFieldName <> "" Then
-                                    ' Import the custom OrderItems field data now
-                                    ImportCustomFieldDataOrderItems(ItemRow, "SOI_OrderID", SortFieldName)
+                                ' Import the custom field data now
+                                ImportCustomFieldDataOrders(OrderRow, "SOI_OrderID")
 
-                                    ' Import the custom Product field data now
-                                    ImportCustomFieldDataProducts(ItemRow, "SOI_OrderID", SortFieldName)
-                                End If
+                                ApplyDefaultValuesToRow(AppOrder, OrdRows)
 
-                                ApplyDefaultValuesToRow(AppItem, ItemRows)
+                                ' The order row is added before its items, which take their OrderID
+                                ' from it.
+                                MainModule.AppDataSet.Orders.AddOrdersRow(AppOrder)
 
-                                MainModule.AppDataSet.OrderItems.AddOrderItemsRow(AppItem)
+                                ' Set Shipping Address
+                                SetOrderAddress(AppCustomer, AppOrder)
 
-                                DoItemCommonActions(AppItem)
-                            Next
+                                DoOrderCommonActions(AppOrder)
 
-                            ' Discounts run after all items of the order have been added.
-                            ApplyDiscounts(AppOrder)
+
+                                For Each ItemRow In OrderRow.GetChildRows("Orders_To_OrderItems")
+                                    Dim AppItem As DataDataSet.OrderItemsRow = MainModule.AppDataSet.OrderItems.NewOrderItemsRow
+                                    AppItem.JobID = Job.JobID
+                                    AppItem.OrderID = AppOrder.OrderID
+
+                                    ' Add the Base Fields
+                                    For Each ColSOI As DataColumn In ItemRow.Table.Columns
+                                        If AppItem.Table.Columns.Contains(ColSOI.ColumnName) Then
+                                            AppItem(ColSOI.ColumnName) = ItemRow(ColSOI.ColumnName)
+                                        End If
+                                    Next
+
+                                    If SortFieldName <> "" Then
+                                        ' Import the custom OrderItems field data now
+                                        ImportCustomFieldDataOrderItems(ItemRow, "SOI_OrderID", SortFieldName)
+
+                                        ' Import the custom Product field data now
+                                        ImportCustomFieldDataProducts(ItemRow, "SOI_OrderID", SortFieldName)
+                                    End If
+
+                                    ApplyDefaultValuesToRow(AppItem, ItemRows)
+
+                                    MainModule.AppDataSet.OrderItems.AddOrderItemsRow(AppItem)
+
+                                    DoItemCommonActions(AppItem)
+                                Next
+
+                                ' Discounts run after all items of the order have been added.
+                                ApplyDiscounts(AppOrder)
+                            End If
+
+                        Next ' Order
+
+                        ' Report the status
+                        MainModule.Progress.PerformStep(False)
+                        RowCounter += 1
+                        ' The counter is reset after its 21st step, so the UI is pumped once every 21
+                        ' customers.
+                        If RowCounter > 20 Then
+                            RowCounter = 0
+                            Application.DoEvents()
                         End If
 
-                    Next ' Order
+                    Next
 
-                    ' Report the status
-                    MainModule.Progress.PerformStep(False)
-                    RowCounter += 1
-                    ' The counter is reset after its 21st step, so the UI is pumped once every 21
-                    ' customers.
-                    If RowCounter > 20 Then
-                        RowCounter = 0
-                        Application.DoEvents()
+                    ' re-enable abort
+                    MainModule.Progress.CanCancel = True
+                    ' This runs before the source is flagged, so the flags are only set after the
+                    ' local merge has completed.
+                    FinishImport()
+
+                    ' The Count check also keeps UpdateStatusSQL from building an empty IN(), which
+                    ' MySQL rejects.
+                    If Job.DisableFetchNotifications = False And TblOrders.Rows.Count > 0 Then
+                        UpdateStatusSQL(Cmd, TblOrders)
                     End If
 
-                Next
-
-                ' re-enable abort
-                MainModule.Progress.CanCancel = True
-                ' This runs before the source is flagged, so the flags are only set after the
-                ' local merge has completed.
-                FinishImport()
-
-                ' The Count check also keeps UpdateStatusSQL from building an empty IN(), which
-                ' MySQL rejects.
-                If Job.DisableFetchNotifications = False And TblOrders.Rows.Count > 0 Then
-                    UpdateStatusSQL(Cmd, TblOrders)
                 End If
 
             End If
-
-        End If
+        Finally
+            DbConnection.Close()
+        End Try
 
 ' Every exit path ends here. Close errors are ignored, including closing a connection that never
 ' opened.
