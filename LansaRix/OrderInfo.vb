@@ -22,13 +22,15 @@ Public Class OrderInfo
             Order = rows(0)
         End If
 
-        rows = AppDataSet.Customers.Select("JobID=" & Job.JobID & " AND CustomerID='" & Order("CustomerID").ToString.Replace("'", "''") & "'")
-        If rows.Length > 0 Then
-            Customer = rows(0)
+        If Order IsNot Nothing Then
+            rows = AppDataSet.Customers.Select("JobID=" & Job.JobID & " AND CustomerID='" & Order("CustomerID").ToString.Replace("'", "''") & "'")
+            If rows.Length > 0 Then
+                Customer = rows(0)
+            End If
         End If
 
         ' Shows only current rows, so deleted items are left out.
-        OrderItems = New DataView(AppDataSet.OrderItems, "JobID=" & Job.JobID & " AND OrderID='" & Order("OrderID").ToString.Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
+        OrderItems = New DataView(AppDataSet.OrderItems, "JobID=" & Job.JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
 
 
     End Sub
@@ -46,6 +48,7 @@ Public Class OrderInfo
                     Try
                         i_SubTotal += Convert.ToDouble(Row("Price")) * Convert.ToDouble(Row("Quantity"))
                     Catch ex As Exception
+                        i_SubTotal = -1
                         Return 0
                     End Try
                 Next
