@@ -37,6 +37,7 @@ Public Class Scheduler
                 Next
                 Node.Expanded = True
             End If
+            Task.Dispose()
         Next
         ' From here on, ticking a box saves the task at once.
         DoCheckChangeAction = True
@@ -54,6 +55,7 @@ Public Class Scheduler
             ' create path.
             Dim task As Task = Tasks(strName)
             MsgBox("A task called """ & strName & """ already exists, please choose a different name!", MsgBoxStyle.Exclamation, "Cannot Create Task")
+            task.Dispose()
         Catch ex As Exception
             ' Doesn't exist, so we can add it
             Try
@@ -180,8 +182,8 @@ Public Class Scheduler
         Close()
     End Sub
 
-    Private Sub LstTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If UltraTree1.SelectedNodes.Count > 1 Then EditTask()
+    Private Sub LstTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraTree1.DoubleClick
+        If UltraTree1.SelectedNodes.Count > 0 Then EditTask()
     End Sub
 
     Private Sub UltraTree1_BeforeCheck(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTree.BeforeCheckEventArgs) Handles UltraTree1.BeforeCheck
