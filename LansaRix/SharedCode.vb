@@ -64,17 +64,17 @@ Module SharedCode
             ' they do not count as pending changes for HasChanges.
             AppDataSet.AcceptChanges()
 
-            ' The cascade handlers are attached only after the file is read and upgraded, and only
-            ' when a data file exists, so loading never triggers them.
-            AddHandler AppDataSet.Customers.RowDeleting, AddressOf CustomerRow_Deleting
-            AddHandler AppDataSet.Orders.RowDeleting, AddressOf OrderRow_Deleting
-            AddHandler AppDataSet.OrderItems.RowDeleting, AddressOf OrderItemRow_Deleting
-
             If SavIsNeeded = True Then
-                SaveData()
+                SaveData(True)
             End If
 
         End If
+
+        ' The cascade handlers are attached only after the file is read and upgraded, so loading
+        ' never triggers them.
+        AddHandler AppDataSet.Customers.RowDeleting, AddressOf CustomerRow_Deleting
+        AddHandler AppDataSet.Orders.RowDeleting, AddressOf OrderRow_Deleting
+        AddHandler AppDataSet.OrderItems.RowDeleting, AddressOf OrderItemRow_Deleting
 
         DebugLogEvent("LoadData() End", Nothing, False)
 
@@ -1016,8 +1016,11 @@ Module SharedCode
             smtp.Credentials = New System.Net.NetworkCredential(SmtpUser, SmtpPassword)
         End If
         smtp.DeliveryMethod = SmtpDeliveryMethod.Network
-        smtp.Send(Msg)
-        smtp.Dispose()
+        Try
+            smtp.Send(Msg)
+        Finally
+            smtp.Dispose()
+        End Try
     End Sub
 
 End Module
