@@ -51,7 +51,7 @@ Public Class CSVFilesImporter
         For Each File As String In Files
             If IO.Path.GetExtension(File).ToLower = ".csv" Then
                 Dim CSVImport As New CSVImporter(Job)
-                CSVImport.ImportOrders(File, False, "")
+                Dim Imported As Boolean = CSVImport.ImportOrders(File, False, "")
                 ' Files are moved or deleted only when fetch notifications are enabled; otherwise
                 ' they stay in the folder.
                 If Job.DisableFetchNotifications = False Then
@@ -77,7 +77,7 @@ Public Class CSVFilesImporter
                                 ErrorHandlers.RaiseError(ex, "Post Import Error")
                             End Try
                         End If
-                    Else
+                    ElseIf Imported Then
                         Try
                             IO.File.Delete(File)
                         Catch ex As Exception
