@@ -17,6 +17,8 @@ Public Class RetrieveOrdersTests
     Private Shared ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
     Private Shared ReadOnly DemoData As String = Path.Combine(Root, "LansaRix", "Demo Data")
     Private Shared ReadOnly ExcelFile As String = Path.Combine(Root, "tests", "LansaRix.Tests", "Data", "Orders.xlsx")
+    ' Orders that fail to import: the file has no Price column.
+    Private Const NoPriceCsv As String = "CustomerID,ContactName,Address1,Town,OrderID,ProductCode,Description,Quantity" & vbCrLf & "C009,Ian Hill,2 Elm Row,Ely,9001,PAP001,Paper,1" & vbCrLf
 
     Private ReadOnly Main As New Form1
     Private ReadOnly Data As New DataDataSet
@@ -77,7 +79,7 @@ Public Class RetrieveOrdersTests
         Assert.Equal("BS2 5EE", Data.Orders.Single(Function(Row) Row.OrderID = "2001").DelPostCode)
         Assert.True(File.Exists(DataFile))
 
-        File.WriteAllText(Path.Combine(Job.FilesDirectory, "NoPrice.csv"), "CustomerID,ContactName,Address1,Town,OrderID,ProductCode,Description,Quantity" & vbCrLf & "C009,Ian Hill,2 Elm Row,Ely,9001,PAP001,Paper,1" & vbCrLf)
+        File.WriteAllText(Path.Combine(Job.FilesDirectory, "NoPrice.csv"), NoPriceCsv)
         File.Delete(Path.Combine(Job.FilesDirectory, "Orders.csv"))
         Main.DownloadOrders(Job)
         Assert.False(Data.Orders.Any(Function(Row) Row.OrderID = "9001"))
@@ -108,6 +110,12 @@ Public Class RetrieveOrdersTests
             Assert.True(File.Exists("/home/soitest/ftp-done/Orders.csv"))
         Next
         Assert.Empty(ErrorLog())
+
+        ' A file that fails to import stays in the pick folder.
+        File.WriteAllText("/home/soitest/ftp-in/NoPrice.csv", NoPriceCsv)
+        Main.DownloadOrders(Job)
+        Assert.True(File.Exists("/home/soitest/ftp-in/NoPrice.csv"))
+        File.Delete("/home/soitest/ftp-in/NoPrice.csv")
     End Sub
 
     <Fact>
@@ -134,6 +142,13 @@ Public Class RetrieveOrdersTests
         Assert.True(File.Exists("/home/soitest/sftp-in/Orders.xml"))
         Assert.NotEmpty(ErrorLog())
         File.Delete("/home/soitest/sftp-in/Orders.xml")
+
+        ' A file that fails to import stays in the pick folder.
+        Job.FTPPassword = Password
+        File.WriteAllText("/home/soitest/sftp-in/NoPrice.csv", NoPriceCsv)
+        Main.DownloadOrders(Job)
+        Assert.True(File.Exists("/home/soitest/sftp-in/NoPrice.csv"))
+        File.Delete("/home/soitest/sftp-in/NoPrice.csv")
     End Sub
 
     <Fact>
@@ -218,6 +233,7 @@ Public Class RetrieveOrdersTests
 
         Main.DownloadOrders(Job)
         AssertOrders(Job, {"4001", "4002"}, 3, {"M001", "M002"})
+        ' Order 4003's customer is not in the source: it is neither imported nor flagged.
         Assert.Equal(2L, Convert.ToInt64(MySqlHelper.ExecuteScalar(Connection, "SELECT SUM(Imported) FROM orders")))
         ' Orders fetched again from the source are not imported twice.
         MySqlHelper.ExecuteNonQuery(Connection, "UPDATE orders SET Imported=0")
