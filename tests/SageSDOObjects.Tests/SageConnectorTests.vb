@@ -60,6 +60,9 @@ Public Class SageConnectorTests
         Assert.Equal(100, TaxCodes.Rows.Count)
         Assert.Equal("T1 Standard rate", TaxCodes.Rows(1)("NAME"))
         Assert.Equal(20.0, CDbl(TaxCodes.Rows(1)("RATE")))
+
+        ' The demo company has no suppliers, so their list is empty.
+        Assert.Equal(0, [Shared].SdoRecordToTable(Conn.CreateObject("PurchaseRecord"), {"ACCOUNT_REF", "NAME"}).Rows.Count)
         Conn.Disconnect()
     End Sub
 
