@@ -259,8 +259,7 @@ Public Class [Shared]
             For i As Integer = Buffer.GetLowerBound(0) To Buffer.GetUpperBound(0)
                 If Buffer(i) < 32 Then Buffer(i) = 32
             Next
-            Dim AE As New System.Text.UTF8Encoding()
-            CompanyName = AE.GetString(Buffer).Trim
+            CompanyName = New System.Text.UTF8Encoding().GetString(Buffer).Trim
 
             ' Passes the file path, which GetDataVersion accepts. A size it does not know gives
             ' the suffix " v0".
