@@ -224,15 +224,6 @@ Public Class [Shared]
             Dim SetupPath As String = Folder
             Dim SetupFilePath As String = IO.Path.Combine(SetupPath, "setup.dta")
             If IO.File.Exists(SetupFilePath) Then
-                Dim BS As IO.FileStream = IO.File.OpenRead(SetupFilePath)
-                BS.ReadByte() : BS.ReadByte() : BS.ReadByte()
-                Dim Buffer(59) As Byte
-                BS.Read(Buffer, 0, Buffer.Length)
-                BS.Close() : BS.Dispose()
-                ' Remove characters less than 32
-                For i As Integer = Buffer.GetLowerBound(0) To Buffer.GetUpperBound(0)
-                    If Buffer(i) < 32 Then Buffer(i) = 32
-                Next
                 Dim Row As DataRow = DT.NewRow
                 Row.Item("CompanyPath") = SetupPath.ToLower
                 Row.Item("CompanyName") = GetCompanyName(SetupPath, AppendVersionName)
