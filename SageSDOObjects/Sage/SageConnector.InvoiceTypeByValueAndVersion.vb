@@ -21,299 +21,299 @@ Partial Public Class SageConnector
                 Select Case TypeValue
                     ' Every branch below uses the same numbering: 0 to 9 and 11 map to the same
                     ' member names in each library.
-                    Case 0 : Return SageDataObject100.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject100.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject100.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject100.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject100.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject100.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject100.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject100.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject100.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject100.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject100.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject100.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject100.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject100.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject100.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject100.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject100.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject100.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject100.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject100.InvoiceType.sdoSopQuote
                     ' TypeValue 10 has no case in any branch, so 10, negative values and anything
                     ' above 11 return Nothing.
-                    Case 11 : Return SageDataObject100.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject100.InvoiceType.sdoSopProforma
                 End Select
             Case 11
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject110.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject110.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject110.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject110.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject110.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject110.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject110.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject110.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject110.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject110.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject110.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject110.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject110.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject110.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject110.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject110.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject110.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject110.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject110.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject110.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject110.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject110.InvoiceType.sdoSopProforma
                 End Select
             Case 12
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject120.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject120.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject120.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject120.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject120.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject120.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject120.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject120.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject120.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject120.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject120.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject120.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject120.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject120.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject120.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject120.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject120.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject120.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject120.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject120.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject120.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject120.InvoiceType.sdoSopProforma
                 End Select
             Case 13
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject130.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject130.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject130.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject130.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject130.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject130.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject130.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject130.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject130.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject130.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject130.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject130.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject130.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject130.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject130.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject130.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject130.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject130.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject130.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject130.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject130.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject130.InvoiceType.sdoSopProforma
                 End Select
             Case 14
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject140.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject140.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject140.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject140.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject140.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject140.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject140.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject140.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject140.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject140.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject140.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject140.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject140.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject140.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject140.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject140.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject140.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject140.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject140.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject140.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject140.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject140.InvoiceType.sdoSopProforma
                 End Select
             Case 15
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject150.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject150.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject150.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject150.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject150.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject150.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject150.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject150.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject150.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject150.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject150.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject150.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject150.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject150.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject150.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject150.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject150.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject150.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject150.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject150.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject150.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject150.InvoiceType.sdoSopProforma
                 End Select
             Case 16
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject160.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject160.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject160.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject160.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject160.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject160.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject160.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject160.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject160.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject160.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject160.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject160.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject160.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject160.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject160.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject160.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject160.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject160.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject160.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject160.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject160.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject160.InvoiceType.sdoSopProforma
                 End Select
             Case 17
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject170.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject170.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject170.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject170.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject170.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject170.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject170.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject170.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject170.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject170.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject170.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject170.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject170.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject170.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject170.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject170.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject170.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject170.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject170.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject170.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject170.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject170.InvoiceType.sdoSopProforma
                 End Select
             Case 18
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject180.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject180.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject180.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject180.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject180.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject180.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject180.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject180.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject180.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject180.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject180.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject180.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject180.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject180.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject180.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject180.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject180.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject180.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject180.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject180.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject180.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject180.InvoiceType.sdoSopProforma
                 End Select
             Case 19
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject190.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject190.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject190.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject190.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject190.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject190.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject190.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject190.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject190.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject190.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject190.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject190.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject190.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject190.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject190.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject190.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject190.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject190.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject190.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject190.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject190.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject190.InvoiceType.sdoSopProforma
                 End Select
             Case 20
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject200.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject200.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject200.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject200.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject200.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject200.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject200.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject200.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject200.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject200.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject200.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject200.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject200.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject200.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject200.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject200.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject200.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject200.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject200.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject200.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject200.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject200.InvoiceType.sdoSopProforma
                 End Select
             Case 21
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject210.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject210.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject210.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject210.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject210.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject210.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject210.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject210.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject210.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject210.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject210.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject210.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject210.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject210.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject210.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject210.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject210.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject210.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject210.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject210.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject210.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject210.InvoiceType.sdoSopProforma
                 End Select
             Case 22
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject220.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject220.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject220.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject220.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject220.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject220.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject220.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject220.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject220.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject220.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject220.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject220.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject220.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject220.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject220.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject220.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject220.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject220.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject220.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject220.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject220.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject220.InvoiceType.sdoSopProforma
                 End Select
             Case 23
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject230.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject230.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject230.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject230.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject230.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject230.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject230.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject230.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject230.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject230.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject230.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject230.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject230.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject230.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject230.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject230.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject230.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject230.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject230.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject230.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject230.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject230.InvoiceType.sdoSopProforma
                 End Select
             Case 24
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject240.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject240.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject240.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject240.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject240.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject240.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject240.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject240.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject240.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject240.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject240.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject240.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject240.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject240.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject240.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject240.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject240.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject240.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject240.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject240.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject240.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject240.InvoiceType.sdoSopProforma
                 End Select
             Case 25
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject250.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject250.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject250.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject250.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject250.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject250.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject250.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject250.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject250.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject250.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject250.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject250.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject250.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject250.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject250.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject250.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject250.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject250.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject250.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject250.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject250.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject250.InvoiceType.sdoSopProforma
                 End Select
             Case 26
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject260.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject260.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject260.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject260.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject260.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject260.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject260.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject260.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject260.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject260.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject260.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject260.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject260.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject260.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject260.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject260.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject260.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject260.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject260.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject260.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject260.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject260.InvoiceType.sdoSopProforma
                 End Select
             Case 27
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject270.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject270.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject270.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject270.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject270.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject270.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject270.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject270.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject270.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject270.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject270.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject270.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject270.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject270.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject270.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject270.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject270.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject270.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject270.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject270.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject270.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject270.InvoiceType.sdoSopProforma
                 End Select
             Case 28
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject280.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject280.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject280.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject280.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject280.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject280.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject280.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject280.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject280.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject280.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject280.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject280.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject280.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject280.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject280.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject280.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject280.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject280.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject280.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject280.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject280.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject280.InvoiceType.sdoSopProforma
                 End Select
             Case 29
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject290.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject290.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject290.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject290.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject290.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject290.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject290.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject290.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject290.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject290.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject290.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject290.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject290.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject290.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject290.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject290.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject290.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject290.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject290.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject290.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject290.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject290.InvoiceType.sdoSopProforma
                 End Select
             Case 30
                 Select Case TypeValue
-                    Case 0 : Return SageDataObject300.InvoiceType.sdoProductInvoice
-                    Case 1 : Return SageDataObject300.InvoiceType.sdoSopInvoice
-                    Case 2 : Return SageDataObject300.InvoiceType.sdoServiceInvoice
-                    Case 3 : Return SageDataObject300.InvoiceType.sdoProductCredit
-                    Case 4 : Return SageDataObject300.InvoiceType.sdoServiceCredit
-                    Case 5 : Return SageDataObject300.InvoiceType.sdoProductProforma
-                    Case 6 : Return SageDataObject300.InvoiceType.sdoProductQuotation
-                    Case 7 : Return SageDataObject300.InvoiceType.sdoServiceProforma
-                    Case 8 : Return SageDataObject300.InvoiceType.sdoServiceQuotation
-                    Case 9 : Return SageDataObject300.InvoiceType.sdoSopQuote
-                    Case 11 : Return SageDataObject300.InvoiceType.sdoSopProforma
+                    Case InvoiceSopType.Product_Invoice : Return SageDataObject300.InvoiceType.sdoProductInvoice
+                    Case InvoiceSopType.Sales_Order_Invoice : Return SageDataObject300.InvoiceType.sdoSopInvoice
+                    Case InvoiceSopType.Service_Invoice : Return SageDataObject300.InvoiceType.sdoServiceInvoice
+                    Case InvoiceSopType.Product_Credit : Return SageDataObject300.InvoiceType.sdoProductCredit
+                    Case InvoiceSopType.Service_Credit : Return SageDataObject300.InvoiceType.sdoServiceCredit
+                    Case InvoiceSopType.Product_Proforma : Return SageDataObject300.InvoiceType.sdoProductProforma
+                    Case InvoiceSopType.Product_Quotation : Return SageDataObject300.InvoiceType.sdoProductQuotation
+                    Case InvoiceSopType.Service_Proforma : Return SageDataObject300.InvoiceType.sdoServiceProforma
+                    Case InvoiceSopType.Service_Quotation : Return SageDataObject300.InvoiceType.sdoServiceQuotation
+                    Case InvoiceSopType.Sales_Order_Quote : Return SageDataObject300.InvoiceType.sdoSopQuote
+                    Case InvoiceSopType.Sales_Order_Proforma : Return SageDataObject300.InvoiceType.sdoSopProforma
                 End Select
         End Select
         ' Reached for an unhandled Version or an unmapped TypeValue. Callers must check for
