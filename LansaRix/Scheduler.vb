@@ -182,7 +182,7 @@ Public Class Scheduler
         Close()
     End Sub
 
-    Private Sub LstTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraTree1.DoubleClick
+    Private Sub UltraTree1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraTree1.DoubleClick
         If UltraTree1.SelectedNodes.Count > 0 Then EditTask()
     End Sub
 
