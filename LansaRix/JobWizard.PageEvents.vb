@@ -216,7 +216,7 @@ Partial Public Class JobWizard
         If row IsNot Nothing Then row.Activate()
     End Sub
 
-    Private Sub LstCompanyNameFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCompanyNameFormat.ValueChanged, WizardPage2.ShowFromNext
+    Private Sub LstCompanyNameFormat_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCompanyNameFormat.ValueChanged, WizardPage2.ShowFromNext
         ' The list order is fixed: sentence case, title case, lower case, upper case. The label
         ' previews the chosen style.
         Select Case LstCompanyNameFormat.SelectedIndex
@@ -231,7 +231,7 @@ Partial Public Class JobWizard
         End Select
     End Sub
 
-    Private Sub LstAddressFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstAddressFormat.ValueChanged, WizardPage2.ShowFromNext
+    Private Sub LstAddressFormat_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstAddressFormat.ValueChanged, WizardPage2.ShowFromNext
         Select Case LstAddressFormat.SelectedIndex
             Case 0
                 LblAddress1Sample.Text = "Sample text"
