@@ -144,7 +144,7 @@ Partial Public Class JobWizardAdvanced
             FileName = Path.GetFileName(OpenFileDialog1.FileName)
             ' The handler is attached only once a file has been chosen, so toggling the checkbox
             ' earlier never calls RefreshGrid without a file name.
-            AddHandler ChkFirstRowIsFieldNames.CheckedChanged, AddressOf ChkFirstRowIsFieldNames_Click
+            AddHandler ChkFirstRowIsFieldNames.CheckedChanged, AddressOf ChkFirstRowIsFieldNames_CheckedChanged
             Button3.Enabled = True
             RefreshGrid()
         End If
@@ -285,7 +285,7 @@ Partial Public Class JobWizardAdvanced
 
     End Sub
 
-    Private Sub ChkFirstRowIsFieldNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChkFirstRowIsFieldNames_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RefreshGrid()
     End Sub
 
