@@ -15,8 +15,7 @@ Partial Public Class JobWizardAdvanced
         For i As Integer = 0 To e.Rows.Length - 1
             ' AppTable 1 is the number this handler uses for the customer grid. The Customer Match
             ' Rules tab reads the same number when it lists customer custom fields.
-            Dim view As New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows)
-            Dim cfv As New CustomFieldDataWrapper(view)
+            Dim cfv As New CustomFieldDataWrapper(New DataView(DataDataSet.CustomFieldData, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer & " AND CustomFieldID=" & e.Rows(i).Cells("CustomFieldID").Value, "", DataViewRowState.CurrentRows))
             cfv.DeleteAll()
 
             ' Match rules point to a custom field by its import name, so any rule naming the
