@@ -87,11 +87,11 @@ Partial Public Class Form1
                     If jobnodes.Count > 0 Then
 
                         ''First Delete the jobs that were not selected, so only the selected jobs are restored.
-                        Dim existingjobs = (From j1 As DataDataSet.JobsRow In ds2.Jobs Where (From nodes As Infragistics.Win.UltraWinTree.UltraTreeNode In jobnodes Where CInt(nodes.Tag.ToString) = j1.JobID).Count = 0).ToList
-                        ' existingjobs is materialised with ToList first, so deleting rows does
+                        Dim JobsToDelete = (From j1 As DataDataSet.JobsRow In ds2.Jobs Where (From nodes As Infragistics.Win.UltraWinTree.UltraTreeNode In jobnodes Where CInt(nodes.Tag.ToString) = j1.JobID).Count = 0).ToList
+                        ' JobsToDelete is materialised with ToList first, so deleting rows does
                         ' not change the collection being enumerated. Each node's Tag must hold a
                         ' numeric job id, or CInt throws.
-                        For Each job As DataDataSet.JobsRow In existingjobs
+                        For Each job As DataDataSet.JobsRow In JobsToDelete
                             job.Delete()
                         Next
 
