@@ -364,32 +364,32 @@ Partial Public Class Form1
 
 
     Private Sub AddJobToTree(ByVal Row As DataRow, Optional ByVal SelectNewNode As Boolean = False)
-        Dim Un As Infragistics.Win.UltraWinTree.UltraTreeNode
+        Dim JobNode As Infragistics.Win.UltraWinTree.UltraTreeNode
         ' The job node's Tag holds the JobID. TreeSelectionsChanged parses it with CInt to find
         ' the job row.
-        Un = Me.TreeView1.Nodes.Add(CStr(Row.Item("JobID")), Row.Item("JobName").ToString())
-        Un.Tag = Row.Item("JobID")
+        JobNode = Me.TreeView1.Nodes.Add(CStr(Row.Item("JobID")), Row.Item("JobName").ToString())
+        JobNode.Tag = Row.Item("JobID")
 
         Dim Node As Infragistics.Win.UltraWinTree.UltraTreeNode
         ' Child keys carry the JobID so that keys stay distinct between jobs.
-        Node = Un.Nodes.Add("Unsaved" & Row.Item("JobID"), "Unsaved")
+        Node = JobNode.Nodes.Add("Unsaved" & Row.Item("JobID"), "Unsaved")
         Node.Tag = "Unsaved"
 
         Dim InvalidNode As Infragistics.Win.UltraWinTree.UltraTreeNode
-        InvalidNode = Un.Nodes.Add("Failed" & Row.Item("JobID"), "Failed")
+        InvalidNode = JobNode.Nodes.Add("Failed" & Row.Item("JobID"), "Failed")
         ' The Failed node is tagged "Invalid", not "Failed". TreeSelectionsChanged matches on this
         ' tag.
         InvalidNode.Tag = "Invalid"
 
         Dim SavedNode As Infragistics.Win.UltraWinTree.UltraTreeNode
-        SavedNode = Un.Nodes.Add("Saved" & Row.Item("JobID"), "Saved")
+        SavedNode = JobNode.Nodes.Add("Saved" & Row.Item("JobID"), "Saved")
         SavedNode.Tag = "Saved"
 
-        UpdateCounts(Un)
-        Un.ExpandAll()
+        UpdateCounts(JobNode)
+        JobNode.ExpandAll()
 
         If SelectNewNode = True Then
-            Un.Selected = True
+            JobNode.Selected = True
         End If
     End Sub
 
