@@ -82,8 +82,8 @@ Partial Public Class EditOrder
 
         ' OrderID is a string, so single quotes are doubled to keep a quote inside it from ending
         ' the filter literal early. JobID goes in unquoted and must be numeric text.
-        OrderItemsDV = New DataView(DataDataSet.OrderItems, "OrderID='" & OrderID.ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
-        OrdersDV = New DataView(DataDataSet.Orders, "OrderID='" & OrderID.ToString.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
+        OrderItemsDV = New DataView(DataDataSet.OrderItems, "OrderID='" & OrderID.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
+        OrdersDV = New DataView(DataDataSet.Orders, "OrderID='" & OrderID.Replace("'", "''") & "' AND JobID=" & JobID, "", DataViewRowState.CurrentRows)
         UltraGrid1.DataSource = OrderItemsDV
         ' Each binding source takes its view's filter first: Mono's BindingSource otherwise sets
         ' the view's RowFilter to its own empty one, and the view then shows every row.

@@ -253,20 +253,20 @@ Partial Public Class Form1
             JobID = TreeView1.SelectedNodes(0).Parent.Tag.ToString
             ' Single quotes are doubled to make a valid DataView filter literal. The new ID has to
             ' be unused by any other customer in this job.
-            Dim theView As New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & newID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+            Dim theView As New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & newID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
             If theView.Count = 0 Then
-                theView = New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                theView = New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 ' The customer row is renamed first, then its orders and custom field data are
                 ' moved to the new ID, so the links stay intact.
                 theView(0)("CustomerID") = newID
                 'Update related information
-                Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND CustomerID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND CustomerID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 ' Each row whose CustomerID changes drops out of the filtered view. Iterating from
                 ' the end keeps the remaining indices valid.
                 For i As Integer = (orderView.Count - 1) To 0 Step -1
                     orderView(i)("CustomerID") = newID
                 Next
-                Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND CustomerID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND CustomerID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 For i As Integer = (customFieldDataView.Count - 1) To 0 Step -1
                     customFieldDataView(i)("CustomerID") = newID
                 Next
@@ -305,18 +305,18 @@ Partial Public Class Form1
             SaveData(False)
             ' The new ID must not belong to another order in the same job. Otherwise the user is
             ' re-prompted with the entered value.
-            Dim theView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & newID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+            Dim theView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & newID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
             If theView.Count = 0 Then
-                theView = New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                theView = New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 theView(0)("OrderID") = newID
                 'Update related information
-                Dim itemView As New DataView(AppDataSet.OrderItems, ("JobID=" & JobID & " AND OrderID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                Dim itemView As New DataView(AppDataSet.OrderItems, ("JobID=" & JobID & " AND OrderID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 ' Renamed rows leave the view, so the loop runs backwards. Items and custom field
                 ' data follow the order to its new ID.
                 For i As Integer = (itemView.Count - 1) To 0 Step -1
                     itemView(i)("OrderID") = newID
                 Next
-                Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND OrderID='" & curID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+                Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND OrderID='" & curID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
                 For i As Integer = (customFieldDataView.Count - 1) To 0 Step -1
                     customFieldDataView(i)("OrderID") = newID
                 Next
@@ -329,7 +329,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub DeleteOrderItems(ByVal OrderID As String, ByVal JobID As String)
-        Dim itemView As New DataView(AppDataSet.OrderItems, ("JobID=" & JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+        Dim itemView As New DataView(AppDataSet.OrderItems, ("JobID=" & JobID & " AND OrderID='" & OrderID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
         ' Deleted rows leave a CurrentRows view, so the loops here run from the last index down.
         For i As Integer = (itemView.Count - 1) To 0 Step -1
             itemView(i).Row.Delete()
@@ -337,26 +337,26 @@ Partial Public Class Form1
     End Sub
 
     Public Sub DeleteOrder(ByVal OrderID As String, ByVal JobID As String)
-        Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+        Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND OrderID='" & OrderID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
         For i As Integer = (orderView.Count - 1) To 0 Step -1
             orderView(i).Row.Delete()
         Next
         'Update related information
-        Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+        Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND OrderID='" & OrderID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
         For i As Integer = (customFieldDataView.Count - 1) To 0 Step -1
             customFieldDataView(i).Row.Delete()
         Next
     End Sub
 
     Public Sub DeleteCustomer(ByVal CustomerID As String, ByVal JobID As String)
-        Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+        Dim orderView As New DataView(AppDataSet.Orders, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
         If orderView.Count = 0 Then
-            Dim customerView As New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+            Dim customerView As New DataView(AppDataSet.Customers, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
             For i As Integer = (customerView.Count - 1) To 0 Step -1
                 customerView(i).Row.Delete()
             Next
             'Update related information
-            Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.ToString.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
+            Dim customFieldDataView As New DataView(AppDataSet.CustomFieldData, ("JobID=" & JobID & " AND CustomerID='" & CustomerID.Replace("'", "''") & "'"), "", DataViewRowState.CurrentRows)
             For i As Integer = (customFieldDataView.Count - 1) To 0 Step -1
                 customFieldDataView(i).Row.Delete()
             Next
