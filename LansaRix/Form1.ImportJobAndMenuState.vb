@@ -160,7 +160,6 @@ Partial Public Class Form1
         Select Case e.Tool.Key
             ' These three menus share the same enabling rules.
             Case "PopupMenuOrders", "Orders", "PopupMenuGrids"
-                Dim filteredView As New DataView(AppDataSet.Orders, "SavedToSage=1", "", DataViewRowState.CurrentRows)
                 If TreeView1.SelectedNodes.Count > 0 Then
                     UltraToolbarsManager1.Tools("ClearSavedOrders").SharedProps.Enabled = True
                     ' Only "Unsaved", "Invalid" and "Saved" nodes go on to the checks below.
