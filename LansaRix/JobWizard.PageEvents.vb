@@ -245,11 +245,7 @@ Partial Public Class JobWizard
     End Sub
 
     Function ValidateFlatFilePage() As Boolean
-        Dim Result As Boolean = True
-        Dim ValidateResult = UltraValidator1.Validate(UltraValidator1.ValidationGroups("FlatFile"), True, False)
-        If ValidateResult.IsValid = False Then Result = False
-
-        Return Result
+        Return UltraValidator1.Validate(UltraValidator1.ValidationGroups("FlatFile"), True, False).IsValid
     End Function
 
     ''' <summary>
