@@ -147,7 +147,6 @@ Public Class BaseFlatFileImporter
         Dim wtblCust As DataTable = MainModule.AppDataSet.Customers
         Dim wtblOrd As DataTable = MainModule.AppDataSet.Orders
         Dim wtblItem As DataTable = MainModule.AppDataSet.OrderItems
-        Dim wtblCFData As DataTable = MainModule.AppDataSet.CustomFieldData
 
         If MapProgress Then
             Progress.Value = 0
