@@ -71,8 +71,6 @@ Public Class FTPImporter
                 Progress.Maximum = Count
                 Progress.Show(True)
 
-                Dim FileN As Integer = 0
-
                 For Each foundFile In Files
                     Application.DoEvents()
                     ' Cancelling during download skips every import and remote archive. Only
@@ -83,7 +81,6 @@ Public Class FTPImporter
                         ' Only .csv, .xls and .xml are downloaded. Progress steps only for
                         ' these, though Maximum counts every file.
                         Case ".csv", ".xls", ".xml"
-                            FileN += 1
                             Progress.Text = Job.JobName & " : Downloading: " & foundFile.Value
                             Application.DoEvents()
 
