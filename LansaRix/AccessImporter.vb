@@ -194,16 +194,16 @@ Public Class AccessImporter
 				' This runs for every fetched order row, including skipped ones. Item custom data is
 				' imported only when a ProductCode mapping gives the SKU column.
 				Call ImportCustomFieldDataOrders(Row, Job.DbOrdTblOrderID)
-				Dim ItemSkuField2 As String = ""
+				Dim ProductCodeField As String = ""
 				For Each Map As DataDataSet.FieldMappingsRow In OrderItemMapping
 					If Map.AppField = "ProductCode" Then
-						ItemSkuField2 = Map.DbField
+						ProductCodeField = Map.DbField
 					End If
 				Next
-				If ItemSkuField2 <> "" Then
+				If ProductCodeField <> "" Then
 					For Each ItemsRow As DataRow In ItemsTbl.Rows
-						ImportCustomFieldDataOrderItems(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
-						ImportCustomFieldDataProducts(ItemsRow, Job.DbItemsTblOrderID, ItemSkuField2)
+						ImportCustomFieldDataOrderItems(ItemsRow, Job.DbItemsTblOrderID, ProductCodeField)
+						ImportCustomFieldDataProducts(ItemsRow, Job.DbItemsTblOrderID, ProductCodeField)
 					Next
 				End If
 				Progress.PerformStep(False)

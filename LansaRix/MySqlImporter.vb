@@ -112,13 +112,11 @@ Public Class MySqlImporter
             Else
                 ' OK
 
-                ' It is possible that the SOI field mapping for orders contains the OrderID field twice. We need
-                ' to keep track of the database order field so we can use this to sort the OrderItems later
-                Dim SortFieldName As String = ""
-                ' The last ProductCode mapping wins. With none, SortFieldName stays empty and the
+                Dim ProductCodeField As String = ""
+                ' The last ProductCode mapping wins. With none, ProductCodeField stays empty and the
                 ' custom item and product data are skipped.
                 For Each dr In Me.OrderItemMapping
-                    If dr.AppField = "ProductCode" Then SortFieldName = dr.DbField
+                    If dr.AppField = "ProductCode" Then ProductCodeField = dr.DbField
                 Next
 
                 Dim RowCounter As Integer = 0
@@ -292,12 +290,12 @@ Public Class MySqlImporter
                                         End If
                                     Next
 
-                                    If SortFieldName <> "" Then
+                                    If ProductCodeField <> "" Then
                                         ' Import the custom OrderItems field data now
-                                        ImportCustomFieldDataOrderItems(ItemRow, "SOI_OrderID", SortFieldName)
+                                        ImportCustomFieldDataOrderItems(ItemRow, "SOI_OrderID", ProductCodeField)
 
                                         ' Import the custom Product field data now
-                                        ImportCustomFieldDataProducts(ItemRow, "SOI_OrderID", SortFieldName)
+                                        ImportCustomFieldDataProducts(ItemRow, "SOI_OrderID", ProductCodeField)
                                     End If
 
                                     ApplyDefaultValuesToRow(AppItem, ItemRows)
