@@ -123,7 +123,7 @@ Module SharedCode
         End If
 
         For Each DrCsvMapping As DataRow In AppDataSet.CsvMapping.Select("JobID=" & JobRow.JobID)
-            With CType(DrCsvMapping, DataDataSet.CsvMappingRow)
+            With DrCsvMapping
                 .Delete()
             End With
         Next
