@@ -85,21 +85,21 @@ Module SharedCode
     ''' for the filter expression, and a null ID is matched as an empty string.
     ''' </summary>
     Public Sub CustomerRow_Deleting(sender As Object, e As DataRowChangeEventArgs)
-        Dim CustomFieldDateDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND CustomerID='" & ("" & e.Row("CustomerID")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
-        For Each row As DataRowView In CustomFieldDateDv
+        Dim CustomFieldDataDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND CustomerID='" & ("" & e.Row("CustomerID")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
+        For Each row As DataRowView In CustomFieldDataDv
             row.Row.Delete()
         Next
     End Sub
     Public Sub OrderRow_Deleting(sender As Object, e As DataRowChangeEventArgs)
-        Dim CustomFieldDateDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND OrderID='" & ("" & e.Row("OrderID")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
-        For Each row As DataRowView In CustomFieldDateDv
+        Dim CustomFieldDataDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND OrderID='" & ("" & e.Row("OrderID")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
+        For Each row As DataRowView In CustomFieldDataDv
             row.Row.Delete()
         Next
     End Sub
     Public Sub OrderItemRow_Deleting(sender As Object, e As DataRowChangeEventArgs)
         ' Item custom field data is matched on JobID, OrderID and ProductCode together.
-        Dim CustomFieldDateDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND OrderID='" & ("" & e.Row("OrderID")).Replace("'", "''") & "' AND ProductCode='" & ("" & e.Row("ProductCode")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
-        For Each row As DataRowView In CustomFieldDateDv
+        Dim CustomFieldDataDv As New DataView(AppDataSet.CustomFieldData, "JobID=" & e.Row("JobID") & " AND OrderID='" & ("" & e.Row("OrderID")).Replace("'", "''") & "' AND ProductCode='" & ("" & e.Row("ProductCode")).Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
+        For Each row As DataRowView In CustomFieldDataDv
             row.Row.Delete()
         Next
     End Sub
