@@ -120,7 +120,6 @@ Public Class AccessImporter
 							' A new customer gets default values. An existing one only has its mapped
 							' fields overwritten.
 							If TheCustomer.Length = 0 Then
-								NewRow = Nothing
 								NewRow = AppDataSet.Customers.NewRow
 
 								NewRow("JobID") = Job.JobID
