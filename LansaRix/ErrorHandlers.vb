@@ -125,7 +125,7 @@ Module ErrorHandlers
 		End If
 
 		' The last column is True only for errors. Warnings are stored as False.
-		AppDataSet.Events.AddEventsRow(Date.Now, Title, Message, StackTrace, IIf(EntryType = EventLogEntryType.Error, True, False))
+		AppDataSet.Events.AddEventsRow(Date.Now, Title, Message, StackTrace, EntryType = EventLogEntryType.Error)
 	End Sub
 	#End Region
 
