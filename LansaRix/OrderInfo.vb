@@ -17,7 +17,7 @@ Public Class OrderInfo
 
         ' Doubling single quotes keeps the ID one literal in the Select filter. Only the first
         ' match is kept.
-        rows = AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'")
+        rows = AppDataSet.Orders.Select("JobID=" & Job.JobID & " AND OrderID='" & OrderID.Replace("'", "''") & "'")
         If rows.Length > 0 Then
             Order = rows(0)
         End If
@@ -30,7 +30,7 @@ Public Class OrderInfo
         End If
 
         ' Shows only current rows, so deleted items are left out.
-        OrderItems = New DataView(AppDataSet.OrderItems, "JobID=" & Job.JobID & " AND OrderID='" & OrderID.ToString.Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
+        OrderItems = New DataView(AppDataSet.OrderItems, "JobID=" & Job.JobID & " AND OrderID='" & OrderID.Replace("'", "''") & "'", "", DataViewRowState.CurrentRows)
 
 
     End Sub
