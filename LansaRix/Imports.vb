@@ -366,9 +366,9 @@ Public Class SFTPImporter : Inherits BaseImporter
                         End If
                         Me.fileObj = dirListing.GetFileObject(i)
                         ' Runs the same check as the download loop, so the import never opens a
-                        ' path outside the temp folder.
-                        If LocalCopyPath(sfpCopyDir, Me.fileObj.Filename) Is Nothing Then Continue For
-                        If Not File.Exists(sfpCopyDir & "\" & Me.fileObj.Filename) Then Continue For
+                        ' path outside the temp folder. File.Exists is False for Nothing and for a
+                        ' file whose download failed, so both are skipped.
+                        If Not File.Exists(LocalCopyPath(sfpCopyDir, Me.fileObj.Filename)) Then Continue For
                         Select Case Path.GetExtension(Me.fileObj.Filename).ToLower
                             Case ".csv"
                                 Progress.Text = Job.JobName & " : Importing: " & Me.fileObj.Filename
