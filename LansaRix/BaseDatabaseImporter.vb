@@ -100,7 +100,7 @@ Public Class BaseDatabaseImporter
                             NewRow.ProductCode = ImportedRow("ProductCode")
                             NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.OrderItem
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
-                            NewRow.ImportValue = ImportedRow(FieldName)
+                            NewRow.ImportValue = "" & ImportedRow(FieldName)
                             NewRow.JobID = Job.JobID
                             AppDataSet.CustomFieldData.Rows.Add(NewRow)
                         Else
@@ -130,7 +130,7 @@ Public Class BaseDatabaseImporter
                             NewRow.ProductCode = ImportedRow("ProductCode")
                             NewRow.AppTable = SageSDOObjects.Sage.AppTableNumber.Product
                             NewRow.CustomFieldID = CFRowView("CustomFieldID")
-                            NewRow.ImportValue = ImportedRow(FieldName)
+                            NewRow.ImportValue = "" & ImportedRow(FieldName)
                             NewRow.JobID = Job.JobID
                             AppDataSet.CustomFieldData.Rows.Add(NewRow)
                         Else

@@ -105,7 +105,7 @@ Public Class BaseImporter
 #Region "Sub ApplyDefaultValuesToRow(ByVal TheRow As DataRow, ByVal DefaultValueRows As EnumerableRowCollection(Of DataDataSet.DefaultValuesRow))"
 
     ''' <summary>
-    ''' A configured default replaces a field only when its value is DBNull or equal to the column's
+    ''' A configured default replaces a field only when its value is blank or equal to the column's
     ''' own DefaultValue, so an imported value that happens to match the column default is treated
     ''' as unset. For example, with an Int32 column defaulting to 0 and a configured default of "5",
     ''' a value of 0 becomes 5 and a value of 3 is kept. Fields the table lacks are skipped here,
@@ -226,9 +226,11 @@ Public Class BaseImporter
 
                         End Select
                     Else
-                        ' A column with no DefaultValue of its own always takes the configured
-                        ' default, replacing whatever was imported.
-                        TheRow(DefaultValueRow.FieldName) = DefaultValueRow.DefaultValue
+                        ' A column with no DefaultValue of its own takes the configured default
+                        ' only when its value is blank: DBNull, or "" in a text column.
+                        If "" & TheRow(DefaultValueRow.FieldName) = "" Then
+                            TheRow(DefaultValueRow.FieldName) = DefaultValueRow.DefaultValue
+                        End If
                     End If
                 End If
 

@@ -443,15 +443,9 @@ CloseConnection:
         Dim Fields As New Dictionary(Of String, String)
         Fields.Add("SOI_OrderID", Job.DbItemsTblOrderID)
 
-        Dim ItemFields As New List(Of String)
-        ItemFields.Add("`" & Job.DbItemsTbl & "`.`" & Job.DbItemsTblOrderID & "`")
-
         For Each dr In OrderItemMapping
             If Not Fields.ContainsKey(dr.AppField) Then
                 Fields.Add(dr.AppField, dr.DbField)
-            End If
-            If Not ItemFields.Contains("`" & Job.DbItemsTbl & "`.`" & dr.DbField & "`") Then
-                ItemFields.Add("`" & Job.DbItemsTbl & "`.`" & dr.DbField & "`")
             End If
         Next
 
@@ -463,7 +457,9 @@ CloseConnection:
 
         SQLStr = SQLStr & " FROM `" & Job.DbItemsTbl & "`"
 
-        SQLStr = SQLStr & " INNER JOIN `" & Job.DbOrdTbl & "` As SOI_Orders ON `" & Job.DbItemsTbl & "`.`" & Job.DbItemsTblOrderID & "` = SOI_Orders.`" & Job.DbOrdTblOrderID & "`"
+        ' The orders are matched in a subquery, not a join, so an order row that stands more than
+        ' once does not repeat its items, and two identical lines of one order both arrive.
+        SQLStr = SQLStr & " WHERE `" & Job.DbItemsTbl & "`.`" & Job.DbItemsTblOrderID & "` IN(SELECT SOI_Orders.`" & Job.DbOrdTblOrderID & "` FROM `" & Job.DbOrdTbl & "` As SOI_Orders"
 
 
         If Job.DbIgnoreFlagField = False Then
@@ -471,9 +467,7 @@ CloseConnection:
             SQLStr = SQLStr & " WHERE SOI_Orders.`" & Job.DbOrdTblFlagField & "`=0"
         End If
 
-        ' Grouping on the order id and every mapped column merges item rows that are equal in all
-        ' of them. Two identical lines of one order arrive as a single row.
-        SQLStr = SQLStr & " GROUP BY " & String.Join(", ", ItemFields.ToArray)
+        SQLStr = SQLStr & ")"
 
         If Not (Job.DbItemsTblSortColumn = "") Then
             ' The sort column and type are inserted unquoted, so they must form valid SQL as
