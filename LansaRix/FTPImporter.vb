@@ -163,9 +163,9 @@ Public Class FTPImporter
                             Sr.Close()
 
                             Dim H As New HttpImporter(Job)
-                            H.AddXmlDataToOrders(XmlString, "")
+                            Dim Imported As Boolean = H.AddXmlDataToOrders(XmlString, "")
 
-                            If Job.DisableFetchNotifications = False Then
+                            If Job.DisableFetchNotifications = False AndAlso Imported Then
                                 If Job.FTPArchiveFiles Then
                                     Progress.Text = Job.JobName & " : Remote Archiving: " & Path.GetFileName(foundFile.Value)
                                     Application.DoEvents()

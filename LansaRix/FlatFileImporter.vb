@@ -65,8 +65,8 @@ Public Class FlatFileImporter
             Select Case Path.GetExtension(F).ToLower()
                 Case ".csv"
                     Dim C As New CSVImporter(Job)
-                    ' A failed CSV or Excel import stops the whole run, and the remaining
-                    ' files stay where they are. The XML import result is not checked.
+                    ' A failed CSV, Excel or XML import stops the whole run, and the remaining
+                    ' files stay where they are.
                     If C.ImportOrders(F, False, "") = False Then
                         Exit Sub
                     End If
@@ -83,7 +83,9 @@ Public Class FlatFileImporter
                     Sr.Close()
 
                     Dim H As New HttpImporter(Job)
-                    H.AddXmlDataToOrders(XmlString, "")
+                    If H.AddXmlDataToOrders(XmlString, "") = False Then
+                        Exit Sub
+                    End If
 
                 Case Else
                     Progress.PerformStep(False)

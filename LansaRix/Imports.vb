@@ -421,10 +421,10 @@ Public Class SFTPImporter : Inherits BaseImporter
                                 Dim XmlFile As String = XmlDoc.ReadToEnd
                                 XmlDoc.Close()
                                 Dim TheImporter As New HttpImporter(Job)
-                                TheImporter.AddXmlDataToOrders(XmlFile, "")
+                                Dim Imported As Boolean = TheImporter.AddXmlDataToOrders(XmlFile, "")
 
                                 'If not debugging remove xml from server
-                                If Not Job.DisableFetchNotifications Then
+                                If Not Job.DisableFetchNotifications AndAlso Imported Then
                                     If Job.FTPArchiveFiles Then
                                         Progress.Text = Job.JobName & " : Remote Archiving: " & Me.fileObj.Filename
                                         Application.DoEvents()

@@ -19,6 +19,8 @@ Public Class RetrieveOrdersTests
     Private Shared ReadOnly ExcelFile As String = Path.Combine(Root, "tests", "LansaRix.Tests", "Data", "Orders.xlsx")
     ' Orders that fail to import: the file has no Price column.
     Private Const NoPriceCsv As String = "CustomerID,ContactName,Address1,Town,OrderID,ProductCode,Description,Quantity" & vbCrLf & "C009,Ian Hill,2 Elm Row,Ely,9001,PAP001,Paper,1" & vbCrLf
+    ' An XML order file that can't be read: its elements are never closed.
+    Private Const UnclosedXml As String = "<Orders><Orders><OrderID>9002</OrderID>"
 
     Private ReadOnly Main As New Form1
     Private ReadOnly Data As New DataDataSet
@@ -54,6 +56,16 @@ Public Class RetrieveOrdersTests
         Assert.Equal(CustomerIDs, Data.Customers.Where(Function(Row) Row.JobID = Job.JobID).Select(Function(Row) Row.CustomerID).OrderBy(Function(ID) ID).ToArray())
     End Sub
 
+    ''' <summary>Files that fail to import stay in the pick folder, one run each.</summary>
+    Private Sub AssertFailedImportsStayIn(ByVal Job As DataDataSet.JobsRow, ByVal PickFolder As String)
+        For Each BadFile As String() In {({"NoPrice.csv", NoPriceCsv}), ({"Unclosed.xml", UnclosedXml})}
+            File.WriteAllText(Path.Combine(PickFolder, BadFile(0)), BadFile(1))
+            Main.DownloadOrders(Job)
+            Assert.True(File.Exists(Path.Combine(PickFolder, BadFile(0))))
+            File.Delete(Path.Combine(PickFolder, BadFile(0)))
+        Next
+    End Sub
+
     Private Function ErrorLog() As String()
         Return Data.Events.Select(Function(Row) Row.Title & ": " & Row.Message).ToArray()
     End Function
@@ -85,6 +97,15 @@ Public Class RetrieveOrdersTests
         Assert.False(Data.Orders.Any(Function(Row) Row.OrderID = "9001"))
         Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Required Fields Missing") AndAlso Text.Contains("Price"))
 
+        ' With archiving on, an XML file that fails to import is not archived.
+        File.Delete(Path.Combine(Job.FilesDirectory, "NoPrice.csv"))
+        File.WriteAllText(Path.Combine(Job.FilesDirectory, "Unclosed.xml"), UnclosedXml)
+        Job.ArchiveImportedFiles = True
+        Job.ArchiveFilesDirectory = Path.Combine(Path.GetDirectoryName(DataFile), "done")
+        Main.DownloadOrders(Job)
+        Assert.True(File.Exists(Path.Combine(Job.FilesDirectory, "Unclosed.xml")))
+        Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Invalid XML Order Data"))
+
         Job.FilesDirectory = Path.Combine(Path.GetDirectoryName(DataFile), "missing")
         Main.DownloadOrders(Job)
         Assert.Contains(ErrorLog(), Function(Text) Text.StartsWith("Cannot import: The directory: " & Job.FilesDirectory))
@@ -111,11 +132,7 @@ Public Class RetrieveOrdersTests
         Next
         Assert.Empty(ErrorLog())
 
-        ' A file that fails to import stays in the pick folder.
-        File.WriteAllText("/home/soitest/ftp-in/NoPrice.csv", NoPriceCsv)
-        Main.DownloadOrders(Job)
-        Assert.True(File.Exists("/home/soitest/ftp-in/NoPrice.csv"))
-        File.Delete("/home/soitest/ftp-in/NoPrice.csv")
+        AssertFailedImportsStayIn(Job, "/home/soitest/ftp-in")
     End Sub
 
     <Fact>
@@ -143,12 +160,8 @@ Public Class RetrieveOrdersTests
         Assert.NotEmpty(ErrorLog())
         File.Delete("/home/soitest/sftp-in/Orders.xml")
 
-        ' A file that fails to import stays in the pick folder.
         Job.FTPPassword = Password
-        File.WriteAllText("/home/soitest/sftp-in/NoPrice.csv", NoPriceCsv)
-        Main.DownloadOrders(Job)
-        Assert.True(File.Exists("/home/soitest/sftp-in/NoPrice.csv"))
-        File.Delete("/home/soitest/sftp-in/NoPrice.csv")
+        AssertFailedImportsStayIn(Job, "/home/soitest/sftp-in")
     End Sub
 
     <Fact>
@@ -225,20 +238,26 @@ Public Class RetrieveOrdersTests
         Job.DbItemsTbl = "items"
         Job.DbItemsTblOrderID = "OrderNo"
         For Each Map As String() In {({"1", "Contact", "ContactName"}), ({"1", "Street", "Address1"}), ({"1", "City", "Town"}), ({"1", "Postcode", "PostCode"}),
-                                     ({"2", "Placed", "OrderDate"}), ({"3", "Sku", "ProductCode"}), ({"3", "Title", "Description"}), ({"3", "Qty", "Quantity"}), ({"3", "Price", "Price"})}
+                                     ({"2", "Placed", "OrderDate"}), ({"3", "Sku", "ProductCode"}), ({"3", "Title", "Description"}), ({"3", "Qty", "Quantity"}), ({"3", "Price", "Price"}), ({"3", "Engraving", "Engraving"})}
             Data.FieldMappings.AddFieldMappingsRow(Job.JobID, CInt(Map(0)), Map(1), Map(2))
         Next
+        ' Item and product custom fields whose source cells are empty (NULL), and a customer default
+        ' for Town, a column with no default of its own, which the imported town keeps.
+        Data.CustomFields.AddCustomFieldsRow(1, "Engraving", SageSDOObjects.Sage.AppTableNumber.OrderItem, Job.JobID, False)
+        Data.CustomFields.AddCustomFieldsRow(2, "Engraving", SageSDOObjects.Sage.AppTableNumber.Product, Job.JobID, False)
+        Data.DefaultValues.AddDefaultValuesRow(Job, SOI_Modules.ModuleIDs.SalesOrderProcessing, "Town", "Nowhere")
         Dim Connection As String = "Server=" & Host & ";Port=3307;Database=soitest;User ID=" & User & ";Password=" & Password
         MySqlHelper.ExecuteNonQuery(Connection, "UPDATE orders SET Imported=0")
 
         Main.DownloadOrders(Job)
-        AssertOrders(Job, {"4001", "4002"}, 3, {"M001", "M002"})
+        ' Order 4002 holds two identical lines, which stay two items.
+        AssertOrders(Job, {"4001", "4002"}, 4, {"M001", "M002"})
         ' Order 4003's customer is not in the source: it is neither imported nor flagged.
         Assert.Equal(2L, Convert.ToInt64(MySqlHelper.ExecuteScalar(Connection, "SELECT SUM(Imported) FROM orders")))
         ' Orders fetched again from the source are not imported twice.
         MySqlHelper.ExecuteNonQuery(Connection, "UPDATE orders SET Imported=0")
         Main.DownloadOrders(Job)
-        AssertOrders(Job, {"4001", "4002"}, 3, {"M001", "M002"})
+        AssertOrders(Job, {"4001", "4002"}, 4, {"M001", "M002"})
         Assert.Equal("Hull", Data.Orders.Single(Function(Row) Row.OrderID = "4001").Town)
         Assert.Empty(ErrorLog())
 
