@@ -67,7 +67,7 @@ Partial Public Class JobWizardAdvanced
     Private Sub UltraGridCustomers_BeforeCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeCellUpdateEventArgs) Handles UltraGridCustomers.BeforeCellUpdate, UltraGridOrders.BeforeCellUpdate, UltraGridOrderItems.BeforeCellUpdate, UltraGridProducts.BeforeCellUpdate
 
         If e.Cell.Column.Key = "ImportField" Then
-            Dim Newfield As String = CStr(e.NewValue)
+            Dim Newfield As String = "" & e.NewValue
             ' There is no AppTable filter, so a name used in any section counts as taken.
             Dim fields() As DataDataSet.CustomFieldsRow = DataDataSet.CustomFields.Select("JobID=" & JobID & " AND ImportField='" & Newfield.Replace("'", "''") & "'")
             If fields.Length > 0 Then
@@ -128,7 +128,7 @@ Partial Public Class JobWizardAdvanced
                 Dim ValueList As Infragistics.Win.ValueList = SharedCode.ValueListFromDataView(New DataView(SoiFieldList1.Fields, "SoiModule=" & SageSDOObjects.Sage.AppTableNumber.Customer, "Name", DataViewRowState.CurrentRows), "Name", "Name")
                 Dim dv As New DataView(AppDataSet.CustomFields, "JobID=" & JobID & " AND AppTable=" & SageSDOObjects.Sage.AppTableNumber.Customer, "", DataViewRowState.CurrentRows)
                 For Each dr As DataRowView In dv
-                    ValueList.ValueListItems.Add(dr("ImportField"), CStr(dr("ImportField")))
+                    ValueList.ValueListItems.Add(dr("ImportField"), "" & dr("ImportField"))
                 Next
                 UltraGridCustomerMatchRules.DisplayLayout.Bands(0).Columns("ImportField").ValueList = ValueList
 

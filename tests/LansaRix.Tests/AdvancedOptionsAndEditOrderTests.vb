@@ -60,8 +60,12 @@ Public Class AdvancedOptionsAndEditOrderTests
             Dim CustomField As DataRowView = Advanced.CustomerBindingSource.AddNew()
             CustomField("JobID") = Job.JobID
             CustomField("AppTable") = AppTableType.Customers
-            CustomField("ImportField") = "Gift Note"
             CustomField("SageField") = 7
+            CustomField.EndEdit()
+            ' The match rules tab lists the customer custom fields, one still without an import name.
+            Dim Tabs As TabControl = Advanced.Controls.Find("UltraTabControl1", True).Single()
+            Tabs.SelectedTab = Advanced.Controls.Find("UltraTabPageControl3", True).Single()
+            CustomField("ImportField") = "Gift Note"
             CustomField.EndEdit()
 
             ' What the open file button hands RefreshGrid once a file is chosen.
