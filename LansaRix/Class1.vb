@@ -72,8 +72,8 @@ Public Class Class1
         Directory.CreateDirectory(tempFolder)
         Dim numFilesAndDirs As Integer
 
-        ' The count covers directories as well as files, such as Done itself, and every entry is
-        ' passed through the same download call.
+        ' The count covers directories as well as files, such as Done itself. Directories are
+        ' skipped, and every file is passed through the same download call.
         numFilesAndDirs = listing.NumFilesAndDirs
         If (numFilesAndDirs = 0) Then
             Console.WriteLine("No entries found in this directory.")
@@ -83,6 +83,7 @@ Public Class Class1
             For i = 0 To numFilesAndDirs - 1
                 Dim sftpFile As Chilkat.SFtpFile
                 sftpFile = listing.GetFileObject(i)
+                If sftpFile.FileType = "directory" Then Continue For
 
                 If sftp.DownloadFileByName("/files/" & sftpFile.Filename, Path.Combine(tempFolder, sftpFile.Filename)) Then
                     ' Any earlier copy in Done is removed first so the rename can take its name.
